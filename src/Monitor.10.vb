@@ -1,0 +1,4 @@
+Partial Public Class Monitor
+    Inherits System.Windows.Forms.Form
+
+End Class
