@@ -5,7 +5,7 @@ Partial Public Class Monitor
 
 #Region "Timer_Tick"
 
-    Private Sub TimerPlanzeiten_Tick(sender As Object, e As EventArgs)
+    Private Sub TimerPlanzeiten_Tick(sender As Object, e As EventArgs) Handles TimerPlanzeiten.Tick
         Dim idplanzeit As Integer
 
         Dim plzeile As DataRow
@@ -291,7 +291,7 @@ Partial Public Class Monitor
 
     End Sub
 
-    Private Sub TimerTakt_Tick(sender As Object, e As EventArgs)
+    Private Sub TimerTakt_Tick(sender As Object, e As EventArgs) Handles TimerTakt.Tick
         Dim Zeit As Decimal
         ' The piece count of the cycle is booked with the productive time.
         Dim pfT As Decimal = Stueck

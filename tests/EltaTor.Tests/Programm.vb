@@ -1,0 +1,104 @@
+' Test helpers: the SQL Server stand-in with a new database for the test run, and one UI thread on
+' which every form is created and driven, as in the program, so that the forms' default instances
+' (My.Forms) are the same ones the program's code reaches. Message boxes that the program shows
+' are answered and recorded.
+Imports System.IO
+Imports System.Threading
+Imports Xunit
+
+Public NotInheritable Class Programm
+    Implements IDisposable
+
+    Public Shared ReadOnly Ordner As String = Path.GetDirectoryName(GetType(Programm).Assembly.Location)
+    Private ReadOnly Server As Process
+    Private Shared UIThread As Thread
+    Private Shared Anker As Control
+
+    ' Texts of the message boxes shown since the last call of Ausfuehren; the answer given is the
+    ' button whose text is in Antwort (default: the box's first button).
+    Public Shared ReadOnly Meldungen As New List(Of String)
+    Public Shared Antwort As String = ""
+
+    Public Sub New()
+        Dim daten As String = Path.Combine(Path.GetTempPath(), "eltator-tests-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(daten)
+        Environment.SetEnvironmentVariable("DELIB_SIM_DIR", Path.Combine(daten, "DELib"))
+        Environment.SetEnvironmentVariable("XDG_OPEN_LOG_DIR", daten)
+        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(Ordner, "..", "SqlServerStub.exe") & """ 14330 """ & daten & """")
+        start.UseShellExecute = False
+        start.RedirectStandardOutput = True
+        Server = Process.Start(start)
+        Dim zeile As String = Server.StandardOutput.ReadLine()
+        Do Until zeile Is Nothing OrElse zeile.Contains("listening")
+            zeile = Server.StandardOutput.ReadLine()
+        Loop
+        Dim bereit As New ManualResetEvent(False)
+        UIThread = New Thread(Sub()
+                                  Anker = New Control()
+                                  Anker.CreateControl()
+                                  bereit.Set()
+                                  Application.Run()
+                              End Sub)
+        UIThread.SetApartmentState(ApartmentState.STA)
+        UIThread.IsBackground = True
+        UIThread.Start()
+        bereit.WaitOne()
+    End Sub
+
+    Public Shared ReadOnly Property DELibOrdner As String
+        Get
+            Return Environment.GetEnvironmentVariable("DELIB_SIM_DIR")
+        End Get
+    End Property
+
+    ' Runs the action on the UI thread and waits for it, answering the message boxes it opens.
+    Public Shared Sub Ausfuehren(aktion As Action, Optional sekunden As Integer = 60)
+        Meldungen.Clear()
+        Dim fehler As Exception = Nothing
+        Dim fertig As New ManualResetEvent(False)
+        Anker.BeginInvoke(New Action(Sub()
+                                         Try
+                                             aktion()
+                                         Catch ex As Exception
+                                             fehler = ex
+                                         End Try
+                                         fertig.Set()
+                                     End Sub))
+        Dim ende As DateTime = DateTime.Now.AddSeconds(sekunden)
+        Do Until fertig.WaitOne(100)
+            If DateTime.Now > ende Then Throw New TimeoutException("UI-Aktion hängt")
+            Anker.BeginInvoke(New Action(AddressOf Meldung_beantworten))
+        Loop
+        If fehler IsNot Nothing Then Throw New Exception("Fehler im UI-Thread", fehler)
+    End Sub
+
+    ' Lets the UI thread run its timers and events for a while.
+    Public Shared Sub Warten(millisekunden As Integer)
+        Dim ende As DateTime = DateTime.Now.AddMilliseconds(millisekunden)
+        Do While DateTime.Now < ende
+            Thread.Sleep(100)
+            Anker.Invoke(New Action(AddressOf Meldung_beantworten))
+        Loop
+    End Sub
+
+    Private Shared Sub Meldung_beantworten()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name.Contains("MessageBox") AndAlso f.Visible Then
+                Dim text As String = String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text))
+                Meldungen.Add(f.Text & ": " & text)
+                Dim knopf As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) Antwort <> "" AndAlso b.Text.Contains(Antwort))
+                If knopf Is Nothing Then knopf = f.Controls.OfType(Of Button)().FirstOrDefault()
+                If knopf IsNot Nothing Then knopf.PerformClick() Else f.Close()
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not Server.HasExited Then Server.Kill()
+    End Sub
+End Class
+
+<CollectionDefinition("Programm")>
+Public Class ProgrammSammlung
+    Implements ICollectionFixture(Of Programm)
+End Class
