@@ -187,7 +187,7 @@ Public Class Schichtdiagramm
         Dim IntZaehl As Integer = 1
         ' The rows are read from the end, so the last three rows fill labels 1 to 3. With fewer
         ' rows, the remaining labels keep their earlier text.
-        For int = TabelleStoergruende.Rows.Count - 1 To 0 Step -1
+        For int As Integer = TabelleStoergruende.Rows.Count - 1 To 0 Step -1
             ' SummeZeit is in seconds. Example: 930 gives "15.50 min.", written with the culture's
             ' decimal separator.
             plganzesBild.Controls("lblDauer" & IntZaehl).Text = (CDbl(TabelleStoergruende.Rows(int)("SummeZeit")) / 60).ToString("0.00") + " min."
@@ -202,7 +202,7 @@ Public Class Schichtdiagramm
         Nutzungsgrad = CDec(ZeileEinstell("Nutzungsgrad"))
         lblNG.Text = Nutzungsgrad.ToString + " %"
 
-        For int = 0 To DatenListe.Rows.Count - 1
+        For int As Integer = 0 To DatenListe.Rows.Count - 1
             If int < DatenListe.Rows.Count - 1 Then
                 ' A productive row followed by another productive row is skipped once the previous
                 ' row already counted as productive. StoerungDauer is then not moved on, so the

@@ -1,0 +1,104 @@
+Public Class Nachricht_lesen
+    Dim Tabelle As New DataTable
+    Dim StatusLesen As Byte
+
+    ''' <summary>
+    ''' Diary rows handed over by Monitor.Nachricht_anzeigen. An open form shows newly handed rows
+    ''' at once, because push messages are handed over again every minute.
+    ''' </summary>
+    Public Property TabelleTagebuchlesen As DataTable
+        Get
+            Return Tabelle
+        End Get
+        Set(value As DataTable)
+            Tabelle = value
+            If Me.Visible Then Nachrichten_anzeigen()
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' 1 = notes handed over at shift start, 2 = push message; only the heading depends on it.
+    ''' </summary>
+    Public Property Status As Byte
+        Get
+            Return StatusLesen
+        End Get
+        Set(value As Byte)
+            StatusLesen = value
+            If value = 2 Then
+                lblUeberschrift.Text = "Push-Nachricht:"
+            Else
+                lblUeberschrift.Text = "Nachricht aus der letzten Schicht:"
+            End If
+        End Set
+    End Property
+
+    Private Sub Nachricht_lesen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.MdiParent = NGMain
+        Nachrichten_anzeigen()
+    End Sub
+
+    ''' <summary>
+    ''' Appends each handed row as a bold date/time heading followed by its text, then marks the
+    ''' rows read. Bemerkung lists status 4 and above as read, and the Monitor's queries no longer
+    ''' return them.
+    ''' </summary>
+    Private Sub Nachrichten_anzeigen()
+        Dim Ueberschrift As String
+        Dim aktpos As Integer
+
+        For Each zeile As DataRow In Tabelle.Rows
+            ' Substring(0, 5) keeps hours and minutes, e.g. "14:30:00" becomes "14:30".
+            Ueberschrift = CDate(zeile.Item("Datum")).ToString("dd.MM.yyyy") & " " & zeile.Item("Zeit").ToString.Substring(0, 5)
+            aktpos = rtbNachricht.Text.Length()
+            rtbNachricht.AppendText(Ueberschrift)
+            rtbNachricht.SelectionStart = aktpos
+            rtbNachricht.SelectionLength = Ueberschrift.Length()
+            rtbNachricht.SelectionFont = New Font("Arial", 12, FontStyle.Bold)
+            rtbNachricht.SelectionLength = 0
+            rtbNachricht.AppendText(Environment.NewLine)
+            rtbNachricht.AppendText(zeile.Item("Text").ToString)
+            rtbNachricht.AppendText(Environment.NewLine)
+            rtbNachricht.AppendText(Environment.NewLine)
+        Next
+
+        Als_gelesen_markieren()
+    End Sub
+
+    ''' <summary>
+    ''' Sets Status 4 on the handed rows and saves them with the adapter's Update. The Monitor
+    ''' hands over the adapter's own NG_TagebuchDataTable; any other table is matched by IDNummer
+    ''' against the adapter's full table. A failure is logged and the rows stay unread, so they
+    ''' are shown again later.
+    ''' </summary>
+    Private Sub Als_gelesen_markieren()
+        Dim TabelleTagebuch = TryCast(Tabelle, Tuning_DatenbankDataSet.NG_TagebuchDataTable)
+
+        If Tabelle.Rows.Count = 0 Then Exit Sub
+        Try
+            If TabelleTagebuch Is Nothing Then
+                TabelleTagebuch = NG_TagebuchTableAdapter.GetData()
+                For Each zeile As DataRow In Tabelle.Rows
+                    For Each gefunden As DataRow In TabelleTagebuch.Select("IDNummer = " & CInt(zeile.Item("IDNummer")).ToString)
+                        gefunden.Item("Status") = 4
+                    Next
+                Next
+            Else
+                For Each zeile As DataRow In TabelleTagebuch.Rows
+                    zeile.Item("Status") = 4
+                Next
+            End If
+            NG_TagebuchTableAdapter.Update(TabelleTagebuch)
+        Catch ex As Exception
+            Monitor.log_schreiben(ex.Message, TraceEventType.Error)
+        End Try
+    End Sub
+
+    Private Sub btnschliessen_Click(sender As Object, e As EventArgs) Handles btnschliessen.Click
+        Me.Close()
+    End Sub
+
+    Private Sub pbBrasanex_Click(sender As Object, e As EventArgs) Handles pbBrasanex.Click
+        Process.Start("www.hersteller.example")
+    End Sub
+End Class
