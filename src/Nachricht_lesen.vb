@@ -55,7 +55,10 @@ Public Class Nachricht_lesen
             rtbNachricht.SelectionStart = aktpos
             rtbNachricht.SelectionLength = Ueberschrift.Length()
             rtbNachricht.SelectionFont = New Font("Arial", 12, FontStyle.Bold)
+            rtbNachricht.SelectionStart = rtbNachricht.Text.Length()
             rtbNachricht.SelectionLength = 0
+            ' The text after the heading is written in the box's regular font.
+            rtbNachricht.SelectionFont = rtbNachricht.Font
             rtbNachricht.AppendText(Environment.NewLine)
             rtbNachricht.AppendText(zeile.Item("Text").ToString)
             rtbNachricht.AppendText(Environment.NewLine)

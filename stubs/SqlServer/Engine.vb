@@ -562,6 +562,7 @@ Public Class Session
             Dim name = r.GetName(i)
             If shape IsNot Nothing AndAlso shape.Names(i) IsNot Nothing Then name = shape.Names(i)
             Dim t = If(decl, If(shape IsNot Nothing, shape.Types(i), Nothing))
+            If shape IsNot Nothing AndAlso shape.Compound AndAlso shape.Types(i) IsNot Nothing Then t = shape.Types(i)
             cols.Add(New ResultColumn With {.Name = name, .Type = t})
         Next
         Dim raw As New List(Of Object())
@@ -598,6 +599,19 @@ Public Class Session
                 Next
                 cols(i).Type = If(t, New SqlType(SqlKind.Int))
             End If
+        Next
+        ' an integer column that holds fractions (e.g. an expression typed from a literal 0): decimal
+        For i = 0 To n - 1
+            Select Case cols(i).Type.Kind
+                Case SqlKind.Bit, SqlKind.TinyInt, SqlKind.SmallInt, SqlKind.Int, SqlKind.BigInt
+                    For Each row In raw
+                        If (TypeOf row(i) Is Double AndAlso CDbl(row(i)) <> Math.Truncate(CDbl(row(i)))) OrElse
+                           (TypeOf row(i) Is Decimal AndAlso CDec(row(i)) <> Math.Truncate(CDec(row(i)))) Then
+                            cols(i).Type = SqlType.Dec(38, 6)
+                            Exit For
+                        End If
+                    Next
+            End Select
         Next
         ' convert to the CLR values of the column types
         For i = 0 To n - 1
@@ -962,7 +976,7 @@ Public Class Session
             If c.Type Is Nothing Then Continue For
             Dim norm As String = Nothing
             Select Case c.Type.Kind
-                Case SqlKind.Date, SqlKind.Time, SqlKind.DateTime, SqlKind.DateTime2, SqlKind.Bit
+                Case SqlKind.Date, SqlKind.Time, SqlKind.DateTime, SqlKind.DateTime2, SqlKind.Bit, SqlKind.Decimal
                     norm = "tsql_cast(" & Q(c.Name) & ", " & SqlStr(c.Type.ToString()) & ")"
             End Select
             If norm IsNot Nothing Then

@@ -91,7 +91,12 @@ Public Module TsqlFunctions
                 If l < lo OrElse l > hi Then Throw New TsqlException(220, "Arithmetic overflow error for data type " & t.BaseName & ", value = " & l & ".")
                 Return l
             Case SqlKind.Decimal
-                Dim d = Num(v)
+                Dim d As Double
+                Try
+                    d = Num(v)
+                Catch ex As FormatException
+                    Throw New TsqlException(8114, "Error converting data type nvarchar to numeric ('" & ToText(v) & "').")
+                End Try
                 Return Math.Round(d, Math.Min(15, t.Scale), MidpointRounding.AwayFromZero)
             Case SqlKind.Float, SqlKind.Real
                 Return Num(v)

@@ -49,6 +49,7 @@ End Class
 Public Class SelectShape
     Public Names As New List(Of String)  ' Nothing = take the engine's name
     Public Types As New List(Of SqlType) ' Nothing = unknown
+    Public Compound As Boolean           ' UNION etc.: the types combine all branches (the engine reports the first)
 End Class
 
 Public Class Translator
@@ -380,7 +381,7 @@ Public Class Translator
         For i = 0 To nodes.Count - 1
             If nodes(i).IsWord("SELECT") Then
                 Try
-                    Return InferSelectAt(nodes, i, Nothing)
+                    Return InferCompound(nodes, i, Nothing)
                 Catch ex As TsqlException
                     Throw
                 Catch ex As Exception
@@ -389,6 +390,64 @@ Public Class Translator
             End If
         Next
         Return Nothing
+    End Function
+
+    ' SELECT ... UNION [ALL] SELECT ...: column types by SQL Server's precedence over all branches.
+    Private Function InferCompound(level As List(Of Node), idx As Integer, outer As Scope) As SelectShape
+        Dim shape = InferSelectAt(level, idx, outer)
+        If shape Is Nothing Then Return Nothing
+        Dim i = idx + 1
+        While i < level.Count
+            If level(i).IsOp(";") Then Exit While
+            If level(i).IsWord("UNION", "EXCEPT", "INTERSECT") Then
+                Dim k = i + 1
+                If k < level.Count AndAlso level(k).IsWord("ALL", "DISTINCT") Then k += 1
+                Dim other As SelectShape = Nothing
+                If k < level.Count AndAlso level(k).IsWord("SELECT") Then
+                    other = InferSelectAt(level, k, outer)
+                ElseIf k < level.Count AndAlso level(k).IsGroup AndAlso level(k).Kids.Count > 0 AndAlso level(k).Kids(0).IsWord("SELECT") Then
+                    other = InferCompound(level(k).Kids, 0, outer)
+                End If
+                shape.Compound = True
+                If other Is Nothing OrElse other.Types.Count <> shape.Types.Count Then
+                    For t = 0 To shape.Types.Count - 1
+                        shape.Types(t) = Nothing
+                    Next
+                Else
+                    For t = 0 To shape.Types.Count - 1
+                        shape.Types(t) = MergeUnion(shape.Types(t), other.Types(t))
+                    Next
+                End If
+                i = k
+            End If
+            i += 1
+        End While
+        Return shape
+    End Function
+
+    Private Shared Function MergeUnion(a As SqlType, b As SqlType) As SqlType
+        If a Is Nothing Then Return b
+        If b Is Nothing Then Return a
+        If a.Kind = b.Kind Then
+            Select Case a.Kind
+                Case SqlKind.Decimal
+                    Dim sc = Math.Max(a.Scale, b.Scale)
+                    Return SqlType.Dec(Math.Min(38, Math.Max(a.Precision - a.Scale, b.Precision - b.Scale) + sc), sc)
+                Case SqlKind.NVarChar, SqlKind.VarBinary
+                    If a.Length < 0 OrElse b.Length < 0 Then Return If(a.Length < 0, a, b)
+                    Return If(a.Length >= b.Length, a, b)
+                Case SqlKind.Time, SqlKind.DateTime2
+                    Return If(a.Scale >= b.Scale, a, b)
+            End Select
+            Return a
+        End If
+        Dim hi = If(a.Rank >= b.Rank, a, b)
+        Dim lo = If(a.Rank >= b.Rank, b, a)
+        If hi.Kind = SqlKind.Decimal AndAlso lo.IsNumeric Then
+            Dim intDigits = If(lo.Kind = SqlKind.BigInt, 19, 10)
+            Return SqlType.Dec(Math.Min(38, Math.Max(hi.Precision - hi.Scale, intDigits) + hi.Scale), hi.Scale)
+        End If
+        Return hi
     End Function
 
     Private Function InferSelectAt(level As List(Of Node), idx As Integer, outer As Scope) As SelectShape
@@ -496,7 +555,7 @@ Public Class Translator
             End If
             Dim src As New Source()
             If nd.IsGroup Then
-                If nd.Kids.Count > 0 AndAlso nd.Kids(0).IsWord("SELECT") Then src.SubShape = InferSelectAt(nd.Kids, 0, scope)
+                If nd.Kids.Count > 0 AndAlso nd.Kids(0).IsWord("SELECT") Then src.SubShape = InferCompound(nd.Kids, 0, scope)
                 i += 1
             ElseIf nd.IsName Then
                 Dim name = nd.T.Text
@@ -600,7 +659,7 @@ Public Class Translator
             Dim nd = e(0)
             If nd.IsGroup Then
                 If nd.Kids.Count > 0 AndAlso nd.Kids(0).IsWord("SELECT") Then
-                    Dim sh = InferSelectAt(nd.Kids, 0, scope)
+                    Dim sh = InferCompound(nd.Kids, 0, scope)
                     If sh IsNot Nothing AndAlso sh.Types.Count > 0 Then Return sh.Types(0)
                     Return Nothing
                 End If
