@@ -29,5 +29,5 @@ cd bin
 if [ -n "$DISPLAY" ]; then
   mono NG-Monitor.exe "$@"
 else
-  xvfb-run -a -s "-screen 0 1920x1080x24" mono NG-Monitor.exe "$@"
+  xvfb-run -a -s "-screen 0 1920x1080x24" bash -c 'openbox & mono NG-Monitor.exe "$@"' start "$@"
 fi

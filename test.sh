@@ -8,7 +8,7 @@ export PATH="$PWD/stubs/xdg-open:$PATH"
 stubs/pdf-drucker/einrichten.sh
 RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 set +e
-xvfb-run -a -s "-screen 0 1920x1080x24" mono "$RUNNER" bin/tests/EltaTor.Tests.dll -noshadow -parallel none -xml bin/tests/ergebnis.xml "$@"
+xvfb-run -a -s "-screen 0 1920x1080x24" bash -c 'openbox & mono "$0" bin/tests/EltaTor.Tests.dll -noshadow -parallel none -xml bin/tests/ergebnis.xml "$@"' "$RUNNER" "$@"
 rc=$?
 set -e
 if [ -f bin/tests/ergebnis.xml ]; then

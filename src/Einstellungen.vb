@@ -14,6 +14,14 @@ Public Class Einstellungen
     Dim MASollSpalte As Boolean = False
     Dim TaktSchnittSpalte As Boolean = False
 
+    Public Sub New()
+        InitializeComponent()
+        ' The MDI parent is set before the window exists, not in Load as in the older forms: under
+        ' Mono, setting it in Load recreates the window, which hangs while the maximized Monitor is
+        ' open, and closing such a form then closes NGMain as well.
+        Me.MdiParent = NGMain
+    End Sub
+
     ''' <summary>
     ''' Only an administrator may pick every team, create teams and open the user management. The
     ''' Visible state of btnBenutzer is read by Stoergrundliste for the same decision. Everyone
@@ -21,8 +29,6 @@ Public Class Einstellungen
     ''' shown only where the database has them, as in Werkstueckverwaltung.
     ''' </summary>
     Private Sub Einstellungen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.MdiParent = NGMain
-
         Admin = (NGMain.Rechte = "AdminRecht")
         btnBenutzer.Visible = Admin
         btnneuesTeam.Visible = Admin

@@ -33,8 +33,15 @@ Public Class Nachricht_lesen
         End Set
     End Property
 
-    Private Sub Nachricht_lesen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Public Sub New()
+        InitializeComponent()
+        ' The MDI parent is set before the window exists, not in Load as in the older forms: under
+        ' Mono, setting it in Load recreates the window, which hangs while the maximized Monitor is
+        ' open, and closing such a form then closes NGMain as well.
         Me.MdiParent = NGMain
+    End Sub
+
+    Private Sub Nachricht_lesen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Nachrichten_anzeigen()
     End Sub
 

@@ -24,7 +24,15 @@ Public NotInheritable Class Programm
         Directory.CreateDirectory(daten)
         Environment.SetEnvironmentVariable("DELIB_SIM_DIR", Path.Combine(daten, "DELib"))
         Environment.SetEnvironmentVariable("XDG_OPEN_LOG_DIR", daten)
-        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(Ordner, "..", "SqlServerStub.exe") & """ 14330 """ & daten & """")
+        ' A free port for this run's database; the program's adapters read the connection string
+        ' from My.Settings, which is set here before any form is created.
+        Dim frei As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        frei.Start()
+        Dim port As Integer = CType(frei.LocalEndpoint, Net.IPEndPoint).Port
+        frei.Stop()
+        Dim einstellungen = Type.GetType("EltaTor.My.MySettings, NG-Monitor").GetProperty("Default").GetValue(Nothing)
+        einstellungen("Tuning_DatenbankConnectionString") = "Data Source=127.0.0.1," & port & ";Initial Catalog=Tuning-Datenbank;User ID=sa;Password=NGMonitor"
+        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(Ordner, "..", "SqlServerStub.exe") & """ " & port & " """ & daten & """")
         start.UseShellExecute = False
         start.RedirectStandardOutput = True
         Server = Process.Start(start)
