@@ -92,7 +92,9 @@ Public NotInheritable Class Programm
     Private Shared Sub Meldung_beantworten()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.GetType().Name.Contains("MessageBox") AndAlso f.Visible Then
-                Dim text As String = String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text))
+                ' Mono's message box paints its text itself and keeps it in a private field.
+                Dim feld = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Dim text As String = If(feld Is Nothing, "", CStr(feld.GetValue(f)))
                 Meldungen.Add(f.Text & ": " & text)
                 Dim knopf As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) Antwort <> "" AndAlso b.Text.Contains(Antwort))
                 If knopf Is Nothing Then knopf = f.Controls.OfType(Of Button)().FirstOrDefault()
