@@ -1,4 +1,9 @@
 Public Class AnzeigenEinstellungen
+    Public Sub New()
+        InitializeComponent()
+        MdiParent = NGMain
+    End Sub
+
     Private Sub AnzeigenEinstellungen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         MdiParent = NGMain
 

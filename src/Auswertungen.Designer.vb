@@ -752,7 +752,6 @@ Partial Class Auswertungen
         'DGVTakte
         '
         Me.DGVTakte.AutoGenerateColumns = False
-        Me.DGVTakte.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle3.BackColor = System.Drawing.SystemColors.Control
         DataGridViewCellStyle3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -763,6 +762,7 @@ Partial Class Auswertungen
         Me.DGVTakte.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle3
         Me.DGVTakte.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DGVTakte.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDNummerDataGridViewTextBoxColumn, Me.DatumDataGridViewTextBoxColumn, Me.ZeitDataGridViewTextBoxColumn, Me.TeamNameDataGridViewTextBoxColumn, Me.ProduktivDataGridViewCheckBoxColumn, Me.VorgangDataGridViewTextBoxColumn, Me.DauerDataGridViewTextBoxColumn, Me.TextDataGridViewTextBoxColumn, Me.SchichtDataGridViewTextBoxColumn, Me.MitarbeiterDataGridViewTextBoxColumn, Me.TagwechselDataGridViewTextBoxColumn, Me.ModusDataGridViewTextBoxColumn, Me.StueckDataGridViewTextBoxColumn, Me.WerkstueckDataGridViewTextBoxColumn})
+        Me.DGVTakte.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.DGVTakte.DataSource = Me.NG_Historie_BeideBindingSource
         resources.ApplyResources(Me.DGVTakte, "DGVTakte")
         Me.DGVTakte.Name = "DGVTakte"

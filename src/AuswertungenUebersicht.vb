@@ -1,9 +1,15 @@
 Imports System.Windows.Forms.DataVisualization.Charting
 Public Class AuswertungenUebersicht
+    Public Sub New()
+        InitializeComponent()
+        MdiParent = NGMain
+    End Sub
+
     Public NameTeam As String
     Dim MAAnzeige As Boolean
     Private Sub btnAuswertungen_Click(sender As Object, e As EventArgs) Handles btnAuswertungen.Click
         Timeraktualisieren.Enabled = False
+        Auswertungen.MdiParent = NGMain
         Auswertungen.Show()
         Close()
     End Sub

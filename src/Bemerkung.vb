@@ -1,4 +1,9 @@
 Public Class Bemerkung
+    Public Sub New()
+        InitializeComponent()
+        MdiParent = NGMain
+    End Sub
+
     Dim TabelleTagebuch As New DataTable
     Dim Ueberschrift As String
 

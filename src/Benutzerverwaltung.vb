@@ -1,4 +1,9 @@
 Public Class Benutzerverwaltung
+    Public Sub New()
+        InitializeComponent()
+        MdiParent = NGMain
+    End Sub
+
     Dim AnzahlTeams As Integer
 
     Private Sub Benutzerverwaltung_Load(sender As Object, e As EventArgs) Handles MyBase.Load

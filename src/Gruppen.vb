@@ -1,4 +1,9 @@
 Public Class Gruppen
+    Public Sub New()
+        InitializeComponent()
+        MdiParent = NGMain
+    End Sub
+
 
 
     Private Sub Gruppen_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -1,4 +1,9 @@
 Public Class MAStamm
+    Public Sub New()
+        InitializeComponent()
+        MdiParent = NGMain
+    End Sub
+
 
     Private Sub MAStamm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.MdiParent = NGMain

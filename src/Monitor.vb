@@ -131,6 +131,7 @@ Partial Public Class Monitor
     ''' </summary>
     Public Sub New()
         InitializeComponent()
+        MdiParent = NGMain
     End Sub
 
     ''' <summary>

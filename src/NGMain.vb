@@ -57,6 +57,7 @@ Partial Public Class NGMain
 
             Monitor.Show()
         Else
+            Login_NG.MdiParent = Me
             Login_NG.Show()
 
             Login_NG.Activate()

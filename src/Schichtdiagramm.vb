@@ -3,6 +3,11 @@ Imports System.Drawing.Printing
 Imports System.ComponentModel
 
 Public Class Schichtdiagramm
+    Public Sub New()
+        InitializeComponent()
+        MdiParent = NGMain
+    End Sub
+
 
     ''' <summary>
     ''' Filled on every refresh with the planned maximum standstill per disturbance reason.

@@ -1,4 +1,9 @@
 Public Class Schichtmodelle
+    Public Sub New()
+        InitializeComponent()
+        MdiParent = NGMain
+    End Sub
+
     ''' <summary>
     ''' Holds the picker that last had focus; it stays Nothing until a picker gets focus and is
     ''' never cleared, so the step buttons act on that picker even while they hold focus themselves.

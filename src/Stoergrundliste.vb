@@ -1,4 +1,9 @@
 Public Class Stoergrundliste
+    Public Sub New()
+        InitializeComponent()
+        MdiParent = NGMain
+    End Sub
+
     Private Sub Störgrundliste_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.MdiParent = NGMain
         ' When this button is visible, all teams from the settings can be chosen. Otherwise only

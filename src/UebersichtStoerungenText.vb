@@ -3,6 +3,11 @@
 ''' one row of five read-only text boxes per entry.
 ''' </summary>
 Public Class UebersichtStoerungenText
+    Public Sub New()
+        InitializeComponent()
+        MdiParent = NGMain
+    End Sub
+
     Private Sub Uebersicht_Stoerungen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.MdiParent = NGMain
 

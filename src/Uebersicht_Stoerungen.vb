@@ -2,6 +2,11 @@ Imports System.ComponentModel
 Imports EltaTor.My.Resources
 
 Public Class Uebersicht_Stoerungen
+    Public Sub New()
+        InitializeComponent()
+        MdiParent = NGMain
+    End Sub
+
     Dim TeamName As String
     Dim Datum As Date
     Dim aktiverArbeitsplatz As Boolean = False

@@ -1,6 +1,11 @@
 Imports Microsoft.Office.Interop
 Imports System.Runtime.InteropServices
 Public Class Werkstueckverwaltung
+    Public Sub New()
+        InitializeComponent()
+        MdiParent = NGMain
+    End Sub
+
     ''' <summary>
     ''' Runs once per form load: the team list is filled here and never reloaded while the form
     ''' stays open.

@@ -36,9 +36,15 @@ Public Module Daten
         zeile("Gruppe1") = "keine Gruppe"
         zeile("Gruppe2") = "keine Gruppe"
         zeile("Reihenfolge") = 1
-        If tabelle.Columns.Contains("TaktSchnitt") Then zeile("TaktSchnitt") = 0D
-        If tabelle.Columns.Contains("MASoll") Then zeile("MASoll") = 100
         adapter.Update(tabelle)
+        ' TaktSchnitt and MASoll are not columns of the typed NG_Einstellungen table; their own
+        ' adapters write them, as Einstellungen does (NULL breaks Monitor_Load, 0 the piece chart).
+        Dim taktSchnitt = New NG_Einstellungen_TaktSchnittTableAdapter().GetZeileTeam(teamName)
+        taktSchnitt.Rows(0)("TaktSchnitt") = 60D
+        Call New NG_Einstellungen_TaktSchnittTableAdapter().Update(taktSchnitt)
+        Dim maSoll = New NG_EinstellungenMATableAdapter().GetZeileTeam(teamName)
+        maSoll.Rows(0)("MASoll") = CByte(100)
+        Call New NG_EinstellungenMATableAdapter().Update(maSoll)
         Return CInt(adapter.GetData().Select("TeamName = '" & teamName & "'")(0)("IDNummer"))
     End Function
 
