@@ -36,7 +36,8 @@ Public Class Login_NG
             NGMain.BereichGruppe = CheckBenutzer.Rows(0).Item("Gruppe")
 
             Monitor.Show()
-            Me.Close()
+            ' Mono can't close a form inside its own Load: closed once Load is through.
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
         End If
     End Sub
 

@@ -43,6 +43,7 @@ Partial Public Class NGMain
             Benutzer = Arguments(1).Trim()
 
             If Arguments(0) = "Auswertungen" Then
+                Login_NG.MdiParent = Me
                 Login_NG.Show()
             End If
 

@@ -35,9 +35,10 @@ Public Class AuswertungenTests
 
     ' One shift with every kind of row: 4 cycles of 600 s with 10 pieces each, 300 s organisational,
     ' 600 s technical, 900 s planned set-up (allowance 10 min, so 300 s NOK), 120 s + 20 s
-    ' unjustified (the 20 s are below LFZeit 30 s), a 1800 s break and 2 scrap pieces.
+    ' unjustified (the 20 s are below LFZeit 30 s), a 1800 s break and 2 scrap pieces; 2 workers.
     ' Sums: EZ 4340 - (900 - 300) = 3740 s, PZ 2400 s, NG = 2400 / 3740 = 64,17 %.
-    Private Shared Sub Schicht_schreiben(t As KeyValuePair(Of String, Integer), Optional mitarbeiter As Byte = 1)
+    Private Shared Sub Schicht_schreiben(t As KeyValuePair(Of String, Integer))
+        Const mitarbeiter As Byte = 2
         Call New NG_StoergrundlisteTableAdapter().InsertStoergrund(3, "Rüsten", t.Key, 10D, 1)
         Dim id As Integer = t.Value
         Zeile(id, Tag, "06:00:00", 10, 0D, " ", mitarbeiter:=mitarbeiter)
@@ -54,10 +55,14 @@ Public Class AuswertungenTests
         Zeile(id, Tag, "07:42:21", 6, 0D, "", 2D, mitarbeiter)
     End Sub
 
-    ' The user admin opens the cockpit and from there the evaluation, as after the login.
+    ' The user admin opens the cockpit and from there the evaluation, as after the login; the
+    ' previous login is restored on closing.
+    Private Shared Anmeldung As Tuple(Of String, String, Boolean)
+
     Private Shared Function Oeffnen() As Auswertungen
         Dim f As Auswertungen = Nothing
         Programm.Ausfuehren(Sub()
+                                Anmeldung = Tuple.Create(MyProject.Forms.NGMain.Benutzer, MyProject.Forms.NGMain.Rechte, MyProject.Forms.NGMain.BereichGruppe)
                                 MyProject.Forms.NGMain.Benutzer = "admin"
                                 MyProject.Forms.NGMain.Rechte = "AdminRecht"
                                 MyProject.Forms.NGMain.BereichGruppe = False
@@ -75,6 +80,9 @@ Public Class AuswertungenTests
         Programm.Ausfuehren(Sub()
                                 If Not f.IsDisposed Then f.btnschließen.PerformClick()
                                 If MyProject.Forms.AuswertungenUebersicht.Visible Then MyProject.Forms.AuswertungenUebersicht.btnzurueck.PerformClick()
+                                MyProject.Forms.NGMain.Benutzer = Anmeldung.Item1
+                                MyProject.Forms.NGMain.Rechte = Anmeldung.Item2
+                                MyProject.Forms.NGMain.BereichGruppe = Anmeldung.Item3
                             End Sub)
     End Sub
 
@@ -116,7 +124,8 @@ Public Class AuswertungenTests
         Return String.Join("|", texte)
     End Function
 
-    ' J29: the key figures of one team's shift from known history rows.
+    ' J29: the key figures of one team's shift from known history rows. MA is the average staffing,
+    ' 2,00 with 2 workers on every row (the allowed planned stoppage is taken out weighted).
     <Fact>
     Public Sub Kennzahlen_eines_Teams_aus_bekannten_Historienzeilen()
         Dim t = Team()
@@ -130,25 +139,10 @@ Public Class AuswertungenTests
                 {"EZ", "62,33 min."}, {"PZ", "40,00 min."}, {"VZ", "102,33 / 30,00 min."},
                 {"USZ", "2,33 min."}, {"OSZ", "5,00 min."}, {"TSZ", "10,00 min."},
                 {"GSZ", "5,00 / 10,00 min."}, {"OV", "91,98 %"}, {"TV", "83,96 %"}, {"GV", "91,98 %"},
-                {"VF", "64,71 %"}, {"LF", "99,17 %"}, {"QF", "95,00 % / 2"}, {"MA", "1,00"}}
+                {"VF", "64,71 %"}, {"LF", "99,17 %"}, {"QF", "95,00 % / 2"}, {"MA", "2,00"}}
             For Each e In erwartet
                 Assert.Equal(e.Key & "=" & e.Value, e.Key & "=" & werte(Titel(e.Key)))
             Next
-        Finally
-            Schliessen(f)
-        End Try
-    End Sub
-
-    ' The MA row shows the average staffing: with 2 workers on every row it must be 2,00, also
-    ' when a planned stoppage beyond its allowance (NOK) is taken out of the weighted time.
-    <Fact>
-    Public Sub Mitarbeiterschnitt_mit_NOK_Anteil()
-        Dim t = Team()
-        Schicht_schreiben(t, mitarbeiter:=2)
-        Dim f = Oeffnen()
-        Try
-            Auswerten(f, t.Key)
-            Assert.Equal("2,00", Kennzahlen(f)(Titel("MA")))
         Finally
             Schliessen(f)
         End Try
@@ -170,6 +164,7 @@ Public Class AuswertungenTests
         Dim f = Oeffnen()
         Try
             Auswerten(f, "", gruppe:=gruppe)
+            Assert.Empty(Programm.Meldungen)
             Dim werte = Kennzahlen(f)
             Assert.Equal("60,00 %", werte(Titel("NG")))
             Assert.Equal("10", werte(Titel("Stueck")))
@@ -353,8 +348,8 @@ Public Class AuswertungenTests
         End Try
     End Sub
 
-    ' J36: the Excel export writes the shown cycle list to Exportfile.xlsx; the program then asks
-    ' whether to open it and opens it with the desktop's opener.
+    ' J36: the Excel export writes the shown cycle list to Exportfile.xlsx and asks whether to open
+    ' it; "No" leaves it, "Yes" opens it with the desktop's opener (xdg-open).
     <Fact>
     Public Sub Excel_Export_der_Taktliste()
         Dim t = Team()
@@ -365,17 +360,22 @@ Public Class AuswertungenTests
         Try
             Auswerten(f, t.Key, vorbereiten:=Sub() f.rbTakte.Checked = True)
             Dim gezeigt = Taktliste(f)
+            Programm.Antwort = "No"
             Programm.Ausfuehren(Sub() f.btnexcel.PerformClick())
             Assert.Contains(Programm.Meldungen, Function(m) m.Contains("Soll die Excel-Datei geöffnet werden?"))
             Dim blatt As Object = New Microsoft.Office.Interop.Excel.Application().Workbooks.Open(datei).Sheets(1)
             Assert.Equal({"Datum", "Zeit", "TeamName", "produktiv", "Vorgang", "Dauer", "Text", "Schicht", "Mitarbeiter", "Stueck", "Werkstueck"},
                          Enumerable.Range(1, 11).Select(Function(s) CStr(blatt.Cells(1, s).Value)).ToArray())
+            Assert.Null(blatt.Cells(gezeigt.Count + 2, 1).Value)
             For i As Integer = 0 To gezeigt.Count - 1
                 Dim z As Integer = i + 2
                 Assert.Equal({"10.03.2025", gezeigt(i)(0), t.Key, gezeigt(i)(1), gezeigt(i)(2), gezeigt(i)(3).Trim(), gezeigt(i)(4), ProjektStrings.allgWerkstueckStr},
                              {CStr(blatt.Cells(z, 1).Value), CStr(blatt.Cells(z, 2).Value), CStr(blatt.Cells(z, 3).Value), CStr(blatt.Cells(z, 5).Value),
                               CDec(blatt.Cells(z, 6).Value).ToString("0.####"), CStr(blatt.Cells(z, 7).Value & "").Trim(), CDec(blatt.Cells(z, 10).Value).ToString("0.####"), CStr(blatt.Cells(z, 11).Value)})
             Next
+            Assert.False(File.Exists(log) AndAlso File.ReadAllText(log).Contains("Exportfile.xlsx"))
+            Programm.Antwort = ""
+            Programm.Ausfuehren(Sub() f.btnexcel.PerformClick())
             Dim geoeffnet As Boolean = False
             For i As Integer = 1 To 50
                 If File.Exists(log) AndAlso File.ReadAllText(log).Contains("Exportfile.xlsx") Then geoeffnet = True : Exit For
@@ -383,6 +383,7 @@ Public Class AuswertungenTests
             Next
             Assert.True(geoeffnet, "Exportfile.xlsx wurde nicht geöffnet")
         Finally
+            Programm.Antwort = ""
             Schliessen(f)
         End Try
     End Sub
