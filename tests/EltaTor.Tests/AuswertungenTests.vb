@@ -218,10 +218,10 @@ Public Class AuswertungenTests
         End Try
     End Sub
 
-    ' J30: the stoppage list per category (unjustified first, then organisational, technical,
-    ' planned), with total minutes and count per reason.
+    ' J30: the stoppage reasons per category (unjustified first, then organisational, technical,
+    ' planned), with total minutes and count per reason, as list and as diagram.
     <Fact>
-    Public Sub Stoergruende_als_Liste_nach_Kategorie()
+    Public Sub Stoergruende_als_Liste_und_Diagramm_nach_Kategorie()
         Dim t = Team()
         Schicht_schreiben(t)
         Dim f = Oeffnen()
@@ -233,6 +233,13 @@ Public Class AuswertungenTests
             Assert.Contains("Störung|2,33 min.|2|" & ProjektStrings.organisatStoerStr & "|Material fehlt|5,00 min.|1|" &
                             ProjektStrings.technischeStoerStr & "|Motor|10,00 min.|1|" &
                             ProjektStrings.geplanterStillStr & "|Rüsten|15,00 min.|1", Stoerliste(f))
+            ' As diagram: one column per reason in the same order, minutes and count.
+            Auswerten(f, t.Key, vorbereiten:=Sub()
+                                                 f.rbStoerungen.Checked = True
+                                                 f.rbDiagramm.Checked = True
+                                             End Sub)
+            Assert.Equal({"Störung=2,33", "Material fehlt=5,00", "Motor=10,00", "Rüsten=15,00"}, Punkte(f.chAnzeige1, "Balken10"))
+            Assert.Equal({"Störung=2,00", "Material fehlt=1,00", "Motor=1,00", "Rüsten=1,00"}, Punkte(f.chAnzeige2, "Balken20"))
         Finally
             Schliessen(f)
         End Try
@@ -279,7 +286,7 @@ Public Class AuswertungenTests
                                                                     f.rbTrend.Checked = True
                                                                     f.rbTag.Checked = True
                                                                 End Sub)
-            Assert.Equal({"10.03.2025=64,17", "11.03.2025=75,00"}, NG_Punkte(f))
+            Assert.Equal({"10.03.2025=64,17", "11.03.2025=75,00"}, Punkte(f.chAnzeige1, "Balken10"))
         Finally
             Schliessen(f)
         End Try
@@ -297,19 +304,17 @@ Public Class AuswertungenTests
                                                  f.rbStunde.Checked = True
                                              End Sub)
             ' 06:xx: EZ 2700 s, PZ 1800 s. 07:xx: EZ 1640 - (900 - 300) = 1040 s, PZ 600 s.
-            Assert.Equal({"10.03. 06:00-07:00 [1]=66,67", "10.03. 07:00-08:00 [1]=57,69"}, NG_Punkte(f))
+            Assert.Equal({"10.03. 06:00-07:00 [1]=66,67", "10.03. 07:00-08:00 [1]=57,69"}, Punkte(f.chAnzeige1, "Balken10"))
         Finally
             Schliessen(f)
         End Try
     End Sub
 
-    Private Shared Function NG_Punkte(f As Auswertungen) As String()
-        Dim punkte As String() = Nothing
-        Programm.Ausfuehren(Sub()
-                                Dim serie = f.chAnzeige1.Series("Balken10")
-                                punkte = serie.Points.Cast(Of Object)().Select(Function(p) CStr(p.AxisLabel) & "=" & CDbl(p.YValues(0)).ToString("0.00")).ToArray()
-                            End Sub)
-        Return punkte
+    ' The points of a chart series as "category=value".
+    Private Shared Function Punkte(chart As Object, serie As String) As String()
+        Dim werte As String() = Nothing
+        Programm.Ausfuehren(Sub() werte = CType(chart.Series(serie).Points, IEnumerable).Cast(Of Object)().Select(Function(p) CStr(p.AxisLabel).Trim() & "=" & CDbl(p.YValues(0)).ToString("0.00")).ToArray())
+        Return werte
     End Function
 
     ' The cycle list as shown in DGVTakte: Zeit and Vorgang as text.
@@ -556,6 +561,39 @@ Public Class AuswertungenTests
         Finally
             Einstellen(f, True)
             Schliessen(f)
+        End Try
+    End Sub
+
+    ' J38 targets: with a report row, the settings also list the report targets per team; a target
+    ' changed there is saved to NG_Reporting on closing, the report name kept.
+    <Fact>
+    Public Sub Anzeigeeinstellungen_speichern_Zielwerte()
+        Dim t = Team()
+        Dim reporting As New NG_ReportingTableAdapter()
+        reporting.Insert("Report DALDARO", t.Key, 80D, 10D, 20D, 25D, 3D, 1D, Tag)
+        Dim f = Oeffnen()
+        Try
+            Programm.Ausfuehren(Sub()
+                                    f.btnEinstellungen.PerformClick()
+                                    Dim ae = MyProject.Forms.AnzeigenEinstellungen
+                                    Assert.True(ae.dgvReporting.Visible)
+                                    Assert.Equal("OEE[%]", ae.dgvZiel1.HeaderText)
+                                    Dim zeile = ae.dgvReporting.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(ae.dgvcbTeam.Index).Value) = t.Key)
+                                    ae.dgvReporting.CurrentCell = zeile.Cells(ae.dgvZiel1.Index)
+                                    ae.dgvReporting.CurrentCell.Value = 85D
+                                    ae.btnschließen.Focus()
+                                    ae.btnschließen.PerformClick()
+                                End Sub)
+            Dim gespeichert = reporting.GetZeileTeam(t.Key)
+            Assert.Equal(85D, CDec(gespeichert.Rows(0)("Ziel1")))
+            Assert.Equal("Report DALDARO", gespeichert.Rows(0)("Beschreibung").ToString())
+        Finally
+            Schliessen(f)
+            Dim tabelle = reporting.GetData()
+            For Each r As DataRow In tabelle.Select("TeamName = '" & t.Key & "'")
+                r.Delete()
+            Next
+            reporting.Update(tabelle)
         End Try
     End Sub
 

@@ -1,9 +1,10 @@
-' Recording during a shift: cycles from the signal input (J8), plan-time cycles (J9), employees
-' (J17), live display (J18), stoppage follow-up (J19), weighing (J20), notes (J21) and messages
-' (J22). Each test sets up its own team for this PC, opens the monitor as the program does and
-' closes it again, ending the shift it started.
+' Recording during a shift (jobs.md J8, J9, J17-J22): cycles from the signal input, plan-time
+' cycles, employees, live display and lamps, stoppage follow-up, weighing, notes and messages.
+' Each test sets up its own team for this PC, opens the monitor as the program does and closes it
+' again, ending the shift it started.
 Imports System.IO
 Imports EltaTor.My
+Imports EltaTor.My.Resources
 Imports EltaTor.Tuning_DatenbankDataSetTableAdapters
 Imports Xunit
 
@@ -12,19 +13,21 @@ Public Class ErfassungTests
 
     Private Shared ReadOnly Historie As New NG_HistorieTableAdapter()
 
-    ' A team of this PC with its key released, and the monitor opened for it.
-    Private Shared Sub Monitor_oeffnen(team As String, Optional signaleingang As Boolean = False, Optional maschine As Boolean = False, Optional taktSignal As Boolean = False, Optional vorher As Action = Nothing)
-        Dim key As String = ("KEY-" & team).PadRight(19, "-"c).Substring(0, 19)
-        Daten.Team_anlegen(team, key, signaleingang, maschine, taktSignal)
+    ' Creates the team of this PC (optionally more data before the monitor reads it), releases its
+    ' key and opens the monitor; returns the team's ID.
+    Private Shared Function Monitor_oeffnen(team As String, Optional signaleingang As Boolean = False, Optional maschine As Boolean = False, Optional taktSignal As Boolean = False, Optional vorher As Action = Nothing) As Integer
+        Dim key As String = ("K-" & team).PadRight(19, "-"c).Substring(0, 19)
+        Dim id As Integer = Daten.Team_anlegen(team, key, signaleingang, maschine, taktSignal)
         If vorher IsNot Nothing Then vorher()
         Programm.Ausfuehren(Sub()
                                 Daten.Schluessel_freigeben(key)
                                 MyProject.Forms.NGMain.Show()
                                 MyProject.Forms.Monitor.Show()
                             End Sub)
-    End Sub
+        Return id
+    End Function
 
-    ' Start of a new shift through Schichtauswahl, as the operator does it.
+    ' A new shift through Schichtauswahl, as the operator starts it.
     Private Shared Sub Schicht_starten(schicht As Integer)
         Programm.Ausfuehren(Sub()
                                 MyProject.Forms.Monitor.btnSchichtStart.PerformClick()
@@ -33,23 +36,36 @@ Public Class ErfassungTests
                             End Sub)
     End Sub
 
-    ' Ends a running shift (answering "Ja") and closes the monitor and what it opened.
+    Private Shared Sub Schicht_beenden()
+        Programm.Antwort = ""
+        Programm.Ausfuehren(Sub() MyProject.Forms.Monitor.btnSchichtEnde.PerformClick())
+    End Sub
+
+    ' Ends a running shift (answering "Ja") and closes the monitor and the forms it opened.
     Private Shared Sub Monitor_schliessen()
         Programm.Antwort = ""
         Programm.Ausfuehren(Sub()
-                                For Each m As Monitor In Application.OpenForms.OfType(Of Monitor)().ToList()
-                                    If m.btnSchichtEnde.Enabled Then m.btnSchichtEnde.PerformClick()
-                                    m.Close()
+                                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                    If TypeOf f Is Monitor AndAlso CType(f, Monitor).btnSchichtEnde.Enabled Then CType(f, Monitor).btnSchichtEnde.PerformClick()
+                                    If f IsNot MyProject.Forms.NGMain Then f.Close()
                                 Next
                             End Sub)
     End Sub
 
-    ' A workpiece as Werkstueckverwaltung saves it (with its seconds per piece).
+    Private Shared Function Lesen(Of T)(wert As Func(Of T)) As T
+        Dim ergebnis As T = Nothing
+        Programm.Ausfuehren(Sub() ergebnis = wert())
+        Return ergebnis
+    End Function
+
+    ' A workpiece as Werkstueckverwaltung saves it, with its seconds per piece.
     Private Shared Sub Werkstueck_anlegen(team As String, name As String, taktzeit As Decimal, stueck As Decimal)
         Call New NG_WerkstueckdatenTableAdapter().InsertWerkstueck(team, name, taktzeit, stueck)
         Call New NG_WerkstueckdatenTaktSchnittTableAdapter().UpdateTaktSchnitt(taktzeit / stueck, team, name)
     End Sub
 
+    ' Pulses on an input channel of the I/O module stand-in (written on the UI thread, between two
+    ' polls of the program).
     Private Shared Sub Impulse(kanal As Integer, anzahl As Integer)
         Programm.Ausfuehren(Sub()
                                 Directory.CreateDirectory(Programm.DELibOrdner)
@@ -57,13 +73,12 @@ Public Class ErfassungTests
                             End Sub)
     End Sub
 
-    Private Shared Function Lampen() As String
-        Dim inhalt As String = ""
-        Programm.Ausfuehren(Sub() inhalt = File.ReadAllText(Path.Combine(Programm.DELibOrdner, "ausgang.txt")).Trim())
-        Return inhalt
+    ' The outputs 0..7 of the module: lamps 0 grey, 1 blue, 2 green, 3 red; 7 press release.
+    Private Shared Function Ausgaenge() As String
+        Return Lesen(Function() File.ReadAllText(Path.Combine(Programm.DELibOrdner, "ausgang.txt")).Trim())
     End Function
 
-    ' The history rows of the team's shift today, oldest first.
+    ' The history rows of the team's shift of today, oldest first.
     Private Shared Function Zeilen(team As String, schicht As Integer) As DataRow()
         Return Historie.Get_IST_Verlauf(schicht, Date.Today, team).Select("", "IDNummer")
     End Function
@@ -77,41 +92,380 @@ Public Class ErfassungTests
         Return True
     End Function
 
-    ' J8: in mode 1 a pulse burst on channel 0 ends the stoppage since the shift start, the next one
-    ' books a cycle with the workpiece's pieces per pulse, a pulse on channel 1 books scrap; the
-    ' lamps go red, green and back to grey at the shift end.
+    ' J8 and J18: in mode 1 the first pulse burst on channel 0 closes the stoppage since the start,
+    ' the next books a cycle with the workpiece's pieces per pulse, a pulse on channel 1 books scrap
+    ' (and, by Takt_von_Schlechtteil, a cycle). The lamps go red, green and grey at the end; the chart
+    ' shows the pieces and after the shift NG % is productive time over counted time of the history.
     <Fact>
-    Public Sub Signaleingang_bucht_Takte_und_Ausschuss_und_schaltet_die_Lampen()
+    Public Sub Signaleingang_bucht_Takte_und_Ausschuss_mit_Lampen_und_Anzeige()
         Const team As String = "Erfassung Signal"
-        Monitor_oeffnen(team, signaleingang:=True, maschine:=True, taktSignal:=True,
-                        vorher:=Sub() Werkstueck_anlegen(team, "Deckel", 60D, 2D))
+        Monitor_oeffnen(team, signaleingang:=True, maschine:=True, taktSignal:=True, vorher:=Sub() Werkstueck_anlegen(team, "Deckel", 60D, 2D))
         Try
             Programm.Ausfuehren(Sub() MyProject.Forms.Monitor.cbWerkstueck.SelectedItem = "Deckel")
             Schicht_starten(1)
             Assert.Empty(Programm.Meldungen)
-            Assert.Equal("00010000", Lampen())
+            Assert.Equal("00010000", Ausgaenge())
 
             Impulse(0, 1)
-            Assert.True(Warten_bis(Function() Zeilen(team, 1).Length = 2), "Erster Takt nicht gebucht")
-            Assert.Equal(4, CInt(Zeilen(team, 1)(1)("Vorgang")))
-            Assert.False(CBool(Zeilen(team, 1)(1)("produktiv")))
-            Assert.Equal("00100000", Lampen())
+            Assert.True(Warten_bis(Function() Zeilen(team, 1).Length = 2), "erste Impulse nicht gebucht")
+            Dim stoerung As DataRow = Zeilen(team, 1)(1)
+            Assert.Equal({4, 0}, {CInt(stoerung("Vorgang")), CInt(stoerung("Stueck"))})
+            Assert.Equal("00100000", Ausgaenge())
 
             Programm.Warten(2000)
             Impulse(0, 3)
-            Assert.True(Warten_bis(Function() Zeilen(team, 1).Length = 3), "Zweiter Takt nicht gebucht")
+            Assert.True(Warten_bis(Function() Zeilen(team, 1).Length = 3), "Takt nicht gebucht")
             Dim takt As DataRow = Zeilen(team, 1)(2)
             Assert.True(CBool(takt("produktiv")))
             Assert.Equal(6D, CDec(takt("Stueck")))
+            Programm.Warten(3500)
+            Dim ist = Lesen(Function() MyProject.Forms.Monitor.chMonitor.Series("ISTprodZeit").Points.Select(Function(p) p.YValues(0)).ToArray())
+            Assert.Equal(6.0, ist.Last(), 3)
+            Assert.Equal(ist.Length, Lesen(Function() MyProject.Forms.Monitor.chMonitor.Series("SOLLprodZeit").Points.Count))
 
-            Programm.Warten(2000)
             Impulse(1, 2)
-            Assert.True(Warten_bis(Function() Zeilen(team, 1).Any(Function(z) CInt(z("Vorgang")) = 6)), "Ausschuss nicht gebucht")
-            Assert.Equal(2D, CDec(Zeilen(team, 1).First(Function(z) CInt(z("Vorgang")) = 6)("Stueck")))
+            Assert.True(Warten_bis(Function() Zeilen(team, 1).Length = 5), "Ausschuss nicht gebucht")
+            Dim letzte = Zeilen(team, 1).Skip(3).Select(Function(z) {CInt(z("Vorgang")), CInt(z("Stueck"))}).ToArray()
+            Assert.Equal({6, 2}, letzte(0))
+            Assert.Equal({0, 4}, letzte(1))
+
+            Schicht_beenden()
+            Assert.Equal("10000000", Ausgaenge())
+            Dim alle = Zeilen(team, 1)
+            Dim gezaehlt As Decimal = alle.Where(Function(z) CInt(z("Vorgang")) <> 5).Sum(Function(z) CDec(z("Dauer")))
+            Dim produktiv As Decimal = alle.Where(Function(z) CBool(z("produktiv"))).Sum(Function(z) CDec(z("Dauer")))
+            Assert.Equal(Math.Round(produktiv / gezaehlt * 100, 2).ToString() & " %", Lesen(Function() MyProject.Forms.Monitor.lblNGIST.Text))
         Finally
             Monitor_schliessen()
         End Try
-        Assert.Equal("00000000", Lampen())
+    End Sub
+
+    ' J8 rules: with Takte_auslassen 1 only every second qualifying signal is booked; with
+    ' mindest_Taktzeit a signal sooner than that after the last cycle counts as none.
+    <Fact>
+    Public Sub Takte_auslassen_und_mindest_Taktzeit_lassen_Signale_aus()
+        Const team As String = "Erfassung Regeln"
+        Dim einstellungen As MySettings = MySettings.Default
+        Dim auslassen As Integer = einstellungen.Takte_auslassen
+        Dim mindestens As Integer = einstellungen.mindest_Taktzeit
+        Monitor_oeffnen(team, signaleingang:=True, maschine:=True, taktSignal:=True)
+        Try
+            einstellungen("Takte_auslassen") = 1
+            Schicht_starten(1)
+            For i As Integer = 1 To 3
+                Impulse(0, 1)
+                Programm.Warten(2500)
+            Next
+            Assert.Equal({10, 4, 0}, Zeilen(team, 1).Select(Function(z) CInt(z("Vorgang"))).ToArray())
+
+            einstellungen("Takte_auslassen") = 0
+            einstellungen("mindest_Taktzeit") = 600000
+            Impulse(0, 1)
+            Programm.Warten(2500)
+            Assert.Equal(3, Zeilen(team, 1).Length)
+        Finally
+            einstellungen("Takte_auslassen") = auslassen
+            einstellungen("mindest_Taktzeit") = mindestens
+            Monitor_schliessen()
+        End Try
+    End Sub
+
+    ' J9: in a plan-time mode the file <Pfad_Zeituebergabe>\<Team>.txt "time;pieces" is read and
+    ' removed and closes the stoppage since the start; the expired countdown books the productive
+    ' interval with the pieces, and the wait for the next signal (here from NG_Zeitübergabe) is
+    ' booked as stoppage.
+    <Fact>
+    Public Sub Planzeit_aus_Datei_und_Datenbank_mit_Countdown()
+        Const team As String = "Erfassung Planzeit"
+        Dim pfadAlt As String = MySettings.Default.Pfad_Zeituebergabe
+        Dim datei As String = Planzeit_Datei(team)
+        Monitor_oeffnen(team, maschine:=True)
+        Try
+            Schicht_starten(1)
+            Programm.Ausfuehren(Sub() File.WriteAllText(datei, "2;3"))
+            Assert.True(Warten_bis(Function() Zeilen(team, 1).Length = 2), "Planzeit-Datei nicht gebucht")
+            Assert.False(File.Exists(datei))
+            Assert.Equal({4, 0}, {CInt(Zeilen(team, 1)(1)("Vorgang")), CInt(Zeilen(team, 1)(1)("Stueck"))})
+
+            Assert.True(Warten_bis(Function() Zeilen(team, 1).Length = 3), "abgelaufener Countdown nicht gebucht")
+            Dim takt As DataRow = Zeilen(team, 1)(2)
+            Assert.True(CBool(takt("produktiv")))
+            Assert.Equal(3D, CDec(takt("Stueck")))
+            Assert.InRange(CDec(takt("Dauer")), 1.5D, 4D)
+
+            Programm.Warten(1000)
+            Dim uebergabe As New NG_ZeitübergabeTableAdapter()
+            Dim signale = uebergabe.GetData()
+            signale.AddNG_ZeitübergabeRow(team, 2D, 4D, Nothing)
+            uebergabe.Update(signale)
+            Assert.True(Warten_bis(Function() Zeilen(team, 1).Length = 4), "Planzeit aus der Datenbank nicht gebucht")
+            Dim warten As DataRow = Zeilen(team, 1)(3)
+            Assert.False(CBool(warten("produktiv")))
+            Assert.Equal(4, CInt(warten("Vorgang")))
+            Assert.Equal(0, uebergabe.GetPlanzeiten(team).Rows.Count)
+            Assert.True(Warten_bis(Function() Zeilen(team, 1).Length = 5), "zweiter Countdown nicht gebucht")
+            Assert.Equal(4D, CDec(Zeilen(team, 1)(4)("Stueck")))
+        Finally
+            MySettings.Default("Pfad_Zeituebergabe") = pfadAlt
+            Monitor_schliessen()
+        End Try
+    End Sub
+
+    ' J9 rule: a shift start discards the plan signals left from before (the team's file and its
+    ' NG_Zeitübergabe rows), so that none of them is booked in the new shift.
+    <Fact>
+    Public Sub Schichtstart_verwirft_alte_Planzeiten()
+        Const team As String = "Erfassung Altplan"
+        Dim pfadAlt As String = MySettings.Default.Pfad_Zeituebergabe
+        Dim datei As String = Planzeit_Datei(team)
+        Dim uebergabe As New NG_ZeitübergabeTableAdapter()
+        Monitor_oeffnen(team, maschine:=True)
+        Try
+            File.WriteAllText(datei, "2;3")
+            Dim signale = uebergabe.GetData()
+            signale.AddNG_ZeitübergabeRow(team, 2D, 4D, Nothing)
+            uebergabe.Update(signale)
+            Schicht_starten(1)
+            Programm.Warten(1500)
+            Assert.True(Zeilen(team, 1).Length = 1, "alte Planzeit in der neuen Schicht gebucht")
+            Assert.False(File.Exists(datei))
+            Assert.Equal(0, uebergabe.GetPlanzeiten(team).Rows.Count)
+        Finally
+            MySettings.Default("Pfad_Zeituebergabe") = pfadAlt
+            If File.Exists(datei) Then File.Delete(datei)
+            Monitor_schliessen()
+        End Try
+    End Sub
+
+    ' Points Pfad_Zeituebergabe to a folder of this test run and returns the team's plan-time file
+    ' there, named as the program names it.
+    Private Shared Function Planzeit_Datei(team As String) As String
+        Dim ordner As String = Path.Combine(Path.GetDirectoryName(Programm.DELibOrdner), "Schnittstelle")
+        Directory.CreateDirectory(ordner)
+        MySettings.Default("Pfad_Zeituebergabe") = ordner
+        Return ordner & "\" & team & ".txt"
+    End Function
+
+    ' J17: in mode 4 the shift needs an assigned employee; the overview assigns free employees to the
+    ' team and releases them, but not the last one while the shift runs.
+    <Fact>
+    Public Sub Mitarbeiter_zuweisen_und_freigeben()
+        Const team As String = "Erfassung MA"
+        Dim liste As New NG_MitarbeiterlisteTableAdapter()
+        liste.Insert("Erfassung Anna", "frei")
+        Dim anna As Integer = CInt(liste.GetData().Select("MAName = 'Erfassung Anna'")(0)("IDNummer"))
+        Dim teamVon = Function() liste.GetData().Select("IDNummer = " & anna)(0)("aktuellesTeam").ToString()
+        ' Clicks the employee's button in the overview (a click gives the button the focus).
+        Dim klicken = Sub()
+                          Dim f = MyProject.Forms.Mitarbeiter_Uebersicht
+                          Dim knopf = f.plMAUebersicht.Controls(anna.ToString())
+                          f.ActiveControl = knopf
+                          CType(knopf, Button).PerformClick()
+                      End Sub
+        Monitor_oeffnen(team, signaleingang:=True)
+        Try
+            Schicht_starten(1)
+            Assert.Contains(Programm.Meldungen, Function(m) m.Contains("mindestens einen Mitarbeiter"))
+            Assert.True(Lesen(Function() MyProject.Forms.Monitor.btnSchichtStart.Enabled))
+
+            Assert.True(Lesen(Function() MyProject.Forms.Monitor.btnMAuebersicht.Visible), "Mitarbeiter-Übersicht wird im Modus 4 nicht angeboten")
+            Programm.Ausfuehren(Sub()
+                                    MyProject.Forms.Monitor.btnMAuebersicht.PerformClick()
+                                    MyProject.Forms.Mitarbeiter_Uebersicht.rbfreie.Checked = True
+                                    klicken()
+                                End Sub)
+            Assert.Equal(team, teamVon())
+
+            Schicht_starten(1)
+            Assert.Empty(Programm.Meldungen)
+            Programm.Ausfuehren(Sub()
+                                    MyProject.Forms.Mitarbeiter_Uebersicht.rballe.Checked = True
+                                    klicken()
+                                End Sub)
+            Assert.Contains(Programm.Meldungen, Function(m) m.Contains("mindestens ein Mitarbeiter angemeldet sein"))
+            Assert.Equal(team, teamVon())
+
+            Schicht_beenden()
+            Programm.Ausfuehren(klicken)
+            Assert.Equal("frei", teamVon())
+        Finally
+            Monitor_schliessen()
+            liste.DeleteMA(anna)
+        End Try
+    End Sub
+
+    ' J19: the stoppage overview of the running shift lists the stoppages longer than LFZeit; on
+    ' closing, a chosen reason is saved with its type, and "keine Produktion" removes the stoppage
+    ' from the evaluation (produktiv).
+    <Fact>
+    Public Sub Stoerungen_nachbearbeiten_speichert_beim_Schliessen()
+        Const team As String = "Erfassung Nacharbeit"
+        Dim id As Integer = Monitor_oeffnen(team, maschine:=True)
+        Try
+            Schicht_starten(1)
+            Historie.InsertStatus(id, False, 4, 120D, ProjektStrings.unbegruendetStr, 1, 1, 0, 3, 0D, 0)
+            Historie.InsertStatus(id, False, 4, 20D, ProjektStrings.unbegruendetStr, 1, 1, 0, 3, 0D, 0)
+            Historie.InsertStatus(id, False, 4, 90D, ProjektStrings.unbegruendetStr, 1, 1, 0, 3, 0D, 0)
+            Dim ids = Zeilen(team, 1).Skip(1).Select(Function(z) CInt(z("IDNummer"))).ToArray()
+            Programm.Ausfuehren(Sub()
+                                    MyProject.Forms.Monitor.btnStoeruebersicht.PerformClick()
+                                    Dim f = MyProject.Forms.Uebersicht_Stoerungen
+                                    Assert.Null(f.plStoerungen.Controls(ids(1) & "cbtext"))
+                                    Dim grund = CType(f.plStoerungen.Controls(ids(0) & "cbtext"), ComboBox)
+                                    f.ActiveControl = grund
+                                    grund.SelectedItem = ProjektStrings.sonsttechnischeStoerStr
+                                    Dim art = CType(f.plStoerungen.Controls(ids(2) & "cbvorgang"), ComboBox)
+                                    f.ActiveControl = art
+                                    art.SelectedItem = ProjektStrings.keineProdStr
+                                    f.btnzurueck.PerformClick()
+                                End Sub)
+            Assert.Empty(Programm.Meldungen)
+            Dim stand = Zeilen(team, 1)
+            Dim begruendet = stand.First(Function(z) CInt(z("IDNummer")) = ids(0))
+            Assert.Equal({"2", ProjektStrings.sonsttechnischeStoerStr}, {begruendet("Vorgang").ToString(), begruendet("Text").ToString()})
+            Assert.True(CBool(stand.First(Function(z) CInt(z("IDNummer")) = ids(2))("produktiv")))
+        Finally
+            Monitor_schliessen()
+        End Try
+    End Sub
+
+    ' J20: in scale mode the press signal (channel 7) starts weighing; a weight outside the
+    ' tolerance opens the red WaageWarnung and is stored, weights within it are counted and the
+    ' press is released (output 7) once the workpiece's number of parts was weighed and taken off.
+    <Fact>
+    Public Sub Wiegen_zaehlt_Teile_und_gibt_die_Presse_frei()
+        Const team As String = "Erfassung Waage"
+        Dim gewicht As String = Path.Combine(Path.GetDirectoryName(Programm.DELibOrdner), "waage.txt")
+        Dim frei As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        frei.Start()
+        Dim port As Integer = CType(frei.LocalEndpoint, Net.IPEndPoint).Port
+        frei.Stop()
+        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(Programm.Ordner, "..", "WaageStub.exe") & """ " & port & " """ & gewicht & """")
+        start.UseShellExecute = False
+        start.RedirectStandardOutput = True
+        Dim waage As Process = Process.Start(start)
+        waage.StandardOutput.ReadLine()
+        Dim wiegen = Sub(wert As String)
+                         File.WriteAllText(gewicht, wert)
+                         Programm.Warten(300)
+                     End Sub
+        Dim gespeichert = Function() New Waage_HistorieTableAdapter().GetData().Select("TeamName = '" & team & "'", "IDNummer").Select(Function(z) CDec(z("GewichtIST"))).ToArray()
+        Dim einstellungen As New Waage_EinstellungenTableAdapter()
+        Monitor_oeffnen(team, maschine:=True, vorher:=Sub()
+                                                          Werkstueck_anlegen(team, "Rad", 60D, 2D)
+                                                          Call New Werkstueck_GewichtTableAdapter().UpdateEinstWaage(50D, 1D, "Rad", team)
+                                                          Dim waagen = einstellungen.GetData()
+                                                          waagen.AddWaage_EinstellungenRow(team, "127.0.0.1", port)
+                                                          einstellungen.Update(waagen)
+                                                      End Sub)
+        Try
+            Programm.Ausfuehren(Sub() MyProject.Forms.Monitor.cbWerkstueck.SelectedItem = "Rad")
+            Schicht_starten(1)
+            Assert.Equal("0", Ausgaenge().Substring(7))
+
+            wiegen("45.000;0")
+            Impulse(7, 1)
+            Assert.True(Warten_bis(Function() Lesen(Function() MyProject.Forms.WaageWarnung.Visible)), "keine Warnung")
+            Assert.Equal(Color.Crimson, Lesen(Function() MyProject.Forms.WaageWarnung.BackColor))
+            Assert.Equal({45D}, gespeichert())
+
+            wiegen("50.200;0")
+            Programm.Ausfuehren(Sub() MyProject.Forms.WaageWarnung.btnOK.PerformClick())
+            Assert.True(Warten_bis(Function() gespeichert().Length = 2), "Gewicht in Toleranz nicht gespeichert")
+            wiegen("0;1")
+            Programm.Warten(1000)
+            Assert.Equal("0", Ausgaenge().Substring(7))
+
+            wiegen("50.100;0")
+            Impulse(7, 1)
+            Assert.True(Warten_bis(Function() gespeichert().Length = 3), "zweites Teil nicht gewogen")
+            wiegen("0;1")
+            Assert.True(Warten_bis(Function() Ausgaenge().Substring(7) = "1"), "Presse nicht freigegeben")
+            Assert.Equal({45D, 50.2D, 50.1D}, gespeichert())
+        Finally
+            Monitor_schliessen()
+            Dim rest = einstellungen.GetData()
+            For Each zeile As DataRow In rest.Select("TeamName = '" & team & "'")
+                zeile.Delete()
+            Next
+            einstellungen.Update(rest)
+            If Not waage.HasExited Then waage.Kill()
+        End Try
+    End Sub
+
+    ' Writes a note through the monitor's note button: 0 plain, 1 for the next shift, 2 push.
+    Private Shared Sub Notiz_schreiben(text As String, art As Integer)
+        Programm.Ausfuehren(Sub()
+                                MyProject.Forms.Monitor.btnBemerkung.PerformClick()
+                                Dim f = MyProject.Forms.Bemerkung
+                                f.rtbSchreiben.Text = text
+                                f.chbSchichtwechsel.Checked = (art = 1)
+                                f.chbPush.Checked = (art = 2)
+                                f.btnspeichern.PerformClick()
+                            End Sub)
+    End Sub
+
+    ' J21: notes are stored plain, for the next shift or as push (Status 0, 1, 2); the search finds
+    ' a plain note by a word of it, and a single hit is edited and saved.
+    <Fact>
+    Public Sub Notizen_schreiben_suchen_und_aendern()
+        Const team As String = "Erfassung Notiz"
+        Dim id As Integer = Monitor_oeffnen(team, maschine:=True)
+        Dim tagebuch As New NG_TagebuchTableAdapter()
+        Try
+            Notiz_schreiben("Erfassung: Öl nachfüllen", 0)
+            Notiz_schreiben("Erfassung: an die nächste Schicht", 1)
+            Notiz_schreiben("Erfassung: an alle", 2)
+            Dim notizen = tagebuch.GetData().Select("TeamID = " & id, "IDNummer")
+            Assert.Equal({0, 1, 2}, notizen.Select(Function(z) CInt(z("Status"))).ToArray())
+
+            Dim gefunden As String = ""
+            Programm.Ausfuehren(Sub()
+                                    MyProject.Forms.Monitor.btnBemerkung.PerformClick()
+                                    Dim f = MyProject.Forms.Bemerkung
+                                    f.tbTextsuche.Text = "Öl"
+                                    f.btnTextSuche.PerformClick()
+                                    gefunden = f.rbTextlesen.Text
+                                    f.btnupdate.PerformClick()
+                                    f.rbTextlesen.Text = "Erfassung: Öl ist nachgefüllt"
+                                    f.btnupdate.PerformClick()
+                                    f.btnabbrechen.PerformClick()
+                                End Sub)
+            Assert.Contains("Erfassung: Öl nachfüllen", gefunden)
+            Assert.DoesNotContain("an alle", gefunden)
+            Assert.Contains(Programm.Meldungen, Function(m) m.Contains("Änderung gespeichert!"))
+            Assert.Equal("Erfassung: Öl ist nachgefüllt", tagebuch.GetData().Select("IDNummer = " & notizen(0)("IDNummer").ToString())(0)("Text").ToString())
+        Finally
+            Monitor_schliessen()
+        End Try
+    End Sub
+
+    ' J22: a note for the next shift is shown by Nachricht_lesen when the next shift starts, and the
+    ' note search then lists it as read.
+    <Fact>
+    Public Sub Nachricht_an_die_naechste_Schicht_erscheint_beim_Schichtstart()
+        Const team As String = "Erfassung Nachricht"
+        Monitor_oeffnen(team, maschine:=True)
+        Try
+            Notiz_schreiben("Erfassung: Werkzeug 4 stumpf", 1)
+            Schicht_starten(1)
+            Assert.True(Lesen(Function() MyProject.Forms.Nachricht_lesen.Visible), "keine Nachricht beim Schichtstart")
+            Assert.Contains("Erfassung: Werkzeug 4 stumpf", Lesen(Function() MyProject.Forms.Nachricht_lesen.rtbNachricht.Text))
+            Programm.Ausfuehren(Sub() MyProject.Forms.Nachricht_lesen.btnschliessen.PerformClick())
+
+            Dim gelesen As String = ""
+            Programm.Ausfuehren(Sub()
+                                    MyProject.Forms.Monitor.btnBemerkung.PerformClick()
+                                    Dim f = MyProject.Forms.Bemerkung
+                                    f.cbgesendeteanzeigen.Checked = True
+                                    f.btnTextSuche.PerformClick()
+                                    gelesen = f.rbTextlesen.Text
+                                    f.btnabbrechen.PerformClick()
+                                End Sub)
+            Assert.Matches("gelesen!\s+Erfassung: Werkzeug 4 stumpf", gelesen)
+        Finally
+            Monitor_schliessen()
+        End Try
     End Sub
 
 End Class

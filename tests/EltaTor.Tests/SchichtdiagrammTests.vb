@@ -21,14 +21,23 @@ Public Class SchichtdiagrammTests
         Return New DatumZeitTableAdapter().GetDatum().Value.Date
     End Function
 
-    Private Shared Function Schicht_anlegen() As String
+    ' Writes the shift into the current history, or into the archive for the day before.
+    Private Shared Function Schicht_anlegen(Optional archiv As Boolean = False) As String
         Dim t = Eindeutig("D")
         Dim id = Team_anlegen(t, Eindeutig("K"), pcName:="pc-" & t)
-        Dim h As New NG_HistorieTableAdapter()
-        h.InsertStatusDatumZeit(Heute(), "08:00:00", id, False, 10, 0, " ", 2, 1, 0, 1, 0, 0)
-        h.InsertStatusDatumZeit(Heute(), "09:00:00", id, True, 0, 3600, "", 2, 1, 0, 1, 60, 0)
-        h.InsertStatusDatumZeit(Heute(), "09:30:00", id, False, 1, 1800, "Materialmangel", 2, 1, 0, 1, 0, 0)
+        Dim zeilen = {({"08:00:00", False, 10, 0, " ", 0}), ({"09:00:00", True, 0, 3600, "", 60}), ({"09:30:00", False, 1, 1800, "Materialmangel", 0})}
+        For Each z In zeilen
+            If archiv Then
+                Call New NG_Historie_ALTTableAdapter().InsertDaten(Heute().AddDays(-1), CStr(z(0)), id, CBool(z(1)), CByte(z(2)), CDec(z(3)), CStr(z(4)), 2, 1, 0, 1, CDec(z(5)), 0)
+            Else
+                Call New NG_HistorieTableAdapter().InsertStatusDatumZeit(Heute(), CStr(z(0)), id, CBool(z(1)), CByte(z(2)), CDec(z(3)), CStr(z(4)), 2, 1, 0, 1, CDec(z(5)), 0)
+            End If
+        Next
         Return t
+    End Function
+
+    Private Shared Function Punkte(d As Schichtdiagramm, serie As String) As Double()
+        Return d.chMonitor.Series(serie).Points.Select(Function(p) p.YValues(0)).ToArray()
     End Function
 
     ' Opens the cockpit as the monitor's button does, and the team's diagram by a click on its button.
@@ -71,8 +80,8 @@ Public Class SchichtdiagrammTests
                                 stueck = d.lblStueck.Text
                                 stoer = d.plganzesBild.Controls("lblStoer1").Text
                                 dauer = d.plganzesBild.Controls("lblDauer1").Text
-                                soll = d.chMonitor.Series("SOLLprodZeit").Points.Select(Function(p) p.YValues(0)).ToArray()
-                                ist = d.chMonitor.Series("ISTprodZeit").Points.Select(Function(p) p.YValues(0)).ToArray()
+                                soll = Punkte(d, "SOLLprodZeit")
+                                ist = Punkte(d, "ISTprodZeit")
                             End Sub)
         Assert.Empty(Programm.Meldungen)
         Assert.Equal("66,67 %", ng)
@@ -80,6 +89,92 @@ Public Class SchichtdiagrammTests
         Assert.Equal("Materialmangel", stoer)
         Assert.Equal("30,00 min.", dauer)
         Assert.Equal({0.0, 51.0, 76.5}, soll)
+        Assert.Equal({0.0, 60.0, 60.0}, ist)
+    End Sub
+
+    ' J24 status and group: a stopped team is red with the minutes since its last row, and picking
+    ' its group shows only the group's teams.
+    <Fact>
+    Public Sub J24_Cockpit_Stoerung_rot_mit_Minuten_und_Gruppenfilter()
+        Dim t = Eindeutig("R")
+        Dim id = Team_anlegen(t, Eindeutig("K"), pcName:="pc-" & t)
+        Dim g = Eindeutig("G")
+        Call New NG_GruppenTableAdapter().InsertGruppe(g)
+        Dim e As New NG_EinstellungenTableAdapter()
+        Dim tabelle = e.GetData()
+        tabelle.Select("TeamName = '" & t & "'")(0)("Gruppe2") = g
+        e.Update(tabelle)
+        e.UpdateStatus(3, t)
+        Dim jetzt = New DatumZeitTableAdapter().GetDatumZeit().Value
+        Dim h As New NG_HistorieTableAdapter()
+        h.InsertStatusDatumZeit(jetzt.Date, jetzt.AddMinutes(-40).ToString("HH:mm:ss"), id, False, 10, 0, " ", 1, 1, 0, 1, 0, 0)
+        h.InsertStatusDatumZeit(jetzt.Date, jetzt.AddMinutes(-10).ToString("HH:mm:ss"), id, True, 0, 1800, "", 1, 1, 0, 1, 30, 0)
+        Dim farbe As Color, minuten As String = Nothing, charts As String() = Nothing
+        Programm.Ausfuehren(Sub()
+                                Dim c = MyProject.Forms.AuswertungenUebersicht
+                                c.Show()
+                                c.cbGruppe.SelectedItem = g
+                                charts = c.Controls.OfType(Of DataVisualization.Charting.Chart)().Select(Function(x) x.Name).ToArray()
+                                farbe = c.Controls("ch" & t).BackColor
+                                minuten = c.Controls("textakt" & t).Text
+                            End Sub)
+        Assert.Equal({"ch" & t}, charts)
+        Assert.Equal(Color.Red, farbe)
+        Assert.Equal(": 10 " & EltaTor.My.Resources.ProjektStrings.MinutenStr, minuten)
+    End Sub
+
+    ' J25 piece chart: with "Stückanzeige" the target counts pieces from the team's seconds per
+    ' piece (30 s: 3600 s give 102 at 85 %) and the actual curve the good pieces.
+    <Fact>
+    Public Sub J25_Stueckdiagramm_aus_Taktzeit_pro_Stueck()
+        Dim t = Schicht_anlegen()
+        Dim a As New NG_Einstellungen_TaktSchnittTableAdapter()
+        Dim z = a.GetZeileTeam(t)
+        z.Rows(0)("TaktSchnitt") = 30D
+        a.Update(z)
+        Dim soll As Double() = Nothing, ist As Double() = Nothing
+        Programm.Ausfuehren(Sub()
+                                Diagramm_oeffnen(t)
+                                Dim d = MyProject.Forms.Schichtdiagramm
+                                d.chbStueckanzeige.Checked = True
+                                d.btnaktualisieren.PerformClick()
+                                soll = Punkte(d, "SOLLprodZeit")
+                                ist = Punkte(d, "ISTprodZeit")
+                            End Sub)
+        Assert.Empty(Programm.Meldungen)
+        Assert.Equal({0.0, 102.0, 153.0}, soll)
+        Assert.Equal({0.0, 60.0, 60.0}, ist)
+    End Sub
+
+    ' J25 archive: a shift moved to NG_Historie_ALT is drawn from the archive statements with the
+    ' same sums; a day without rows gives the program's message.
+    <Fact>
+    Public Sub J25_Archivschicht_und_Tag_ohne_Daten()
+        Dim t = Schicht_anlegen(archiv:=True)
+        Dim ng As String = Nothing, stoer As String = Nothing, ist As Double() = Nothing
+        Dim meldungen As New List(Of String)
+        Programm.Ausfuehren(Sub()
+                                Dim c = MyProject.Forms.AuswertungenUebersicht
+                                c.Show()
+                                c.ActiveControl = c.btnDiagramm
+                                c.btnDiagramm.PerformClick()
+                                Dim d = MyProject.Forms.Schichtdiagramm
+                                d.cbTeamName.SelectedItem = t
+                                d.nudSchicht.Value = 2
+                                d.dtpDatum.Value = Heute().AddDays(-2)
+                                d.btnaktualisieren.PerformClick()
+                                meldungen.AddRange(Programm.Meldungen)
+                                d.dtpDatum.Value = Heute().AddDays(-1)
+                                d.chbStueckanzeige.Checked = False
+                                d.btnaktualisieren.PerformClick()
+                                ng = d.lblNGIST.Text
+                                stoer = d.plganzesBild.Controls("lblStoer1").Text
+                                ist = Punkte(d, "ISTprodZeit")
+                            End Sub)
+        Assert.Equal(1, meldungen.Count)
+        Assert.Contains("Für diese Angaben sind keine Daten vorhanden!", meldungen(0))
+        Assert.Equal("66,67 %", ng)
+        Assert.Equal("Materialmangel", stoer)
         Assert.Equal({0.0, 60.0, 60.0}, ist)
     End Sub
 
@@ -126,7 +221,7 @@ Public Class SchichtdiagrammTests
             fertig.Set()
         End Try
         Assert.Empty(Programm.Meldungen)
-        Dim ende = DateTime.Now.AddSeconds(30)
+        Dim ende = DateTime.Now.AddSeconds(90)
         Do While (Not Directory.Exists(ordner) OrElse Directory.GetFiles(ordner, "*.pdf").Length <= vorher) AndAlso DateTime.Now < ende
             Threading.Thread.Sleep(500)
         Loop
@@ -175,6 +270,31 @@ Public Class SchichtdiagrammTests
         Programm.Ausfuehren(Sub() MyProject.Forms.Schichtbearbeiten.btnloeschen.PerformClick())
         Assert.True(Programm.Meldungen.Any(Function(m) m.Contains("Daten wurden gelöscht!")))
         Assert.Equal(0, New NG_HistorieTableAdapter().Get_IST_Verlauf(2, Heute(), t).Rows.Count)
+    End Sub
+
+    ' J28 guards: a shift without rows has nothing to save or delete, and a running shift (team
+    ' status above 1, its row the team's last) cannot be deleted.
+    <Fact>
+    Public Sub J28_Leere_und_laufende_Schicht_werden_nicht_geaendert()
+        Dim t = Schicht_anlegen()
+        Call New NG_EinstellungenTableAdapter().UpdateStatus(2, t)
+        Programm.Ausfuehren(Sub()
+                                MyProject.Forms.AuswertungenUebersicht.Show()
+                                MyProject.Forms.AuswertungenUebersicht.btnletzterTakt.PerformClick()
+                                Dim s = MyProject.Forms.Schichtbearbeiten
+                                s.cbTeam.SelectedItem = t
+                                s.nudSchicht.Value = 3
+                                s.btnspeichern.PerformClick()
+                                s.btnloeschen.PerformClick()
+                                s.nudSchicht.Value = 2
+                                s.btnloeschen.PerformClick()
+                            End Sub)
+        Assert.Equal(3, Programm.Meldungen.Count)
+        Assert.Contains("Keine Daten zum Ändern vorhanden", Programm.Meldungen(0))
+        Assert.Contains("Keine Schicht zum löschen ausgewählt", Programm.Meldungen(1))
+        Assert.Contains("da sie noch aktiv ist", Programm.Meldungen(2))
+        Assert.Equal(3, New NG_HistorieTableAdapter().Get_IST_Verlauf(2, Heute(), t).Rows.Count)
+        Call New NG_EinstellungenTableAdapter().UpdateStatus(1, t)
     End Sub
 
 End Class

@@ -93,7 +93,6 @@ Public Class StammdatenTests
                                 f.cbTeam.SelectedItem = t
                                 f.tbTaktzeit.Text = "45,5"
                                 f.chbMaschine.Checked = True
-                                f.tbMASoll.Text = "100" : f.tbTaktSchnitt.Text = "0"
                                 f.btnspeichern.PerformClick()
                                 f.btnzurueck.PerformClick()
                             End Sub)
