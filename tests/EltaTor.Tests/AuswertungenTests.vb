@@ -75,11 +75,17 @@ Public Class AuswertungenTests
         Return f
     End Function
 
-    ' Closing the evaluation brings the cockpit back, which is closed as well.
+    ' Closing the evaluation brings the cockpit back, which is closed as well; hidden instances
+    ' the evaluation made (its settings form) are disposed, so that nothing of it stays behind.
     Private Shared Sub Schliessen(f As Auswertungen)
         Programm.Ausfuehren(Sub()
                                 If Not f.IsDisposed Then f.btnschließen.PerformClick()
-                                If MyProject.Forms.AuswertungenUebersicht.Visible Then MyProject.Forms.AuswertungenUebersicht.btnzurueck.PerformClick()
+                                For Each c In System.Windows.Forms.Application.OpenForms.OfType(Of AuswertungenUebersicht)().ToList()
+                                    c.btnzurueck.PerformClick()
+                                Next
+                                MyProject.Forms.AnzeigenEinstellungen = Nothing
+                                MyProject.Forms.Auswertungen = Nothing
+                                MyProject.Forms.AuswertungenUebersicht = Nothing
                                 MyProject.Forms.NGMain.Benutzer = Anmeldung.Item1
                                 MyProject.Forms.NGMain.Rechte = Anmeldung.Item2
                                 MyProject.Forms.NGMain.BereichGruppe = Anmeldung.Item3
