@@ -187,7 +187,7 @@ Public Class SchichtdiagrammTests
                                                                                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                                                                    If TypeOf f Is PrintPreviewDialog Then
                                                                                        f.Close()
-                                                                                   ElseIf f.Modal AndAlso Not f.GetType().Name.Contains("MessageBox") AndAlso TypeOf f.AcceptButton Is Button Then
+                                                                                   ElseIf f.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm" AndAlso TypeOf f.AcceptButton Is Button Then
                                                                                        CType(f.AcceptButton, Button).PerformClick()
                                                                                    End If
                                                                                Next
