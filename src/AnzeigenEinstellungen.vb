@@ -40,6 +40,9 @@ Public Class AnzeigenEinstellungen
                 dgvcbTeam.Items.Add(row("TeamName").ToString)
                 NG_ReportingTableAdapter.Fill(Tuning_DatenbankDataSet.NG_Reporting)
             Next
+            ' Mono's grid doesn't show rows filled into its bound table during Load: bound anew.
+            dgvReporting.DataSource = Nothing
+            dgvReporting.DataSource = NG_ReportingBindingSource
             If sAuswertung = "Report DALDARO" Then
                 dgvZiel1.HeaderText = "OEE[%]"
                 dgvZiel2.HeaderText = "Stück/MAh"

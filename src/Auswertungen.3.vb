@@ -96,7 +96,7 @@ Partial Public Class Auswertungen
         AktuelleSchicht = TabelleGruppe.Rows.Count
         ' "alle" becomes the SQL LIKE wildcard "%", and a "*" in the text is turned into "%".
         ' The general-workpiece check comes afterwards and overrides both.
-        If cbWerkstueck.Text = My.Resources.ProjektStrings.alleStr Then
+        If cbWerkstueck.Text = My.Resources.ProjektStrings.alleStr OrElse cbWerkstueck.Text = "" Then
             FilterWerkstueck = "%"
         Else
             FilterWerkstueck = Replace(cbWerkstueck.Text, "*", "%")
@@ -367,7 +367,7 @@ Partial Public Class Auswertungen
             ' remainder, StillstL, is then taken off EZ. Example: GEPLST 3600 and NOK 600 give
             ' StillstL 3000; with EZ 28800, EinsatzZeitB becomes 25800.
             StillstL = CDbl(SummeAbfrage.Compute("SUM(Summe)", "Reihe = 'GEPLST'")) - qualError
-            StillstM = CDbl(SummeAbfrage.Compute("SUM(SummeMA)", "Reihe = 'GEPLST'")) - qualError
+            StillstM = CDbl(SummeAbfrage.Compute("SUM(SummeMA)", "Reihe = 'GEPLST'")) - teilqforg
         End If
 
         If SummeAbfrage.Select("Reihe = 'EZ'").Length = 0 Then

@@ -18,6 +18,7 @@ Public NotInheritable Class Programm
     ' button whose text is in Antwort (default: the box's first button).
     Public Shared ReadOnly Meldungen As New List(Of String)
     Public Shared Antwort As String = ""
+    Public Shared ReadOnly UIFehler As New List(Of Exception)
 
     Public Sub New()
         Dim daten As String = Path.Combine(Path.GetTempPath(), "eltator-tests-" & Guid.NewGuid().ToString("N"))
@@ -44,6 +45,9 @@ Public NotInheritable Class Programm
         UIThread = New Thread(Sub()
                                   Anker = New Control()
                                   Anker.CreateControl()
+                                  ' An exception in an event handler is kept for the running test instead
+                                  ' of ending the UI thread.
+                                  AddHandler Application.ThreadException, Sub(sender, e) UIFehler.Add(e.Exception)
                                   bereit.Set()
                                   Application.Run()
                               End Sub)
@@ -62,6 +66,7 @@ Public NotInheritable Class Programm
     ' Runs the action on the UI thread and waits for it, answering the message boxes it opens.
     Public Shared Sub Ausfuehren(aktion As Action, Optional sekunden As Integer = 60)
         Meldungen.Clear()
+        UIFehler.Clear()
         Dim fehler As Exception = Nothing
         Dim fertig As New ManualResetEvent(False)
         Anker.BeginInvoke(New Action(Sub()
@@ -77,6 +82,7 @@ Public NotInheritable Class Programm
             If DateTime.Now > ende Then Throw New TimeoutException("UI-Aktion hängt")
             Anker.BeginInvoke(New Action(AddressOf Meldung_beantworten))
         Loop
+        If fehler Is Nothing AndAlso UIFehler.Count > 0 Then fehler = UIFehler(0)
         If fehler IsNot Nothing Then Throw New Exception("Fehler im UI-Thread", fehler)
     End Sub
 

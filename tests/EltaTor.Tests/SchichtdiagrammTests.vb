@@ -199,7 +199,8 @@ Public Class SchichtdiagrammTests
         Return th
     End Function
 
-    ' J26: print preview opens and closes, and printing writes a PDF through the CUPS PDF printer.
+    ' J26: preview first, then print, as a user checks the page before printing: the preview
+    ' closes, and the print writes a PDF through the CUPS PDF printer (~/PDF).
     <Fact>
     Public Sub J26_Schichtdiagramm_drucken_und_Vorschau()
         Dim t = Schicht_anlegen()
