@@ -660,6 +660,8 @@ Public Class Schichtdiagramm
         btnaktualisieren_Click(Nothing, Nothing)
         Druckeinstellung.AllowSomePages = True
         If Druckeinstellung.ShowDialog = DialogResult.OK Then
+            ' Mono's print preview leaves its own controller on the document.
+            Anzeigedrucken.PrintController = New Printing.StandardPrintController()
             Anzeigedrucken.Print()
         End If
     End Sub

@@ -2,7 +2,7 @@
 ' licence check, automatic shift change, pause, shift end, stoppage reason, new stoppage, scrap,
 ' workpiece and worker count. Each test sets up its own team for this PC (mode 3, "Maschine" only,
 ' so no I/O module is involved), logs in as the user "Monitor" as an operator does, and closes the
-' program window again at the end (which closes a running shift's interval).
+' monitor again at the end (which closes a running shift's interval).
 '
 ' J3 (start argument "Auswertungen;<Benutzer>") and the J2 start argument "autostart" are read from
 ' Command(), the command line of the running process; in the test process that is the xunit
@@ -22,11 +22,30 @@ Public Class MonitorTests
         If vorher IsNot Nothing Then vorher()
         Programm.Antwort = ""
         Programm.Ausfuehren(Sub()
-                                MyProject.Forms.NGMain.Close()
-                                MyProject.Forms.NGMain.Show()
+                                Monitor_schliessen()
+                                ' NGMain_Load shows the login; an already shown NGMain gets it as
+                                ' NGMain_Load shows it.
+                                If Not MyProject.Forms.NGMain.Visible Then
+                                    MyProject.Forms.NGMain.Show()
+                                ElseIf Not Application.OpenForms.OfType(Of Login_NG)().Any() Then
+                                    MyProject.Forms.Login_NG.MdiParent = MyProject.Forms.NGMain
+                                    MyProject.Forms.Login_NG.Show()
+                                End If
                                 MyProject.Forms.Login_NG.tbBenutzer.Text = "Monitor"
                                 MyProject.Forms.Login_NG.OK.PerformClick()
                             End Sub)
+    End Sub
+
+    ' Closes the monitor (its Closing books a running shift's interval after the question, answered
+    ' Yes) and the scrap entry. NGMain stays open: closing it also closes the hidden MDI children
+    ' other tests leave behind, and Schichtbearbeiten's Closing then opens AuswertungenUebersicht.
+    Private Shared Sub Monitor_schliessen()
+        For Each f In Application.OpenForms.OfType(Of Schlechtstueck_eingeben)().ToList()
+            f.Close()
+        Next
+        For Each f In Application.OpenForms.OfType(Of Monitor)().ToList()
+            f.Close()
+        Next
     End Sub
 
     Private Shared Sub Team_aendern(team As String, aendern As Action(Of DataRow))
@@ -49,15 +68,9 @@ Public Class MonitorTests
         Programm.Ausfuehren(Sub() knopf().PerformClick())
     End Sub
 
-    ' Closes the program window and with it the monitor, answering its questions with Yes.
     Private Shared Sub Schliessen()
         Programm.Antwort = ""
-        Programm.Ausfuehren(Sub()
-                                For Each f In Application.OpenForms.OfType(Of Schlechtstueck_eingeben)().ToList()
-                                    f.Close()
-                                Next
-                                MyProject.Forms.NGMain.Close()
-                            End Sub)
+        Programm.Ausfuehren(AddressOf Monitor_schliessen)
     End Sub
 
     Private Shared Function Lesen(Of T)(wert As Func(Of T)) As T
