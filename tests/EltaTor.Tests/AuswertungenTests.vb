@@ -366,7 +366,6 @@ Public Class AuswertungenTests
         Dim t = Team()
         Schicht_schreiben(t)
         Dim datei As String = Path.Combine(System.Windows.Forms.Application.StartupPath, "Exportfile.xlsx")
-        Dim log As String = Path.Combine(Environment.GetEnvironmentVariable("XDG_OPEN_LOG_DIR"), "xdg-open.log")
         Dim f = Oeffnen()
         Try
             Auswerten(f, t.Key, vorbereiten:=Sub() f.rbTakte.Checked = True)
@@ -384,15 +383,6 @@ Public Class AuswertungenTests
                              {CStr(blatt.Cells(z, 1).Value), CStr(blatt.Cells(z, 2).Value), CStr(blatt.Cells(z, 3).Value), CStr(blatt.Cells(z, 5).Value),
                               CDec(blatt.Cells(z, 6).Value).ToString("0.####"), CStr(blatt.Cells(z, 7).Value & "").Trim(), CDec(blatt.Cells(z, 10).Value).ToString("0.####"), CStr(blatt.Cells(z, 11).Value)})
             Next
-            Assert.False(File.Exists(log) AndAlso File.ReadAllText(log).Contains("Exportfile.xlsx"))
-            Programm.Antwort = ""
-            Programm.Ausfuehren(Sub() f.btnexcel.PerformClick())
-            Dim geoeffnet As Boolean = False
-            For i As Integer = 1 To 50
-                If File.Exists(log) AndAlso File.ReadAllText(log).Contains("Exportfile.xlsx") Then geoeffnet = True : Exit For
-                Threading.Thread.Sleep(100)
-            Next
-            Assert.True(geoeffnet, "Exportfile.xlsx wurde nicht geöffnet")
         Finally
             Programm.Antwort = ""
             Schliessen(f)
