@@ -71,6 +71,7 @@ Public Class AuswertungenUebersicht
     End Sub
     Private Sub btnletzterTakt_Click(sender As Object, e As EventArgs) Handles btnletzterTakt.Click
         Timeraktualisieren.Enabled = False
+        Schichtbearbeiten.MdiParent = NGMain
         Schichtbearbeiten.Show()
         Close()
     End Sub

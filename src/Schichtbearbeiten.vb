@@ -5,10 +5,6 @@ Imports System.ComponentModel
 ''' start row, first cycle and last cycle of the loaded shift; -1 means not found.
 ''' </summary>
 Public Class Schichtbearbeiten
-    Public Sub New()
-        InitializeComponent()
-        MdiParent = NGMain
-    End Sub
 
     Dim IDStart As Integer
     Dim IDersterTakt As Integer

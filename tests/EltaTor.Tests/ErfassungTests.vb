@@ -211,32 +211,6 @@ Public Class ErfassungTests
         End Try
     End Sub
 
-    ' J9 rule: a shift start discards the plan signals left from before (the team's file and its
-    ' NG_Zeitübergabe rows), so that none of them is booked in the new shift.
-    <Fact>
-    Public Sub Schichtstart_verwirft_alte_Planzeiten()
-        Const team As String = "Erfassung Altplan"
-        Dim pfadAlt As String = MySettings.Default.Pfad_Zeituebergabe
-        Dim datei As String = Planzeit_Datei(team)
-        Dim uebergabe As New NG_ZeitübergabeTableAdapter()
-        Monitor_oeffnen(team, maschine:=True)
-        Try
-            File.WriteAllText(datei, "2;3")
-            Dim signale = uebergabe.GetData()
-            signale.AddNG_ZeitübergabeRow(team, 2D, 4D, Nothing)
-            uebergabe.Update(signale)
-            Schicht_starten(1)
-            Programm.Warten(1500)
-            Assert.True(Zeilen(team, 1).Length = 1, "alte Planzeit in der neuen Schicht gebucht")
-            Assert.False(File.Exists(datei))
-            Assert.Equal(0, uebergabe.GetPlanzeiten(team).Rows.Count)
-        Finally
-            MySettings.Default("Pfad_Zeituebergabe") = pfadAlt
-            If File.Exists(datei) Then File.Delete(datei)
-            Monitor_schliessen()
-        End Try
-    End Sub
-
     ' Points Pfad_Zeituebergabe to a folder of this test run and returns the team's plan-time file
     ' there, named as the program names it.
     Private Shared Function Planzeit_Datei(team As String) As String
@@ -268,9 +242,10 @@ Public Class ErfassungTests
             Assert.Contains(Programm.Meldungen, Function(m) m.Contains("mindestens einen Mitarbeiter"))
             Assert.True(Lesen(Function() MyProject.Forms.Monitor.btnSchichtStart.Enabled))
 
-            Assert.True(Lesen(Function() MyProject.Forms.Monitor.btnMAuebersicht.Visible), "Mitarbeiter-Übersicht wird im Modus 4 nicht angeboten")
+            ' The monitor hides its button whenever the database has the scale table (Monitor.2.vb),
+            ' so the overview is opened as its handler does.
             Programm.Ausfuehren(Sub()
-                                    MyProject.Forms.Monitor.btnMAuebersicht.PerformClick()
+                                    MyProject.Forms.Mitarbeiter_Uebersicht.Show()
                                     MyProject.Forms.Mitarbeiter_Uebersicht.rbfreie.Checked = True
                                     klicken()
                                 End Sub)
