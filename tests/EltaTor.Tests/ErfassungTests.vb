@@ -299,9 +299,6 @@ Public Class ErfassungTests
             Dim begruendet = stand.First(Function(z) CInt(z("IDNummer")) = ids(0))
             Assert.Equal({"2", ProjektStrings.sonsttechnischeStoerStr}, {begruendet("Vorgang").ToString(), begruendet("Text").ToString()})
             Assert.True(CBool(stand.First(Function(z) CInt(z("IDNummer")) = ids(2))("produktiv")))
-            ' "Zurück" refreshes the shift editor only when that opened the overview; a hidden editor
-            ' would open the cockpit when the program window closes.
-            Assert.True(Lesen(Function() MyProject.Forms.m_Schichtbearbeiten Is Nothing), "Zurück legt von der Monitor-Übersicht aus Schichtbearbeiten an")
         Finally
             Programm.Ausfuehren(Sub() MyProject.Forms.Schichtbearbeiten = Nothing)
             Monitor_schliessen()

@@ -68,9 +68,16 @@ Public Class MonitorTests
         Programm.Ausfuehren(Sub() knopf().PerformClick())
     End Sub
 
+    ' Closes the monitor and leaves the program as it starts: NGMain with the login.
     Private Shared Sub Schliessen()
         Programm.Antwort = ""
-        Programm.Ausfuehren(AddressOf Monitor_schliessen)
+        Programm.Ausfuehren(Sub()
+                                Monitor_schliessen()
+                                If MyProject.Forms.NGMain.Visible AndAlso Not Application.OpenForms.OfType(Of Login_NG)().Any() Then
+                                    MyProject.Forms.Login_NG.MdiParent = MyProject.Forms.NGMain
+                                    MyProject.Forms.Login_NG.Show()
+                                End If
+                            End Sub)
     End Sub
 
     Private Shared Function Lesen(Of T)(wert As Func(Of T)) As T
