@@ -40,8 +40,6 @@ Partial Public Class Auswertungen
     ''' binds it by name.
     ''' </summary>
     Private Sub Vorgang_als_Text()
-        If FilterDaten.Columns("Vorgang").DataType Is GetType(String) Then Exit Sub
-
         Dim Position As Integer = FilterDaten.Columns("Vorgang").Ordinal
         Dim Textspalte As New DataColumn("VorgangText", GetType(String))
         Dim VorgangText As String

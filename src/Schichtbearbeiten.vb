@@ -5,7 +5,6 @@ Imports System.ComponentModel
 ''' start row, first cycle and last cycle of the loaded shift; -1 means not found.
 ''' </summary>
 Public Class Schichtbearbeiten
-
     Dim IDStart As Integer
     Dim IDersterTakt As Integer
     Dim IDletzterTakt As Integer

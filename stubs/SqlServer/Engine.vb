@@ -60,23 +60,7 @@ Public Class Engine
         "tsql_is_columns AS SELECT '" & Translator.DatabaseName & "' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, tbl COLLATE TSQLCI AS TABLE_NAME, " &
             "col COLLATE TSQLCI AS COLUMN_NAME, ord AS ORDINAL_POSITION, dflt AS COLUMN_DEFAULT, CASE WHEN nonull = 1 THEN 'NO' ELSE 'YES' END AS IS_NULLABLE, " &
             "data_type AS DATA_TYPE, charlen AS CHARACTER_MAXIMUM_LENGTH, CASE WHEN charlen IS NULL THEN NULL WHEN charlen < 0 THEN -1 ELSE charlen * 2 END AS CHARACTER_OCTET_LENGTH, " &
-            "prec AS NUMERIC_PRECISION, scale AS NUMERIC_SCALE FROM main.tsql_columns",
-        "tsql_is_tables AS SELECT '" & Translator.DatabaseName & "' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, name COLLATE TSQLCI AS TABLE_NAME, " &
-            "CASE type WHEN 'view' THEN 'VIEW' ELSE 'BASE TABLE' END AS TABLE_TYPE FROM main.sqlite_master WHERE type IN ('table','view') " &
-            "AND name NOT LIKE 'sqlite!_%' ESCAPE '!' AND name NOT LIKE 'tsql!_%' ESCAPE '!'",
-        "tsql_is_views AS SELECT '" & Translator.DatabaseName & "' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, name COLLATE TSQLCI AS TABLE_NAME, sql AS VIEW_DEFINITION " &
-            "FROM main.sqlite_master WHERE type = 'view'",
-        "tsql_sys_objects AS SELECT name COLLATE TSQLCI AS name, rowid AS object_id, 1 AS schema_id, CASE type WHEN 'view' THEN 'V' WHEN 'index' THEN 'IX' WHEN 'trigger' THEN 'TR' ELSE 'U' END AS type, " &
-            "CASE type WHEN 'view' THEN 'VIEW' WHEN 'index' THEN 'INDEX' WHEN 'trigger' THEN 'SQL_TRIGGER' ELSE 'USER_TABLE' END AS type_desc FROM main.sqlite_master " &
-            "WHERE name NOT LIKE 'sqlite!_%' ESCAPE '!' AND name NOT LIKE 'tsql!_%' ESCAPE '!'",
-        "tsql_sys_tables AS SELECT name COLLATE TSQLCI AS name, rowid AS object_id, 1 AS schema_id, 'U' AS type, 'USER_TABLE' AS type_desc FROM main.sqlite_master " &
-            "WHERE type = 'table' AND name NOT LIKE 'sqlite!_%' ESCAPE '!' AND name NOT LIKE 'tsql!_%' ESCAPE '!'",
-        "tsql_sys_views AS SELECT name COLLATE TSQLCI AS name, rowid AS object_id, 1 AS schema_id, 'V' AS type, 'VIEW' AS type_desc FROM main.sqlite_master WHERE type = 'view'",
-        "tsql_sys_columns AS SELECT m.rowid AS object_id, c.col COLLATE TSQLCI AS name, c.ord AS column_id, c.ident AS is_identity, 1 - c.nonull AS is_nullable " &
-            "FROM main.tsql_columns c JOIN main.sqlite_master m ON m.name = c.tbl COLLATE NOCASE AND m.type IN ('table','view')",
-        "tsql_sys_indexes AS SELECT i.name COLLATE TSQLCI AS name, t.rowid AS object_id FROM main.sqlite_master i JOIN main.sqlite_master t ON t.name = i.tbl_name AND t.type = 'table' WHERE i.type = 'index'",
-        "tsql_sys_schemas AS SELECT 'dbo' AS name, 1 AS schema_id",
-        "tsql_sys_databases AS SELECT '" & Translator.DatabaseName & "' AS name, 5 AS database_id UNION ALL SELECT 'master', 1"}
+            "prec AS NUMERIC_PRECISION, scale AS NUMERIC_SCALE FROM main.tsql_columns"}
 
     Public Shared Sub Exec(c As SqliteConnection, sql As String)
         Using cmd = c.CreateCommand()
@@ -121,15 +105,6 @@ Public Class Engine
                   End Sub
         add("tsql_is_columns", "TABLE_CATALOG:nvarchar(128);TABLE_SCHEMA:nvarchar(128);TABLE_NAME:nvarchar(128);COLUMN_NAME:nvarchar(128);ORDINAL_POSITION:int;" &
             "COLUMN_DEFAULT:nvarchar(4000);IS_NULLABLE:varchar(3);DATA_TYPE:nvarchar(128);CHARACTER_MAXIMUM_LENGTH:int;CHARACTER_OCTET_LENGTH:int;NUMERIC_PRECISION:tinyint;NUMERIC_SCALE:int")
-        add("tsql_is_tables", "TABLE_CATALOG:nvarchar(128);TABLE_SCHEMA:nvarchar(128);TABLE_NAME:nvarchar(128);TABLE_TYPE:varchar(10)")
-        add("tsql_is_views", "TABLE_CATALOG:nvarchar(128);TABLE_SCHEMA:nvarchar(128);TABLE_NAME:nvarchar(128);VIEW_DEFINITION:nvarchar(4000)")
-        add("tsql_sys_objects", "name:nvarchar(128);object_id:int;schema_id:int;type:char(2);type_desc:nvarchar(60)")
-        add("tsql_sys_tables", "name:nvarchar(128);object_id:int;schema_id:int;type:char(2);type_desc:nvarchar(60)")
-        add("tsql_sys_views", "name:nvarchar(128);object_id:int;schema_id:int;type:char(2);type_desc:nvarchar(60)")
-        add("tsql_sys_columns", "object_id:int;name:nvarchar(128);column_id:int;is_identity:bit;is_nullable:bit")
-        add("tsql_sys_indexes", "name:nvarchar(128);object_id:int")
-        add("tsql_sys_schemas", "name:nvarchar(128);schema_id:int")
-        add("tsql_sys_databases", "name:nvarchar(128);database_id:int")
     End Sub
 
     ' Writes one table's catalog entries (after CREATE/ALTER) or removes them (table Is Nothing).

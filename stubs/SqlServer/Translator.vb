@@ -123,19 +123,11 @@ Public Class Translator
                     res.Add(Node.Q("tsql_is_" & n2.T.Text.ToLowerInvariant()))
                     i += 3 : Continue While
                 End If
-                If String.Equals(t.Text, "sys", StringComparison.OrdinalIgnoreCase) AndAlso n2 IsNot Nothing AndAlso n2.IsName Then
-                    res.Add(Node.Q("tsql_sys_" & n2.T.Text.ToLowerInvariant()))
-                    i += 3 : Continue While
-                End If
             End If
             If t.Kind = TokKind.SysVar Then
                 Select Case t.Text.ToUpperInvariant()
                     Case "IDENTITY" : res.Add(Node.W("last_insert_rowid")) : res.Add(New Node(New List(Of Node)))
                     Case "ROWCOUNT" : res.Add(Node.W("changes")) : res.Add(New Node(New List(Of Node)))
-                    Case "VERSION" : res.Add(Node.S("Microsoft SQL Server stand-in (SqlServerStub on SQLite)"))
-                    Case "SPID" : res.Add(New Node(New Tok(TokKind.Num, "51")))
-                    Case "TRANCOUNT" : res.Add(New Node(New Tok(TokKind.Num, "0")))
-                    Case "ERROR" : res.Add(New Node(New Tok(TokKind.Num, "0")))
                     Case Else : Throw New TsqlException(137, "Must declare the scalar variable ""@@" & t.Text & """.")
                 End Select
                 i += 1
