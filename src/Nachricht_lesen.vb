@@ -76,29 +76,17 @@ Public Class Nachricht_lesen
     End Sub
 
     ''' <summary>
-    ''' Sets Status 4 on the handed rows and saves them with the adapter's Update. The Monitor
-    ''' hands over the adapter's own NG_TagebuchDataTable; any other table is matched by IDNummer
-    ''' against the adapter's full table. A failure is logged and the rows stay unread, so they
-    ''' are shown again later.
+    ''' Sets Status 4 on the handed rows, the adapter's own NG_TagebuchDataTable, and saves them
+    ''' with the adapter's Update. A failure is logged and the rows stay unread, so they are shown
+    ''' again later.
     ''' </summary>
     Private Sub Als_gelesen_markieren()
-        Dim TabelleTagebuch = TryCast(Tabelle, Tuning_DatenbankDataSet.NG_TagebuchDataTable)
-
         If Tabelle.Rows.Count = 0 Then Exit Sub
         Try
-            If TabelleTagebuch Is Nothing Then
-                TabelleTagebuch = NG_TagebuchTableAdapter.GetData()
-                For Each zeile As DataRow In Tabelle.Rows
-                    For Each gefunden As DataRow In TabelleTagebuch.Select("IDNummer = " & CInt(zeile.Item("IDNummer")).ToString)
-                        gefunden.Item("Status") = 4
-                    Next
-                Next
-            Else
-                For Each zeile As DataRow In TabelleTagebuch.Rows
-                    zeile.Item("Status") = 4
-                Next
-            End If
-            NG_TagebuchTableAdapter.Update(TabelleTagebuch)
+            For Each zeile As DataRow In Tabelle.Rows
+                zeile.Item("Status") = 4
+            Next
+            NG_TagebuchTableAdapter.Update(CType(Tabelle, Tuning_DatenbankDataSet.NG_TagebuchDataTable))
         Catch ex As Exception
             Monitor.log_schreiben(ex.Message, TraceEventType.Error)
         End Try
