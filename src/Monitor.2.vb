@@ -274,9 +274,11 @@ Partial Public Class Monitor
         If Login_NG.Abfrage_Spalte("Waage_Einstellungen", "IDNummer") = "JA" Then
             Dim TeamZeilenWaage As Tuning_DatenbankDataSet.Waage_EinstellungenDataTable
             TeamZeilenWaage = Waage_EinstellungenTableAdapter.GetZeileWaage(lblTeamName.Text)
-            btnMAuebersicht.Visible = False
 
             If TeamZeilenWaage.Rows.Count > 0 Then
+                ' Hidden for a team with a scale only: a team without one keeps its employee
+                ' overview, without which no shift of modes 4 to 6 can start.
+                btnMAuebersicht.Visible = False
                 ' The scale button is only added to the form when the team has scale rows.
                 ' ProdModi is forced to 0 here, overriding the mode read earlier, so the Select
                 ' below takes the 0 To 3 branch.
