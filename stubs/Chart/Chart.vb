@@ -442,7 +442,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             If roh <= 0 OrElse Double.IsNaN(roh) OrElse Double.IsInfinity(roh) Then Return 1
             Dim e As Double = Math.Pow(10, Math.Floor(Math.Log10(roh)))
             Dim f As Double = roh / e
-            Return If(f <= 1, 1, If(f <= 2, 2, If(f <= 2.5, 2.5, If(f <= 5, 5, 10)))) * e
+            Return If(f <= 1, 1, If(f <= 2, 2, If(f <= 5, 5, 10))) * e
         End Function
 
         Private Shared Function WerteSkala(achse As Axis, werte As List(Of Double), mitNull As Boolean, laenge As Single) As Skala
