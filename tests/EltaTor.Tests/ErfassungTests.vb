@@ -242,10 +242,9 @@ Public Class ErfassungTests
             Assert.Contains(Programm.Meldungen, Function(m) m.Contains("mindestens einen Mitarbeiter"))
             Assert.True(Lesen(Function() MyProject.Forms.Monitor.btnSchichtStart.Enabled))
 
-            ' The monitor hides its button whenever the database has the scale table (Monitor.2.vb),
-            ' so the overview is opened as its handler does.
+            ' A team without a scale keeps the monitor's button to the overview.
             Programm.Ausfuehren(Sub()
-                                    MyProject.Forms.Mitarbeiter_Uebersicht.Show()
+                                    MyProject.Forms.Monitor.btnMAuebersicht.PerformClick()
                                     MyProject.Forms.Mitarbeiter_Uebersicht.rbfreie.Checked = True
                                     klicken()
                                 End Sub)
