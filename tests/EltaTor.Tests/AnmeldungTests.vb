@@ -1,4 +1,6 @@
+Imports System.IO
 Imports EltaTor.My
+Imports EltaTor.Tuning_DatenbankDataSetTableAdapters
 Imports Xunit
 
 <Collection("Programm")>
@@ -20,6 +22,51 @@ Public Class AnmeldungTests
         Assert.Contains(Programm.Meldungen, Function(m) m.Contains("Das Passwort ist falsch!"))
         Anmelden("niemand", "x")
         Assert.Contains(Programm.Meldungen, Function(m) m.Contains("Der Benutzer ist nicht vorhanden!"))
+    End Sub
+
+    ' Start arguments are read from the process's command line (Command()), so the built program
+    ' runs as its own process, on this run's database, from a copy of its folder whose config names
+    ' this run's server. Returns whether a window whose title holds the text appeared.
+    Private Shared Function Fenster_nach_Start(argument As String, titel As String) As Boolean
+        Dim ordner As String = Path.Combine(Path.GetTempPath(), "eltator-start-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(ordner)
+        For Each datei In Directory.GetFiles(Path.Combine(Programm.Ordner, ".."))
+            File.Copy(datei, Path.Combine(ordner, Path.GetFileName(datei)))
+        Next
+        Dim konfig As String = Path.Combine(ordner, "NG-Monitor.exe.config")
+        File.WriteAllText(konfig, File.ReadAllText(konfig).Replace("Data Source=127.0.0.1,1433", MySettings.Default.Tuning_DatenbankConnectionString.Split(";"c)(0)))
+        Dim start As New ProcessStartInfo("mono", "NG-Monitor.exe """ & argument & """") With {.WorkingDirectory = ordner, .UseShellExecute = False}
+        Dim prozess As Process = Process.Start(start)
+        Try
+            Dim ende As DateTime = DateTime.Now.AddSeconds(60)
+            Do While DateTime.Now < ende
+                Dim suche As New ProcessStartInfo("xdotool", "search --name """ & titel & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+                Using s = Process.Start(suche)
+                    If s.StandardOutput.ReadToEnd().Trim() <> "" Then Return True
+                End Using
+                Threading.Thread.Sleep(500)
+            Loop
+            Return False
+        Finally
+            prozess.Kill()
+            prozess.WaitForExit()
+        End Try
+    End Function
+
+    ' J3 and autostart (J2): "Auswertungen;admin" opens the cockpit without a login on a PC that has
+    ' no team; "autostart" opens the team's monitor without a login.
+    <Fact>
+    Public Sub Startargumente_oeffnen_Auswertungen_und_Monitor_ohne_Anmeldung()
+        Dim adapter As New NG_EinstellungenTableAdapter()
+        Dim tabelle = adapter.GetData()
+        For Each zeile As DataRow In tabelle.Rows
+            If zeile("PCName").ToString() = Environment.MachineName Then zeile("PCName") = "frei-" & zeile("IDNummer").ToString()
+        Next
+        adapter.Update(tabelle)
+        Assert.True(Fenster_nach_Start("Auswertungen;admin", "bersicht Auswertungen"))
+
+        Team_anlegen("Autostart", "K-Autostart")
+        Assert.True(Fenster_nach_Start("autostart", "NG-Monitor\]"))
     End Sub
 
 End Class
