@@ -139,6 +139,9 @@ Partial Public Class Auswertungen
                     Next
                     PosDruckZeile += 15
                     GridWaage.Sort(GridWaage.Columns(0), ComponentModel.ListSortDirection.Descending)
+                    ' No current cell, so removing the printed rows does not move it onto the new-row
+                    ' placeholder (Mono's grid throws there when the last row goes).
+                    GridWaage.CurrentCell = Nothing
 
                     ' Counting down from Rows.Count - 2 leaves out the last grid row, which is the
                     ' new-row placeholder when the grid allows adding rows. After the descending
@@ -190,7 +193,9 @@ Partial Public Class Auswertungen
                     ' In group mode, with cbTeam disabled, each team is printed in turn under its
                     ' name in red. The name is also repeated at the top of a continuation page.
                     If cbTeam.Enabled = False Then
-                        If PosDruckZeile > AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height - 100 Then
+                        ' Not at the top of a page (below its column headings, at 100), where a
+                        ' break would start the same page again without end.
+                        If PosDruckZeile > 100 And PosDruckZeile > AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height - 100 Then
                             e.HasMorePages = True
                             e.Graphics.DrawString("Seite: " & Seitenanzahl, BeschriftungsFontklein, schwarzerPinsel, New Rectangle(450, CInt(AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height) - 20, 300, 30), horzRechts)
                             Exit Sub
@@ -396,8 +401,9 @@ Partial Public Class Auswertungen
                     Dim bmp As Bitmap = New Bitmap(ChartWaage.Width, ChartWaage.Height)
                     Dim NeuePosi As RectangleF = New RectangleF(80, PosDruckZeile, CInt(Faktor * ChartWaage.Width) - 100, CInt(Faktor * ChartWaage.Height))
                     ' The fit check comes before drawing, so on overflow nothing is drawn and the
-                    ' whole chart moves to the next page.
-                    If PosDruckZeile + (Faktor * bmp.Height) > AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height - 30 Then
+                    ' whole chart moves to the next page. It moves only once: page 2 draws it
+                    ' whether it fits or not, so a chart taller than the page cannot page forever.
+                    If Seitenanzahl = 1 And PosDruckZeile + (Faktor * bmp.Height) > AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height - 30 Then
                         e.HasMorePages = True
                         e.Graphics.DrawString(My.Resources.ProjektStrings.SeiteStr + ": " & Seitenanzahl, BeschriftungsFontklein, schwarzerPinsel, New Rectangle(450, CInt(AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height) - 20, 300, 30), horzRechts)
                         Exit Sub
@@ -421,8 +427,9 @@ Partial Public Class Auswertungen
                     ' Both charts are placed with chAnzeige1's size and source rectangle, so
                     ' chAnzeige2 must be the same size.
                     Dim NeuePosi2 As RectangleF = New RectangleF(80, PosDruckZeile + NeuePosi1.Height, CInt(Faktor * chAnzeige1.Width) - 100, CInt(Faktor * chAnzeige1.Height))
-                    ' Both stacked charts must fit together, or both go to the next page.
-                    If PosDruckZeile + (Faktor * chAnzeige1.Height * 2) > AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height - 30 Then
+                    ' Both stacked charts must fit together, or both go to page 2, where they are
+                    ' drawn whether they fit or not.
+                    If Seitenanzahl = 1 And PosDruckZeile + (Faktor * chAnzeige1.Height * 2) > AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height - 30 Then
                         e.HasMorePages = True
                         e.Graphics.DrawString(My.Resources.ProjektStrings.SeiteStr + ": " & Seitenanzahl, BeschriftungsFontklein, schwarzerPinsel, New Rectangle(450, CInt(AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height) - 20, 300, 30), horzRechts)
                         Exit Sub

@@ -154,6 +154,9 @@ Partial Public Class Auswertungen
         If rbTakte.Checked = True Or plAuswertung.Width = 1800 Or (rbTrend.Checked And chbWaage.Checked And chbWaage.Enabled And chbWaage.Visible) Then
             AnzeigeDrucken.DefaultPageSettings.Landscape = True 'Querformat
         End If
+        ' Mono's print dialog leaves its printer controller on the document, and the preview
+        ' keeps such a controller and prints to the printer instead of showing the pages.
+        AnzeigeDrucken.PrintController = New Printing.StandardPrintController
         DruckVorschau.WindowState = FormWindowState.Maximized
         DruckVorschau.ShowDialog()
 

@@ -454,38 +454,52 @@ Public Class AuswertungenTests
                End Function
     End Function
 
-    ' J34: printing the key figures on the default printer (the PDF printer) produces a PDF.
+    ' J34: printing on the default printer (the PDF printer) ends with a PDF in every view: the
+    ' stoppage list of the team and of its group, the stoppage chart and the cycle list. With
+    ' Mono's empty printable area a chart never fits a page and every row ends its page.
     <Fact>
     Public Sub Drucken_erzeugt_ein_PDF()
-        Dim t = Team()
+        Dim gruppe As String = "AWD-" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Call New NG_GruppenTableAdapter().InsertGruppe(gruppe)
+        Dim t = Team(gruppe)
         Schicht_schreiben(t)
         Dim ordner As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim vorher As New HashSet(Of String)(If(Directory.Exists(ordner), Directory.GetFiles(ordner), {}))
-        Dim seiten As Integer = 0
         Dim f = Oeffnen()
         Try
-            Auswerten(f, t.Key)
-            Dim gesehen As Func(Of Boolean) = Nothing
-            Programm.Ausfuehren(Sub()
-                                    AddHandler f.AnzeigeDrucken.PrintPage, Sub() seiten += 1
-                                    gesehen = Dialog_beantworten("Dialog", True)
-                                    f.btnDrucken.PerformClick()
-                                End Sub)
-            Assert.True(gesehen(), "Druckdialog nicht gezeigt")
-            Assert.True(seiten > 0, "keine Seite gedruckt")
-            Dim neu As String = Nothing
-            For i As Integer = 1 To 300
-                neu = If(Directory.Exists(ordner), Directory.GetFiles(ordner, "*.pdf").FirstOrDefault(Function(p) Not vorher.Contains(p)), Nothing)
-                If neu IsNot Nothing Then Exit For
-                Threading.Thread.Sleep(100)
+            For Each ansicht In {("Liste", ""), ("Liste", gruppe), ("Diagramm", ""), ("Takte", "")}
+                Dim vorher As New HashSet(Of String)(If(Directory.Exists(ordner), Directory.GetFiles(ordner), {}))
+                Auswerten(f, t.Key, gruppe:=ansicht.Item2, vorbereiten:=Sub()
+                                                                            f.rbDiagramm.Checked = (ansicht.Item1 = "Diagramm")
+                                                                            f.rbListe.Checked = (ansicht.Item1 = "Liste")
+                                                                            f.rbTakte.Checked = (ansicht.Item1 = "Takte")
+                                                                            f.rbStoerungen.Checked = (ansicht.Item1 <> "Takte")
+                                                                        End Sub)
+                Dim seiten As Integer = 0
+                Dim zaehlen As Printing.PrintPageEventHandler = Sub() seiten += 1
+                Dim gesehen As Func(Of Boolean) = Nothing
+                Programm.Ausfuehren(Sub()
+                                        AddHandler f.AnzeigeDrucken.PrintPage, zaehlen
+                                        gesehen = Dialog_beantworten("Dialog", True)
+                                        f.btnDrucken.PerformClick()
+                                        RemoveHandler f.AnzeigeDrucken.PrintPage, zaehlen
+                                    End Sub)
+                Assert.True(gesehen(), "Druckdialog nicht gezeigt: " & ansicht.ToString())
+                Assert.InRange(seiten, 1, 100)
+                Dim neu As String = Nothing
+                For i As Integer = 1 To 300
+                    neu = If(Directory.Exists(ordner), Directory.GetFiles(ordner, "*.pdf").FirstOrDefault(Function(p) Not vorher.Contains(p)), Nothing)
+                    If neu IsNot Nothing Then Exit For
+                    Threading.Thread.Sleep(100)
+                Next
+                Assert.NotNull(neu)
             Next
-            Assert.NotNull(neu)
         Finally
             Schliessen(f)
         End Try
     End Sub
 
-    ' J35: the print preview opens and renders the evaluation's pages.
+    ' J35: the print preview opens and renders the evaluation's pages into the preview, also after
+    ' a print (whose dialog leaves its printer controller on the document).
     <Fact>
     Public Sub Druckvorschau_zeigt_die_Auswertung()
         Dim t = Team()
@@ -494,9 +508,13 @@ Public Class AuswertungenTests
         Dim f = Oeffnen()
         Try
             Auswerten(f, t.Key, vorbereiten:=Sub() f.rbTakte.Checked = True)
+            Programm.Ausfuehren(Sub()
+                                    Dialog_beantworten("Dialog", True)
+                                    f.btnDrucken.PerformClick()
+                                End Sub)
             Dim gesehen As Func(Of Boolean) = Nothing
             Programm.Ausfuehren(Sub()
-                                    AddHandler f.AnzeigeDrucken.PrintPage, Sub() seiten += 1
+                                    AddHandler f.AnzeigeDrucken.PrintPage, Sub() If f.AnzeigeDrucken.PrintController.IsPreview Then seiten += 1
                                     gesehen = Dialog_beantworten("PrintPreviewDialog", False)
                                     f.btnDruckenVorsch.PerformClick()
                                 End Sub)
