@@ -9,7 +9,7 @@
 set -e
 cd "$(dirname "$0")"
 [ -f bin/NG-Monitor.exe ] || ./build.sh
-export LANG=de_DE.UTF-8 MONO_IOMAP=all
+export LANG=de_DE.UTF-8
 export PATH="$PWD/stubs/xdg-open:$PATH" XDG_OPEN_LOG_DIR="$PWD/bin"
 DATEN="${DATEN:-$PWD/daten}"
 mkdir -p "$DATEN"

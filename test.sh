@@ -3,7 +3,7 @@
 set -e
 cd "$(dirname "$0")"
 ./build.sh
-export LANG=de_DE.UTF-8 MONO_IOMAP=all
+export LANG=de_DE.UTF-8
 export PATH="$PWD/stubs/xdg-open:$PATH"
 stubs/pdf-drucker/einrichten.sh
 RUNNER=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)

@@ -602,6 +602,10 @@ Partial Public Class Monitor
                             Stueck = CInt(DapiDIGetCounter(Eingangsmodul, SignalStueck, 1)) * Stueck
                         End If
 
+                        ' As at the shift end: mode 6 books each plan share at its signal, so the
+                        ' time since the last signal is a stop and carries no pieces.
+                        If ProdModi = 6 Then produktiv = False
+
                         If produktiv = False Then
                             'Ungeplanten Stillstand eintragen 
                             If SignalStueck < 8 And Stueck > 0 Then
