@@ -211,6 +211,35 @@ Public Class ErfassungTests
         End Try
     End Sub
 
+    ' J4 in mode 6 (plan times without signal input): closing the program during a plan share books
+    ' the time since the last plan signal as a stop without pieces, as the shift end does.
+    <Fact>
+    Public Sub Beenden_im_Planzeitmodus_bucht_Stillstand()
+        Const team As String = "Erfassung Planzeit Ende"
+        Dim liste As New NG_MitarbeiterlisteTableAdapter()
+        liste.Insert("Erfassung Berta", team)
+        Dim berta As Integer = CInt(liste.GetData().Select("MAName = 'Erfassung Berta'")(0)("IDNummer"))
+        Monitor_oeffnen(team)
+        Try
+            Schicht_starten(1)
+            Dim uebergabe As New NG_ZeitübergabeTableAdapter()
+            Dim signale = uebergabe.GetData()
+            signale.AddNG_ZeitübergabeRow(team, 30D, 2D, Nothing)
+            uebergabe.Update(signale)
+            Assert.True(Warten_bis(Function() Zeilen(team, 1).Length >= 2), "Planzeit nicht gebucht")
+            Dim vorher As Integer = Zeilen(team, 1).Length
+            Programm.Antwort = ""
+            Programm.Ausfuehren(Sub() MyProject.Forms.Monitor.Close())
+            Dim ende As DataRow = Zeilen(team, 1).Last()
+            Assert.Equal(vorher + 1, Zeilen(team, 1).Length)
+            Assert.False(CBool(ende("produktiv")))
+            Assert.Equal(0D, CDec(ende("Stueck")))
+        Finally
+            Monitor_schliessen()
+            liste.DeleteMA(berta)
+        End Try
+    End Sub
+
     ' Points Pfad_Zeituebergabe to a folder of this test run and returns the team's plan-time file
     ' there, named as the program names it.
     Private Shared Function Planzeit_Datei(team As String) As String
