@@ -528,6 +528,9 @@ Partial Public Class Monitor
             Exit Sub
         End Try
 
+        ' Stopped again by a reply; a read that fails leaves it running, and its tick reports
+        ' the missing data in Info_Waage.
+        Timer_Timeout.Enabled = True
         Waage_abfragen()
 
     End Sub

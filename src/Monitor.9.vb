@@ -32,6 +32,7 @@ Partial Public Class Monitor
 
         Antwort = Waage_Antwort_empfangen()
         If Antwort <> "nix" Then
+            Timer_Timeout.Enabled = False
             btnwaage.Enabled = True
             btnwaage.BackgroundImage = My.Resources.Symbol_Waage_grün
 

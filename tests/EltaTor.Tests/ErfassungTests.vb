@@ -397,6 +397,39 @@ Public Class ErfassungTests
         End Try
     End Sub
 
+    ' J20 error path: a scale that takes the request but never answers ends the read after its
+    ' timeout, and the program reports it in Info_Waage.
+    <Fact>
+    Public Sub Waage_ohne_Antwort_meldet_Info_Waage()
+        Const team As String = "Erfassung Waage stumm"
+        Dim stumm As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        stumm.Start()
+        Dim port As Integer = CType(stumm.LocalEndpoint, Net.IPEndPoint).Port
+        Dim einstellungen As New Waage_EinstellungenTableAdapter()
+        Monitor_oeffnen(team, maschine:=True, vorher:=Sub()
+                                                          Werkstueck_anlegen(team, "Rad", 60D, 2D)
+                                                          Call New Werkstueck_GewichtTableAdapter().UpdateEinstWaage(50D, 1D, "Rad", team)
+                                                          Dim waagen = einstellungen.GetData()
+                                                          waagen.AddWaage_EinstellungenRow(team, "127.0.0.1", port)
+                                                          einstellungen.Update(waagen)
+                                                      End Sub)
+        Try
+            Programm.Ausfuehren(Sub() MyProject.Forms.Monitor.cbWerkstueck.SelectedItem = "Rad")
+            Schicht_starten(1)
+            Impulse(7, 1)
+            Assert.True(Warten_bis(Function() Lesen(Function() Application.OpenForms.OfType(Of Info_Waage)().Any()), 20), "keine Info")
+            Assert.Equal("Daten können von der Waage nicht empfangen werden!", Lesen(Function() MyProject.Forms.Info_Waage.lblInfo.Text))
+        Finally
+            Monitor_schliessen()
+            Dim rest = einstellungen.GetData()
+            For Each zeile As DataRow In rest.Select("TeamName = '" & team & "'")
+                zeile.Delete()
+            Next
+            einstellungen.Update(rest)
+            stumm.Stop()
+        End Try
+    End Sub
+
     ' Writes a note through the monitor's note button: 0 plain, 1 for the next shift, 2 push.
     Private Shared Sub Notiz_schreiben(text As String, art As Integer)
         Programm.Ausfuehren(Sub()
