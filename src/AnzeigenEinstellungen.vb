@@ -36,12 +36,14 @@ Public Class AnzeigenEinstellungen
             ' The first reporting row's Beschreibung decides the column headers below; it is
             ' written from btnReport.Text on close.
             sAuswertung = NG_ReportingTableAdapter.GetData.Rows(0)("Beschreibung").ToString
+            ' Mono's grid doesn't show rows filled into its bound table during Load, and while the
+            ' Fill clears that table it starts an empty new row that the Update on close would
+            ' insert: the grid is unbound during the Fill and bound anew.
+            dgvReporting.DataSource = Nothing
             For Each row As Tuning_DatenbankDataSet.NG_EinstellungenRow In NG_EinstellungenTableAdapter.GetData
                 dgvcbTeam.Items.Add(row("TeamName").ToString)
                 NG_ReportingTableAdapter.Fill(Tuning_DatenbankDataSet.NG_Reporting)
             Next
-            ' Mono's grid doesn't show rows filled into its bound table during Load: bound anew.
-            dgvReporting.DataSource = Nothing
             dgvReporting.DataSource = NG_ReportingBindingSource
             If sAuswertung = "Report DALDARO" Then
                 dgvZiel1.HeaderText = "OEE[%]"
@@ -73,6 +75,9 @@ Public Class AnzeigenEinstellungen
         If dgvReporting.Visible = True Then
             ' Grid edits are saved first, then a row is inserted only if the table is empty, so
             ' UpdateBeschreibung always has a row to change.
+            ' Mono's grid doesn't end the edit of its current row when it loses focus, so the Update
+            ' would skip that row: ended here, as Windows does on leaving the grid.
+            NG_ReportingBindingSource.EndEdit()
             NG_ReportingTableAdapter.Update(Tuning_DatenbankDataSet.NG_Reporting)
             If NG_ReportingTableAdapter.GetData.Rows.Count = 0 Then
                 NG_ReportingTableAdapter.Insert(Auswertungen.btnReport.Text, "", 0, 0, 0, 0, 0, 1, "01.01.2000")

@@ -156,6 +156,9 @@ Public Class Gruppen
 
         ' This is reached only when every row passed the check. All pending grid changes are then
         ' written in one call.
+        ' Mono's grid doesn't end the edit of its current row when it loses focus, so the Update
+        ' would skip that row: ended here, as Windows does on leaving the grid.
+        NG_GruppeZuweisenBindingSource.EndEdit()
         NG_GruppeZuweisen.Update(Me.Tuning_DatenbankDataSet.NG_GruppeZuweisen)
 
         MsgBox("Änderungen der zugewiesenen Gruppen wurden gespeichert!", , "Info")

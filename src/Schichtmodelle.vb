@@ -221,6 +221,9 @@ Public Class Schichtmodelle
 
     Private Sub btnTeamspeichern_Click(sender As Object, e As EventArgs) Handles btnTeamspeichern.Click
         ' Writes only the team assignment rows edited in the grid.
+        ' Mono's grid doesn't end the edit of its current row when it loses focus, so the Update
+        ' would skip that row: ended here, as Windows does on leaving the grid.
+        NG_SchichtmodZuweisungBindingSource.EndEdit()
         NG_SchichtmodZuweisung.Update(Tuning_DatenbankDataSet.NG_SchichtmodZuweisung)
         MsgBox("Änderungen der zugewiesenen Schichtmodelle wurden gespeichert!", , "Info")
     End Sub

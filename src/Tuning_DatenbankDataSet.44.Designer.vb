@@ -1440,7 +1440,8 @@ Namespace Tuning_DatenbankDataSetTableAdapters
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT [TaktSchnitt] FROM [NG_Werkstueckdaten] WHERE ([IDNummer] = @IDNummer)"
+            Me._commandCollection(1).CommandText = "SELECT ISNULL(w.[TaktSchnitt], e.[TaktSchnitt]) FROM [NG_Werkstueckdaten] w INNER JOIN [NG_Einstellungen] e ON e.[TeamName] = w.[TeamName]"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _
+                "WHERE (w.[IDNummer] = @IDNummer)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IDNummer", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "IDNummer", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()

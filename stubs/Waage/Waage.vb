@@ -49,11 +49,17 @@ Module Waage
         End Try
     End Sub
 
+    Private Letzte As String = "0;1"
+
     Private Function Antwort() As String
         Dim gewicht As String = "0"
         Dim status As String = "1"
         If File.Exists(Datei) Then
-            Dim teile() As String = File.ReadAllText(Datei).Trim().Split(";"c)
+            ' A file caught while it is being rewritten is empty: the last reading stands.
+            Dim inhalt As String = File.ReadAllText(Datei).Trim()
+            If inhalt = "" Then inhalt = Letzte
+            Letzte = inhalt
+            Dim teile() As String = inhalt.Split(";"c)
             gewicht = teile(0).Trim()
             If teile.Length > 1 Then status = teile(1).Trim()
         End If

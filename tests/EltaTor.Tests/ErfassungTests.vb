@@ -215,7 +215,7 @@ Public Class ErfassungTests
     ' the time since the last plan signal as a stop without pieces, as the shift end does.
     <Fact>
     Public Sub Beenden_im_Planzeitmodus_bucht_Stillstand()
-        Const team As String = "Erfassung Planzeit Ende"
+        Const team As String = "Erfassung Modus 6"
         Dim liste As New NG_MitarbeiterlisteTableAdapter()
         liste.Insert("Erfassung Berta", team)
         Dim berta As Integer = CInt(liste.GetData().Select("MAName = 'Erfassung Berta'")(0)("IDNummer"))

@@ -527,14 +527,14 @@ Public Class MonitorTests
     <Fact>
     Public Sub Werkstueck_waehlen()
         Const team As String = "Mon-J15"
-        Dim anlegen = Sub(name As String)
-                          Call New NG_WerkstueckdatenTableAdapter().InsertWerkstueck(team, name, 30D, 2D)
-                          Call New NG_WerkstueckdatenTaktSchnittTableAdapter().UpdateTaktSchnitt(15D, team, name)
-                      End Sub
-        Oeffnen(team, Sub() anlegen("Mon-Teil-A"))
+        Oeffnen(team, Sub()
+                          Call New NG_WerkstueckdatenTableAdapter().InsertWerkstueck(team, "Mon-Teil-A", 30D, 2D)
+                          Call New NG_WerkstueckdatenTaktSchnittTableAdapter().UpdateTaktSchnitt(15D, team, "Mon-Teil-A")
+                      End Sub)
         Try
             Assert.Contains("Mon-Teil-A", Lesen(Function() M.cbWerkstueck.Items.Cast(Of Object).Select(Function(i) i.ToString()).ToList()))
-            anlegen("Mon-Teil-B")
+            ' Without a cycle time per piece of its own, as the Excel import adds workpieces.
+            Call New NG_WerkstueckdatenTableAdapter().InsertWerkstueck(team, "Mon-Teil-B", 30D, 2D)
             Ereignis(Function() M.cbWerkstueck, "OnDropDown", EventArgs.Empty)
             Programm.Ausfuehren(Sub() M.cbWerkstueck.SelectedItem = "Mon-Teil-B")
             Assert.Equal("Mon-Teil-B", Lesen(Function() M.cbWerkstueck.Text))

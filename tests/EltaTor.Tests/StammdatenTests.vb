@@ -274,7 +274,6 @@ Public Class StammdatenTests
                                 f.cbGruppe.Text = g
                                 f.btnspeichern.PerformClick()
                                 Gruppenzeile(f.dgvGruppen, t).Cells(2).Value = g
-                                f.dgvGruppen.EndEdit()
                                 f.btnTeamspeichern.PerformClick()
                                 inListe = MyProject.Forms.Einstellungen.cbGruppe1.Items.Contains(g)
                             End Sub)
@@ -349,7 +348,6 @@ Public Class StammdatenTests
                                 f.btnspeichern.PerformClick()
                                 Dim z = f.dgvSchichtmod.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = t)
                                 z.Cells(2).Value = m
-                                f.dgvSchichtmod.EndEdit()
                                 f.btnTeamspeichern.PerformClick()
                             End Sub)
         Assert.True(Hat("Schichtmodell gespeichert!"))
