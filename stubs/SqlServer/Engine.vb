@@ -187,8 +187,6 @@ Public Class Session
     Private ReadOnly conn As SqliteConnection
     Private vars As Dictionary(Of String, ParamValue)
     Private sink As IResultSink
-    Public NoCount As Boolean
-    Public FmtOnly As Boolean ' SET FMTONLY ON (SchemaOnly readers): metadata only, nothing is changed
     Public InTran As Boolean
     Private tranId As Long
     Private Shared tranCounter As Long
@@ -216,11 +214,9 @@ Public Class Session
         End SyncLock
     End Sub
 
-    ' sp_reset_connection: settings back to the defaults, an open transaction is rolled back.
+    ' sp_reset_connection: an open transaction is rolled back.
     Public Sub Reset(rollback As Boolean)
         SyncLock Engine.Gate
-            NoCount = False
-            FmtOnly = False
             If rollback AndAlso InTran Then
                 Try
                     Engine.Exec(conn, "ROLLBACK")
@@ -285,20 +281,8 @@ Public Class Session
         Return Convert.ToInt64(r.Item2(0)(0)) = 1
     End Function
 
-    Private Function EvalScalar(expr As List(Of Tok)) As ParamValue
-        Dim toks As New List(Of Tok) From {New Tok(TokKind.Word, "SELECT")}
-        toks.AddRange(expr)
-        Dim r = Query(toks)
-        Dim pv As New ParamValue With {.Value = DBNull.Value}
-        If r IsNot Nothing AndAlso r.Item1.Count > 0 Then
-            pv.Type = r.Item1(0).Type
-            If r.Item2.Count > 0 Then pv.Value = r.Item2(0)(0)
-        End If
-        Return pv
-    End Function
-
     Private Sub Done(count As Long, hasCount As Boolean, cmd As UShort)
-        sink.Done(count, hasCount AndAlso Not NoCount, cmd)
+        sink.Done(count, hasCount, cmd)
     End Sub
 
     Private Sub ExecSimple(toks As List(Of Tok))
@@ -307,12 +291,6 @@ Public Class Session
         Dim w1 = If(toks.Count > 1, toks(1).Up, "")
         Dim w2 = If(toks.Count > 2, toks(2).Up, "")
         Select Case w0
-            Case "SET"
-                ExecSet(toks)
-                Return
-            Case "DECLARE"
-                ExecDeclare(toks)
-                Return
             Case "USE", "PRINT", "CHECKPOINT", "DBCC", "GRANT", "DENY", "REVOKE", "GO", "RETURN"
                 Done(0, False, 0)
                 Return
@@ -324,12 +302,6 @@ Public Class Session
                 RollbackTran() : Done(0, False, 0) : Return
             Case "SAVE"
                 Done(0, False, 0) : Return
-            Case "RAISERROR", "THROW"
-                Dim msg = "Error raised by the batch."
-                For Each t In toks
-                    If t.Kind = TokKind.Str Then msg = t.Text : Exit For
-                Next
-                Throw New TsqlException(50000, msg)
             Case "EXEC", "EXECUTE"
                 Throw New TsqlException(2812, "Could not find stored procedure '" & If(toks.Count > 1, toks(1).Text, "") & "' (stored procedures are not supported by this SQL Server stand-in).")
             Case "CREATE"
@@ -404,13 +376,8 @@ Public Class Session
             toks.RemoveRange(1, k)
             If w0 = "DELETE" AndAlso Not toks(1).IsWord("FROM") Then toks.Insert(1, New Tok(TokKind.Word, "FROM"))
         End If
-        If FmtOnly AndAlso cmdCode <> CmdSelect Then
-            Done(0, False, cmdCode)
-            Return
-        End If
         Dim r = Query(toks)
         If r IsNot Nothing Then
-            If FmtOnly Then r.Item2.Clear()
             sink.ResultSet(r.Item1, r.Item2)
             Done(r.Item2.Count, True, CmdSelect)
         Else
@@ -611,71 +578,8 @@ Public Class Session
     End Function
 
     ' ---------------------------------------------------------------------------------------------
-    ' SET, DECLARE, transactions
+    ' Transactions
     ' ---------------------------------------------------------------------------------------------
-
-    Private Sub ExecSet(toks As List(Of Tok))
-        If toks.Count >= 3 AndAlso toks(1).Kind = TokKind.Param Then
-            Dim name = toks(1).Text
-            Dim pv As ParamValue = Nothing
-            If Not vars.TryGetValue(name, pv) Then Throw New TsqlException(137, "Must declare the scalar variable ""@" & name & """.")
-            Dim op = toks(2).Text
-            Dim expr = toks.GetRange(3, toks.Count - 3)
-            If op <> "=" Then
-                ' SET @x += expr
-                Dim e As New List(Of Tok) From {toks(1), New Tok(TokKind.Op, op.Substring(0, 1)), New Tok(TokKind.Op, "(")}
-                e.AddRange(expr)
-                e.Add(New Tok(TokKind.Op, ")"))
-                expr = e
-            End If
-            Dim v = EvalScalar(expr)
-            pv.Value = If(pv.Type IsNot Nothing, Values.ToClr(Values.ToSqlite(v.Value, v.Type), pv.Type), v.Value)
-            Done(0, False, 0)
-            Return
-        End If
-        If toks.Count >= 3 AndAlso toks(1).IsWord("NOCOUNT") Then NoCount = toks(2).IsWord("ON")
-        If toks.Count >= 3 AndAlso toks(1).IsWord("FMTONLY") Then FmtOnly = toks(2).IsWord("ON")
-        Done(0, False, 0)
-    End Sub
-
-    Private Sub ExecDeclare(toks As List(Of Tok))
-        ' DECLARE @a int [= expr], @b nvarchar(50) ...
-        Dim parts As New List(Of List(Of Tok))
-        Dim cur As New List(Of Tok)
-        Dim depth = 0
-        For i = 1 To toks.Count - 1
-            Dim t = toks(i)
-            If t.IsOp("(") Then depth += 1
-            If t.IsOp(")") Then depth -= 1
-            If depth = 0 AndAlso t.IsOp(",") Then parts.Add(cur) : cur = New List(Of Tok) : Continue For
-            cur.Add(t)
-        Next
-        parts.Add(cur)
-        For Each p In parts
-            If p.Count < 2 OrElse p(0).Kind <> TokKind.Param Then Throw New TsqlException(102, "Incorrect syntax near 'DECLARE'.")
-            Dim k = 1
-            If p(k).IsWord("AS") Then k += 1
-            Dim eq = p.FindIndex(Function(x) x.IsOp("="))
-            Dim typeToks = p.GetRange(k, If(eq < 0, p.Count, eq) - k)
-            Dim typeText = String.Join(" ", typeToks.Select(Function(x) x.Render()))
-            Dim t = SqlType.Parse(typeText.Replace(" ( ", "(").Replace(" )", ")").Replace(" , ", ","))
-            If t Is Nothing Then
-                Dim sb As New StringBuilder()
-                For Each x In typeToks
-                    sb.Append(x.Text)
-                Next
-                t = SqlType.Parse(sb.ToString())
-            End If
-            If t Is Nothing Then Throw New TsqlException(2715, "Column, parameter, or variable: cannot find data type " & typeText & ".")
-            Dim pv As New ParamValue With {.Name = p(0).Text, .Type = t, .Value = DBNull.Value}
-            vars(p(0).Text) = pv
-            If eq >= 0 Then
-                Dim v = EvalScalar(p.GetRange(eq + 1, p.Count - eq - 1))
-                pv.Value = Values.ToClr(Values.ToSqlite(v.Value, v.Type), t)
-            End If
-        Next
-        Done(0, False, 0)
-    End Sub
 
     Public Function BeginTran() As Long
         If Not InTran Then

@@ -46,7 +46,7 @@ Public Module TsqlFunctions
     End Function
 
     ' CAST / CONVERT into the stored form of the target type.
-    Public Function CastValue(v As Object, typeText As String, style As Object) As Object
+    Public Function CastValue(v As Object, typeText As String) As Object
         If IsNull(v) Then Return DBNull.Value
         Dim t = SqlType.Parse(typeText)
         If t Is Nothing Then Throw New TsqlException(243, "Type " & typeText & " is not a defined system type.")
@@ -101,13 +101,7 @@ Public Module TsqlFunctions
             Case SqlKind.Float, SqlKind.Real
                 Return Num(v)
             Case SqlKind.NVarChar
-                Dim s As String
-                Dim st = If(IsNull(style), -1, CInt(Num(style)))
-                If st >= 0 AndAlso Not (TypeOf v Is Long OrElse TypeOf v Is Double) Then
-                    s = FormatStyled(v, st)
-                Else
-                    s = ToText(v)
-                End If
+                Dim s As String = ToText(v)
                 If t.Length > 0 AndAlso s.Length > t.Length Then s = s.Substring(0, t.Length)
                 Return s
             Case SqlKind.VarBinary
@@ -115,27 +109,6 @@ Public Module TsqlFunctions
                 Return Encoding.Unicode.GetBytes(ToText(v))
         End Select
         Return v
-    End Function
-
-    Private Function FormatStyled(v As Object, style As Integer) As String
-        Dim d As DateTime, hasDate As Boolean
-        If Not DateText.TryParse(v, d, hasDate) Then Return ToText(v)
-        Select Case style
-            Case 104, 4 : Return d.ToString(If(style = 4, "dd.MM.yy", "dd.MM.yyyy"), Inv)
-            Case 103, 3 : Return d.ToString(If(style = 3, "dd/MM/yy", "dd/MM/yyyy"), Inv)
-            Case 101, 1 : Return d.ToString(If(style = 1, "MM/dd/yy", "MM/dd/yyyy"), Inv)
-            Case 102, 2 : Return d.ToString(If(style = 2, "yy.MM.dd", "yyyy.MM.dd"), Inv)
-            Case 112, 12 : Return d.ToString(If(style = 12, "yyMMdd", "yyyyMMdd"), Inv)
-            Case 108, 8, 24 : Return d.ToString("HH:mm:ss", Inv)
-            Case 114, 14 : Return d.ToString("HH:mm:ss:fff", Inv)
-            Case 120, 20 : Return d.ToString("yyyy-MM-dd HH:mm:ss", Inv)
-            Case 121, 21, 25 : Return d.ToString("yyyy-MM-dd HH:mm:ss.fff", Inv)
-            Case 126, 127 : Return d.ToString("yyyy-MM-ddTHH:mm:ss.fff", Inv)
-            Case 23 : Return d.ToString("yyyy-MM-dd", Inv)
-            Case 105, 5 : Return d.ToString(If(style = 5, "dd-MM-yy", "dd-MM-yyyy"), Inv)
-            Case 110, 10 : Return d.ToString(If(style = 10, "MM-dd-yy", "MM-dd-yyyy"), Inv)
-        End Select
-        Return ToText(v)
     End Function
 
     Public Function DateAdd(part As String, n As Object, v As Object) As Object
@@ -166,31 +139,6 @@ Public Module TsqlFunctions
         Return FormatDateTime(r)
     End Function
 
-    Private Function FloorDiv(a As Long, b As Long) As Long
-        Return CLng(Math.Floor(a / CDbl(b)))
-    End Function
-
-    Public Function DateDiff(part As String, a As Object, b As Object) As Object
-        If IsNull(a) OrElse IsNull(b) Then Return DBNull.Value
-        Dim d1 = ParseOrThrow(a, "datetime"), d2 = ParseOrThrow(b, "datetime")
-        Select Case Translator.NormalizeDatePart(part)
-            Case "year" : Return CLng(d2.Year - d1.Year)
-            Case "quarter" : Return CLng((d2.Year * 4 + (d2.Month - 1) \ 3) - (d1.Year * 4 + (d1.Month - 1) \ 3))
-            Case "month" : Return CLng((d2.Year * 12 + d2.Month) - (d1.Year * 12 + d1.Month))
-            Case "day", "dayofyear", "weekday" : Return CLng((d2.Date - d1.Date).TotalDays)
-            Case "week", "iso_week"
-                Dim sunday As New DateTime(1899, 12, 31)
-                Return FloorDiv(CLng((d2.Date - sunday).TotalDays), 7) - FloorDiv(CLng((d1.Date - sunday).TotalDays), 7)
-            Case "hour" : Return d2.Ticks \ TimeSpan.TicksPerHour - d1.Ticks \ TimeSpan.TicksPerHour
-            Case "minute" : Return d2.Ticks \ TimeSpan.TicksPerMinute - d1.Ticks \ TimeSpan.TicksPerMinute
-            Case "second" : Return d2.Ticks \ TimeSpan.TicksPerSecond - d1.Ticks \ TimeSpan.TicksPerSecond
-            Case "millisecond" : Return d2.Ticks \ TimeSpan.TicksPerMillisecond - d1.Ticks \ TimeSpan.TicksPerMillisecond
-            Case "microsecond" : Return d2.Ticks \ 10 - d1.Ticks \ 10
-            Case "nanosecond" : Return (d2.Ticks - d1.Ticks) * 100
-        End Select
-        Throw New TsqlException(9810, "The datepart " & part & " is not supported by date function datediff.")
-    End Function
-
     Public Function DatePart(part As String, v As Object) As Object
         If IsNull(v) Then Return DBNull.Value
         Dim d = ParseOrThrow(v, "datetime")
@@ -215,16 +163,6 @@ Public Module TsqlFunctions
         End Select
         Throw New TsqlException(9810, "The datepart " & part & " is not supported by date function datepart.")
     End Function
-
-    Public Function DateName(part As String, v As Object) As Object
-        If IsNull(v) Then Return DBNull.Value
-        Dim d = ParseOrThrow(v, "datetime")
-        Select Case Translator.NormalizeDatePart(part)
-            Case "month" : Return d.ToString("MMMM", Inv)
-            Case "weekday" : Return d.ToString("dddd", Inv)
-        End Select
-        Return Convert.ToString(DatePart(part, v), Inv)
-    End Function
 End Module
 
 ' Base of the T-SQL functions: an exception never crosses into SQLite's native code.
@@ -244,31 +182,11 @@ Public Class FnGetDate
     End Function
 End Class
 
-<SqliteFunction(Name:="tsql_getutcdate", Arguments:=0, FuncType:=FunctionType.Scalar)>
-Public Class FnGetUtcDate
-    Inherits TsqlFn
-    Protected Overrides Function Exec(args As Object()) As Object
-        Return FormatDateTime(RoundDatetime(DateTime.UtcNow))
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsql_cast", Arguments:=-1, FuncType:=FunctionType.Scalar)>
+<SqliteFunction(Name:="tsql_cast", Arguments:=2, FuncType:=FunctionType.Scalar)>
 Public Class FnCast
     Inherits TsqlFn
     Protected Overrides Function Exec(args As Object()) As Object
-        Return FunctionCall.Run(Function() CastValue(args(0), CStr(args(1)), If(args.Length > 2, args(2), Nothing)))
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsql_trycast", Arguments:=-1, FuncType:=FunctionType.Scalar)>
-Public Class FnTryCast
-    Inherits TsqlFn
-    Protected Overrides Function Exec(args As Object()) As Object
-        Try
-            Return CastValue(args(0), CStr(args(1)), If(args.Length > 2, args(2), Nothing))
-        Catch ex As Exception
-            Return DBNull.Value
-        End Try
+        Return FunctionCall.Run(Function() CastValue(args(0), CStr(args(1))))
     End Function
 End Class
 
@@ -280,175 +198,11 @@ Public Class FnDateAdd
     End Function
 End Class
 
-<SqliteFunction(Name:="tsql_datediff", Arguments:=3, FuncType:=FunctionType.Scalar)>
-Public Class FnDateDiff
-    Inherits TsqlFn
-    Protected Overrides Function Exec(args As Object()) As Object
-        Return FunctionCall.Run(Function() DateDiff(CStr(args(0)), args(1), args(2)))
-    End Function
-End Class
-
 <SqliteFunction(Name:="tsql_datepart", Arguments:=2, FuncType:=FunctionType.Scalar)>
 Public Class FnDatePart
     Inherits TsqlFn
     Protected Overrides Function Exec(args As Object()) As Object
         Return FunctionCall.Run(Function() DatePart(CStr(args(0)), args(1)))
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsql_datename", Arguments:=2, FuncType:=FunctionType.Scalar)>
-Public Class FnDateName
-    Inherits TsqlFn
-    Protected Overrides Function Exec(args As Object()) As Object
-        Return FunctionCall.Run(Function() DateName(CStr(args(0)), args(1)))
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsql_len", Arguments:=1, FuncType:=FunctionType.Scalar)>
-Public Class FnLen
-    Inherits TsqlFn
-    Protected Overrides Function Exec(args As Object()) As Object
-        If IsNull(args(0)) Then Return DBNull.Value
-        Return CLng(ToText(args(0)).TrimEnd(" "c).Length)
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsql_left", Arguments:=2, FuncType:=FunctionType.Scalar)>
-Public Class FnLeft
-    Inherits TsqlFn
-    Protected Overrides Function Exec(args As Object()) As Object
-        If IsNull(args(0)) OrElse IsNull(args(1)) Then Return DBNull.Value
-        Dim s = ToText(args(0))
-        Dim n = Math.Max(0, CInt(Convert.ToInt64(args(1))))
-        Return If(n >= s.Length, s, s.Substring(0, n))
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsql_right", Arguments:=2, FuncType:=FunctionType.Scalar)>
-Public Class FnRight
-    Inherits TsqlFn
-    Protected Overrides Function Exec(args As Object()) As Object
-        If IsNull(args(0)) OrElse IsNull(args(1)) Then Return DBNull.Value
-        Dim s = ToText(args(0))
-        Dim n = Math.Max(0, CInt(Convert.ToInt64(args(1))))
-        Return If(n >= s.Length, s, s.Substring(s.Length - n))
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsql_charindex", Arguments:=-1, FuncType:=FunctionType.Scalar)>
-Public Class FnCharIndex
-    Inherits TsqlFn
-    Protected Overrides Function Exec(args As Object()) As Object
-        If IsNull(args(0)) OrElse IsNull(args(1)) Then Return DBNull.Value
-        Dim start = If(args.Length > 2 AndAlso Not IsNull(args(2)), Math.Max(1, CInt(Convert.ToInt64(args(2)))), 1)
-        Dim hay = ToText(args(1))
-        If start > hay.Length Then Return 0L
-        Return CLng(hay.IndexOf(ToText(args(0)), start - 1, StringComparison.OrdinalIgnoreCase) + 1)
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsql_floor", Arguments:=1, FuncType:=FunctionType.Scalar)>
-Public Class FnFloor
-    Inherits TsqlFn
-    Protected Overrides Function Exec(args As Object()) As Object
-        If IsNull(args(0)) Then Return DBNull.Value
-        If TypeOf args(0) Is Long Then Return args(0)
-        Return Math.Floor(Convert.ToDouble(args(0), Inv))
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsql_ceiling", Arguments:=1, FuncType:=FunctionType.Scalar)>
-Public Class FnCeiling
-    Inherits TsqlFn
-    Protected Overrides Function Exec(args As Object()) As Object
-        If IsNull(args(0)) Then Return DBNull.Value
-        If TypeOf args(0) Is Long Then Return args(0)
-        Return Math.Ceiling(Convert.ToDouble(args(0), Inv))
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsql_power", Arguments:=2, FuncType:=FunctionType.Scalar)>
-Public Class FnPower
-    Inherits TsqlFn
-    Protected Overrides Function Exec(args As Object()) As Object
-        If IsNull(args(0)) OrElse IsNull(args(1)) Then Return DBNull.Value
-        Return Math.Pow(Convert.ToDouble(args(0), Inv), Convert.ToDouble(args(1), Inv))
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsql_square", Arguments:=1, FuncType:=FunctionType.Scalar)>
-Public Class FnSquare
-    Inherits TsqlFn
-    Protected Overrides Function Exec(args As Object()) As Object
-        If IsNull(args(0)) Then Return DBNull.Value
-        Dim d = Convert.ToDouble(args(0), Inv)
-        Return d * d
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsql_sqrt", Arguments:=1, FuncType:=FunctionType.Scalar)>
-Public Class FnSqrt
-    Inherits TsqlFn
-    Protected Overrides Function Exec(args As Object()) As Object
-        If IsNull(args(0)) Then Return DBNull.Value
-        Return Math.Sqrt(Convert.ToDouble(args(0), Inv))
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsql_space", Arguments:=1, FuncType:=FunctionType.Scalar)>
-Public Class FnSpace
-    Inherits TsqlFn
-    Protected Overrides Function Exec(args As Object()) As Object
-        If IsNull(args(0)) Then Return DBNull.Value
-        Return New String(" "c, Math.Max(0, CInt(Convert.ToInt64(args(0)))))
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsql_replicate", Arguments:=2, FuncType:=FunctionType.Scalar)>
-Public Class FnReplicate
-    Inherits TsqlFn
-    Protected Overrides Function Exec(args As Object()) As Object
-        If IsNull(args(0)) OrElse IsNull(args(1)) Then Return DBNull.Value
-        Dim sb As New StringBuilder()
-        For i = 1 To CInt(Convert.ToInt64(args(1)))
-            sb.Append(ToText(args(0)))
-        Next
-        Return sb.ToString()
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsql_str", Arguments:=-1, FuncType:=FunctionType.Scalar)>
-Public Class FnStr
-    Inherits TsqlFn
-    Protected Overrides Function Exec(args As Object()) As Object
-        If IsNull(args(0)) Then Return DBNull.Value
-        Dim len = If(args.Length > 1, CInt(Convert.ToInt64(args(1))), 10)
-        Dim dec = If(args.Length > 2, CInt(Convert.ToInt64(args(2))), 0)
-        Dim s = Math.Round(Convert.ToDouble(args(0), Inv), dec, MidpointRounding.AwayFromZero).ToString("F" & dec, Inv)
-        If s.Length > len Then Return New String("*"c, len)
-        Return s.PadLeft(len)
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsql_eomonth", Arguments:=-1, FuncType:=FunctionType.Scalar)>
-Public Class FnEomonth
-    Inherits TsqlFn
-    Protected Overrides Function Exec(args As Object()) As Object
-        If IsNull(args(0)) Then Return DBNull.Value
-        Return FunctionCall.Run(Function()
-                                    Dim d = ParseOrThrow(args(0), "date")
-                                    If args.Length > 1 AndAlso Not IsNull(args(1)) Then d = d.AddMonths(CInt(Convert.ToInt64(args(1))))
-                                    Return FormatDate(New DateTime(d.Year, d.Month, DateTime.DaysInMonth(d.Year, d.Month)))
-                                End Function)
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsql_datefromparts", Arguments:=3, FuncType:=FunctionType.Scalar)>
-Public Class FnDateFromParts
-    Inherits TsqlFn
-    Protected Overrides Function Exec(args As Object()) As Object
-        If IsNull(args(0)) OrElse IsNull(args(1)) OrElse IsNull(args(2)) Then Return DBNull.Value
-        Return FormatDate(New DateTime(CInt(Convert.ToInt64(args(0))), CInt(Convert.ToInt64(args(1))), CInt(Convert.ToInt64(args(2)))))
     End Function
 End Class
 

@@ -30,19 +30,6 @@ Public Class Catalog
         If name IsNot Nothing AndAlso Tables.TryGetValue(name, t) Then Return t
         Return Nothing
     End Function
-
-    ' True when every table that has a column of this name declares it as a string.
-    Public Function IsStringColumn(col As String) As Boolean
-        Dim found = False
-        For Each t In Tables.Values
-            Dim c = t.Find(col)
-            If c IsNot Nothing Then
-                If c.Type Is Nothing OrElse c.Type.Kind <> SqlKind.NVarChar Then Return False
-                found = True
-            End If
-        Next
-        Return found
-    End Function
 End Class
 
 ' Names and types of the columns of a SELECT, as far as they can be derived from the statement text.
@@ -85,16 +72,6 @@ Public Class Translator
         Throw New TsqlException(155, "'" & p & "' is not a recognized datepart option.")
     End Function
 
-    ' Object name from a (possibly qualified) name token sequence text like "[dbo].[X]".
-    Public Shared Function PlainName(s As String) As String
-        Dim toks = Tokenizer.Tokenize(s)
-        Dim last As String = s
-        For Each t In toks
-            If t.IsName Then last = t.Text
-        Next
-        Return last
-    End Function
-
     ' ------------------------------------------------------------------------------------------
     ' Translation
     ' ------------------------------------------------------------------------------------------
@@ -124,15 +101,7 @@ Public Class Translator
                     i += 3 : Continue While
                 End If
             End If
-            If t.Kind = TokKind.SysVar Then
-                Select Case t.Text.ToUpperInvariant()
-                    Case "IDENTITY" : res.Add(Node.W("last_insert_rowid")) : res.Add(New Node(New List(Of Node)))
-                    Case "ROWCOUNT" : res.Add(Node.W("changes")) : res.Add(New Node(New List(Of Node)))
-                    Case Else : Throw New TsqlException(137, "Must declare the scalar variable ""@@" & t.Text & """.")
-                End Select
-                i += 1
-                Continue While
-            End If
+            If t.Kind = TokKind.SysVar Then Throw New TsqlException(137, "Must declare the scalar variable ""@@" & t.Text & """.")
             If t.Kind = TokKind.Word Then
                 Dim up = t.Up
                 If nxt IsNot Nothing AndAlso nxt.IsGroup Then
@@ -143,29 +112,6 @@ Public Class Translator
                         Continue While
                     End If
                 End If
-                Select Case up
-                    Case "CURRENT_TIMESTAMP"
-                        res.Add(Node.W("tsql_getdate")) : res.Add(New Node(New List(Of Node)))
-                        i += 1 : Continue While
-                    Case "COLLATE"
-                        res.Add(nd)
-                        If nxt IsNot Nothing AndAlso nxt.IsName Then
-                            Dim cs = nxt.T.Text.ToUpperInvariant()
-                            res.Add(Node.W(If(cs.Contains("_CS") OrElse cs.Contains("BIN"), "BINARY", "TSQLCI")))
-                            i += 2 : Continue While
-                        End If
-                    Case "WITH"
-                        ' table hints: WITH (NOLOCK) etc.
-                        If nxt IsNot Nothing AndAlso nxt.IsGroup AndAlso nxt.Kids.Count > 0 AndAlso nxt.Kids(0).IsWord("NOLOCK", "READUNCOMMITTED", "UPDLOCK", "ROWLOCK", "HOLDLOCK", "TABLOCK", "TABLOCKX", "READPAST", "XLOCK", "PAGLOCK", "NOWAIT", "INDEX", "SERIALIZABLE", "READCOMMITTED", "REPEATABLEREAD") Then
-                            i += 2 : Continue While
-                        End If
-                    Case "NOLOCK"
-                End Select
-            End If
-            If t.IsOp("+") AndAlso (LooksString(nodes, i - 1, True) OrElse LooksString(nodes, i + 1, False)) Then
-                res.Add(Node.O("||"))
-                i += 1
-                Continue While
             End If
             res.Add(nd)
             i += 1
@@ -174,75 +120,16 @@ Public Class Translator
         Return res
     End Function
 
-    ' Is the operand next to a "+" a string (then "+" is a concatenation)?
-    Private Function LooksString(nodes As List(Of Node), idx As Integer, before As Boolean) As Boolean
-        If idx < 0 OrElse idx >= nodes.Count Then Return False
-        Dim nd = nodes(idx)
-        If nd.IsGroup Then
-            If before AndAlso idx > 0 AndAlso nodes(idx - 1).T IsNot Nothing AndAlso nodes(idx - 1).T.Kind = TokKind.Word Then
-                Dim ft = FuncType(nodes(idx - 1).T.Up, nd.Kids, Nothing)
-                Return ft IsNot Nothing AndAlso ft.Kind = SqlKind.NVarChar
-            End If
-            Dim et = ExprType(nd.Kids, Nothing)
-            Return et IsNot Nothing AndAlso et.Kind = SqlKind.NVarChar
-        End If
-        Select Case nd.T.Kind
-            Case TokKind.Str : Return True
-            Case TokKind.Param
-                Dim pt As SqlType = Nothing
-                Return paramTypes.TryGetValue(nd.T.Text, pt) AndAlso pt IsNot Nothing AndAlso pt.Kind = SqlKind.NVarChar
-            Case TokKind.Word, TokKind.QIdent
-                If Not before AndAlso idx + 1 < nodes.Count AndAlso nodes(idx + 1).IsGroup AndAlso nd.T.Kind = TokKind.Word Then
-                    Dim ft = FuncType(nd.T.Up, nodes(idx + 1).Kids, Nothing)
-                    Return ft IsNot Nothing AndAlso ft.Kind = SqlKind.NVarChar
-                End If
-                If Not before AndAlso idx + 2 < nodes.Count AndAlso nodes(idx + 1).IsOp(".") AndAlso nodes(idx + 2).IsName Then
-                    Return cat.IsStringColumn(nodes(idx + 2).T.Text)
-                End If
-                Return cat.IsStringColumn(nd.T.Text)
-        End Select
-        Return False
-    End Function
-
     Private Shared Function Call1(name As String, args As List(Of Node)) As List(Of Node)
         Return New List(Of Node) From {Node.W(name), New Node(args)}
     End Function
 
     Private Function TranslateFunction(up As String, kids As List(Of Node)) As List(Of Node)
         Select Case up
-            Case "GETDATE", "SYSDATETIME", "SYSDATETIMEOFFSET" : Return Call1("tsql_getdate", New List(Of Node))
-            Case "GETUTCDATE", "SYSUTCDATETIME" : Return Call1("tsql_getutcdate", New List(Of Node))
+            Case "GETDATE" : Return Call1("tsql_getdate", New List(Of Node))
             Case "ISNULL" : Return Call1("ifnull", Translate(kids))
-            Case "LEN" : Return Call1("tsql_len", Translate(kids))
-            Case "DATALENGTH" : Return Call1("length", Translate(kids))
-            Case "SUBSTRING" : Return Call1("substr", Translate(kids))
-            Case "LEFT" : Return Call1("tsql_left", Translate(kids))
-            Case "RIGHT" : Return Call1("tsql_right", Translate(kids))
-            Case "CHARINDEX" : Return Call1("tsql_charindex", Translate(kids))
-            Case "FLOOR", "CEILING", "POWER", "SQUARE", "SQRT", "SPACE", "REPLICATE", "STR", "EOMONTH", "DATEFROMPARTS"
-                Return Call1("tsql_" & up.ToLowerInvariant(), Translate(kids))
-            Case "NEWID" : Return New List(Of Node) From {Node.W("lower"), New Node(New List(Of Node) From {Node.W("hex"), New Node(New List(Of Node) From {Node.W("randomblob"), New Node(New List(Of Node) From {New Node(New Tok(TokKind.Num, "16"))})})})}
             Case "SCOPE_IDENTITY" : Return Call1("last_insert_rowid", New List(Of Node))
-            Case "DB_NAME" : Return New List(Of Node) From {Node.S(DatabaseName)}
-            Case "SCHEMA_NAME" : Return New List(Of Node) From {Node.S("dbo")}
-            Case "USER_NAME", "SUSER_SNAME", "SUSER_NAME", "CURRENT_USER" : Return New List(Of Node) From {Node.S("dbo")}
-            Case "HOST_NAME", "APP_NAME" : Return New List(Of Node) From {Node.S("")}
-            Case "CONCAT"
-                Dim parts = SplitCommas(Translate(kids))
-                Dim res As New List(Of Node)
-                For Each p In parts
-                    If res.Count > 0 Then res.Add(Node.O("||"))
-                    res.Add(Node.W("ifnull"))
-                    Dim a = New List(Of Node)(p)
-                    a.Add(Node.O(",")) : a.Add(Node.S(""))
-                    res.Add(New Node(a))
-                Next
-                Return New List(Of Node) From {New Node(res)}
-            Case "YEAR", "MONTH", "DAY"
-                Dim args = New List(Of Node) From {Node.S(up.ToLowerInvariant()), Node.O(",")}
-                args.AddRange(Translate(kids))
-                Return Call1("tsql_datepart", args)
-            Case "DATEADD", "DATEDIFF", "DATEDIFF_BIG", "DATEPART", "DATENAME"
+            Case "DATEADD", "DATEPART"
                 Dim parts = SplitCommas(kids)
                 If parts.Count < 2 OrElse parts(0).Count <> 1 OrElse Not (parts(0)(0).IsName OrElse parts(0)(0).T.Kind = TokKind.Str) Then
                     Throw New TsqlException(174, "The " & up.ToLowerInvariant() & " function requires a datepart and further arguments.")
@@ -252,9 +139,8 @@ Public Class Translator
                     args.Add(Node.O(","))
                     args.AddRange(Translate(parts(k)))
                 Next
-                Dim fname = "tsql_" & If(up = "DATEDIFF_BIG", "datediff", up.ToLowerInvariant())
-                Return Call1(fname, args)
-            Case "CAST", "TRY_CAST"
+                Return Call1("tsql_" & up.ToLowerInvariant(), args)
+            Case "CAST"
                 Dim asIdx = -1
                 For k = kids.Count - 1 To 0 Step -1
                     If kids(k).IsWord("AS") Then asIdx = k : Exit For
@@ -264,33 +150,7 @@ Public Class Translator
                 If SqlType.Parse(typeText) Is Nothing Then Throw New TsqlException(243, "Type " & typeText & " is not a defined system type.")
                 Dim args = Translate(kids.GetRange(0, asIdx))
                 args.Add(Node.O(",")) : args.Add(Node.S(typeText))
-                Return Call1(If(up = "CAST", "tsql_cast", "tsql_trycast"), args)
-            Case "CONVERT", "TRY_CONVERT"
-                Dim parts = SplitCommas(kids)
-                If parts.Count < 2 Then Throw New TsqlException(102, "Incorrect syntax near 'CONVERT'.")
-                Dim typeText = Tree.Render(parts(0))
-                If SqlType.Parse(typeText) Is Nothing Then Throw New TsqlException(243, "Type " & typeText & " is not a defined system type.")
-                Dim args = Translate(parts(1))
-                args.Add(Node.O(",")) : args.Add(Node.S(typeText))
-                If parts.Count > 2 Then args.Add(Node.O(",")) : args.AddRange(Translate(parts(2)))
-                Return Call1(If(up = "CONVERT", "tsql_cast", "tsql_trycast"), args)
-            Case "OBJECT_ID"
-                Dim parts = SplitCommas(kids)
-                Dim nameExpr As List(Of Node)
-                If parts(0).Count = 1 AndAlso parts(0)(0).T IsNot Nothing AndAlso parts(0)(0).T.Kind = TokKind.Str Then
-                    nameExpr = New List(Of Node) From {Node.S(PlainName(parts(0)(0).T.Text))}
-                Else
-                    nameExpr = Translate(parts(0))
-                End If
-                Dim q = Tokenizer.Tokenize("SELECT rowid FROM sqlite_master WHERE type IN ('table','view','index','trigger') AND name = x COLLATE NOCASE")
-                Dim qn = Tree.Build(q)
-                qn.RemoveAt(qn.Count - 3) ' the x placeholder
-                qn.InsertRange(qn.Count - 2, nameExpr)
-                Return New List(Of Node) From {New Node(qn)}
-            Case "IDENT_CURRENT"
-                Dim parts = SplitCommas(kids)
-                Dim nm = If(parts(0).Count = 1 AndAlso parts(0)(0).T IsNot Nothing AndAlso parts(0)(0).T.Kind = TokKind.Str, PlainName(parts(0)(0).T.Text), "")
-                Return New List(Of Node) From {New Node(Tree.Build(Tokenizer.Tokenize("SELECT seq FROM sqlite_sequence WHERE name = '" & nm.Replace("'", "''") & "' COLLATE NOCASE")))}
+                Return Call1("tsql_cast", args)
         End Select
         Return Nothing
     End Function
@@ -718,7 +578,6 @@ Public Class Translator
                       End Function
         Select Case fn
             Case "COUNT" : Return New SqlType(SqlKind.Int)
-            Case "COUNT_BIG" : Return New SqlType(SqlKind.BigInt)
             Case "SUM"
                 Dim t = argType(0)
                 If t Is Nothing Then Return Nothing
@@ -728,48 +587,21 @@ Public Class Translator
                     Case SqlKind.Real : Return New SqlType(SqlKind.Float)
                 End Select
                 Return t
-            Case "AVG"
-                Dim t = argType(0)
-                If t Is Nothing Then Return Nothing
-                Select Case t.Kind
-                    Case SqlKind.Bit, SqlKind.TinyInt, SqlKind.SmallInt, SqlKind.Int : Return New SqlType(SqlKind.Int)
-                    Case SqlKind.Decimal : Return SqlType.Dec(38, Math.Max(6, t.Scale))
-                    Case SqlKind.Real : Return New SqlType(SqlKind.Float)
-                End Select
-                Return t
-            Case "MIN", "MAX", "ABS", "ROUND", "FLOOR", "CEILING", "NULLIF", "SIGN"
+            Case "MIN", "MAX"
                 Return argType(0)
             Case "ISNULL"
                 Return If(argType(0), argType(1))
-            Case "COALESCE"
-                For k = 0 To parts.Count - 1
-                    Dim t = argType(k)
-                    If t IsNot Nothing Then Return t
-                Next
-                Return Nothing
-            Case "IIF" : Return If(argType(1), argType(2))
-            Case "GETDATE", "GETUTCDATE" : Return New SqlType(SqlKind.DateTime)
-            Case "SYSDATETIME", "SYSUTCDATETIME", "SYSDATETIMEOFFSET" : Return New SqlType(SqlKind.DateTime2)
+            Case "GETDATE" : Return New SqlType(SqlKind.DateTime)
             Case "DATEADD"
                 Dim t = argType(2)
                 If t Is Nothing OrElse Not t.IsTemporal Then Return New SqlType(SqlKind.DateTime)
                 Return t
-            Case "DATEDIFF", "DATEPART", "YEAR", "MONTH", "DAY", "LEN", "CHARINDEX", "DATALENGTH", "OBJECT_ID", "PATINDEX", "@@ROWCOUNT"
-                Return New SqlType(SqlKind.Int)
-            Case "DATEDIFF_BIG" : Return New SqlType(SqlKind.BigInt)
-            Case "DATENAME", "LEFT", "RIGHT", "SUBSTRING", "UPPER", "LOWER", "LTRIM", "RTRIM", "TRIM", "REPLACE", "CONCAT", "STR",
-                 "FORMAT", "SPACE", "REPLICATE", "NEWID", "DB_NAME", "SCHEMA_NAME", "USER_NAME", "SUSER_SNAME", "HOST_NAME", "APP_NAME", "REVERSE", "STUFF", "QUOTENAME"
-                Return SqlType.Str(-1)
-            Case "SCOPE_IDENTITY", "IDENT_CURRENT" : Return SqlType.Dec(38, 0)
-            Case "EOMONTH", "DATEFROMPARTS" : Return New SqlType(SqlKind.Date)
-            Case "POWER", "SQUARE", "SQRT", "EXP", "LOG", "PI", "RAND" : Return New SqlType(SqlKind.Float)
-            Case "CAST", "TRY_CAST"
+            Case "DATEPART" : Return New SqlType(SqlKind.Int)
+            Case "SCOPE_IDENTITY" : Return SqlType.Dec(38, 0)
+            Case "CAST"
                 For k = args.Count - 1 To 0 Step -1
                     If args(k).IsWord("AS") Then Return SqlType.Parse(Tree.Render(args.GetRange(k + 1, args.Count - k - 1)))
                 Next
-                Return Nothing
-            Case "CONVERT", "TRY_CONVERT"
-                If parts.Count > 0 Then Return SqlType.Parse(Tree.Render(parts(0)))
                 Return Nothing
         End Select
         Return Nothing
