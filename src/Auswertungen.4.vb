@@ -3,12 +3,21 @@ Imports System.ComponentModel
 Partial Public Class Auswertungen
     Inherits System.Windows.Forms.Form
 
+    ' cbTeam.Enabled when printing starts: Mono disables the form, and so cbTeam, behind the
+    ' print preview while the pages are drawn.
+    Private cbTeamAktiv As Boolean
+
+    Private Sub AnzeigeDrucken_QueryPageSettings(sender As Object, e As Printing.QueryPageSettingsEventArgs) Handles AnzeigeDrucken.QueryPageSettings
+        Vorschauseite_einrichten(sender, e)
+    End Sub
+
     ''' <summary>
     ''' Prints one page per call and keeps its progress in fields. Printed rows are removed from
     ''' their grid or table, so each later call continues where the previous page stopped. Each
     ''' branch that overflows sets HasMorePages and exits at once.
     ''' </summary>
     Private Sub AnzeigeDrucken_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles AnzeigeDrucken.PrintPage
+        Druckseite_einrichten(sender, e)
         Dim Text1 As String
         Dim Text2 As String
         Dim NGFont As New Font("Arial", 14, FontStyle.Bold)
@@ -45,6 +54,7 @@ Partial Public Class Auswertungen
 
             plAuswertung.DrawToBitmap(bmp, rect)
             e.Graphics.DrawImage(bmp, position, rect, GraphicsUnit.Pixel)
+            Kinder_zeichnen(plAuswertung, e.Graphics, position)
 
             plAuswertung.Height = PanelHoehe
             plAuswertung.AutoScroll = True
@@ -60,7 +70,7 @@ Partial Public Class Auswertungen
 
             If Seitenanzahl = 1 Then
                 PosDruckZeile += 25
-                If cbTeam.Enabled Then
+                If cbTeamAktiv Then
                     Text1 = My.Resources.ProjektStrings.NGAuswertungTeamStr + ": " + cbTeam.Text
                 Else
                     Text1 = My.Resources.ProjektStrings.NGAuswertungGruppeStr + ": " + cbGruppe.Text
@@ -192,7 +202,7 @@ Partial Public Class Auswertungen
 
                     ' In group mode, with cbTeam disabled, each team is printed in turn under its
                     ' name in red. The name is also repeated at the top of a continuation page.
-                    If cbTeam.Enabled = False Then
+                    If cbTeamAktiv = False Then
                         ' Not at the top of a page (below its column headings, at 100), where a
                         ' break would start the same page again without end.
                         If PosDruckZeile > 100 And PosDruckZeile > AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height - 100 Then
@@ -371,7 +381,7 @@ Partial Public Class Auswertungen
                 ' not fit under the page-1 header.
                 If Seitenanzahl = 2 Then
                     PosDruckZeile += 25
-                    If cbTeam.Enabled Then
+                    If cbTeamAktiv Then
                         Text1 = My.Resources.ProjektStrings.NGAuswertungTeamStr + ": " + cbTeam.Text
                     Else
                         Text1 = My.Resources.ProjektStrings.NGAuswertungGruppeStr + ": " + cbGruppe.Text

@@ -29,6 +29,9 @@ Partial Public Class Auswertungen
         ' Reset to portrait first because DefaultPageSettings keeps its value between prints.
         AnzeigeDrucken.DefaultPageSettings.Landscape = False
         If rbTakte.Checked Or plAuswertung.Width = 1800 Then AnzeigeDrucken.DefaultPageSettings.Landscape = True
+        cbTeamAktiv = cbTeam.Enabled
+        ' Mono's print preview leaves its own controller on the document.
+        AnzeigeDrucken.PrintController = New Printing.StandardPrintController
         ' Printing only starts when the dialog is confirmed.
         If Druckereinstellungen.ShowDialog = DialogResult.OK Then AnzeigeDrucken.Print()
 

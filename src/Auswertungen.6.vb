@@ -157,6 +157,7 @@ Partial Public Class Auswertungen
         ' Mono's print dialog leaves its printer controller on the document, and the preview
         ' keeps such a controller and prints to the printer instead of showing the pages.
         AnzeigeDrucken.PrintController = New Printing.StandardPrintController
+        cbTeamAktiv = cbTeam.Enabled
         DruckVorschau.WindowState = FormWindowState.Maximized
         DruckVorschau.ShowDialog()
 

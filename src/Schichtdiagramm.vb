@@ -637,6 +637,7 @@ Public Class Schichtdiagramm
 
 
     Private Sub Anzeigedrucken_PrintPage(sender As Object, e As PrintPageEventArgs) Handles Anzeigedrucken.PrintPage
+        Druckseite_einrichten(sender, e)
         Dim ec As New Rectangle(0, 0, plganzesBild.Width, plganzesBild.Height)
         Dim ch As New Bitmap(plganzesBild.Width, plganzesBild.Height)
         ' Width and height of the printable area are swapped so that the panel image fills a
@@ -644,7 +645,12 @@ Public Class Schichtdiagramm
         Dim zc As New RectangleF(30, 50, Anzeigedrucken.DefaultPageSettings.PrintableArea.Height - 40, Anzeigedrucken.DefaultPageSettings.PrintableArea.Width - 60)
         plganzesBild.DrawToBitmap(ch, ec)
         e.Graphics.DrawImage(ch, zc, ec, GraphicsUnit.Pixel)
+        Kinder_zeichnen(plganzesBild, e.Graphics, zc)
 
+    End Sub
+
+    Private Sub Anzeigedrucken_QueryPageSettings(sender As Object, e As QueryPageSettingsEventArgs) Handles Anzeigedrucken.QueryPageSettings
+        Vorschauseite_einrichten(sender, e)
     End Sub
 
     Private Sub btnDruckvorschau_Click(sender As Object, e As EventArgs) Handles btnDruckvorschau.Click

@@ -454,72 +454,89 @@ Public Class AuswertungenTests
                End Function
     End Function
 
-    ' J34: printing on the default printer (the PDF printer) ends with a PDF in every view: the
-    ' stoppage list of the team and of its group, the stoppage chart and the cycle list. With
-    ' Mono's empty printable area a chart never fits a page and every row ends its page.
+    ' J34: printing on the default printer (the PDF printer) gives the evaluation as on screen, in
+    ' every view: the stoppage list of the team (title, key figures with their values, the list with
+    ' sum and count, all rows on one page), of its group (each team under its name), the stoppage
+    ' chart under its title, and the cycle list (all rows on one page).
     <Fact>
     Public Sub Drucken_erzeugt_ein_PDF()
         Dim gruppe As String = "AWD-" & Guid.NewGuid().ToString("N").Substring(0, 6)
         Call New NG_GruppenTableAdapter().InsertGruppe(gruppe)
         Dim t = Team(gruppe)
         Schicht_schreiben(t)
-        Dim ordner As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim f = Oeffnen()
         Try
             For Each ansicht In {("Liste", ""), ("Liste", gruppe), ("Diagramm", ""), ("Takte", "")}
-                Dim vorher As New HashSet(Of String)(If(Directory.Exists(ordner), Directory.GetFiles(ordner), {}))
                 Auswerten(f, t.Key, gruppe:=ansicht.Item2, vorbereiten:=Sub()
                                                                             f.rbDiagramm.Checked = (ansicht.Item1 = "Diagramm")
                                                                             f.rbListe.Checked = (ansicht.Item1 = "Liste")
                                                                             f.rbTakte.Checked = (ansicht.Item1 = "Takte")
                                                                             f.rbStoerungen.Checked = (ansicht.Item1 <> "Takte")
                                                                         End Sub)
-                Dim seiten As Integer = 0
-                Dim zaehlen As Printing.PrintPageEventHandler = Sub() seiten += 1
                 Dim gesehen As Func(Of Boolean) = Nothing
-                Programm.Ausfuehren(Sub()
-                                        AddHandler f.AnzeigeDrucken.PrintPage, zaehlen
-                                        gesehen = Dialog_beantworten("Dialog", True)
-                                        f.btnDrucken.PerformClick()
-                                        RemoveHandler f.AnzeigeDrucken.PrintPage, zaehlen
-                                    End Sub)
+                Dim seite1 As String = Programm.PDF_Text(Sub() Programm.Ausfuehren(Sub()
+                                                                                     gesehen = Dialog_beantworten("Dialog", True)
+                                                                                     f.btnDrucken.PerformClick()
+                                                                                 End Sub)).Split(ChrW(12))(0)
                 Assert.True(gesehen(), "Druckdialog nicht gezeigt: " & ansicht.ToString())
-                Assert.InRange(seiten, 1, 100)
-                Dim neu As String = Nothing
-                For i As Integer = 1 To 300
-                    neu = If(Directory.Exists(ordner), Directory.GetFiles(ordner, "*.pdf").FirstOrDefault(Function(p) Not vorher.Contains(p)), Nothing)
-                    If neu IsNot Nothing Then Exit For
-                    Threading.Thread.Sleep(100)
-                Next
-                Assert.NotNull(neu)
+                Assert.Contains(If(ansicht.Item2 = "", "Team: " & t.Key, "Gruppe: " & gruppe), seite1)
+                Assert.Contains("Zeitraum: 10-03-2025 - 10-03-2025", seite1)
+                If ansicht.Item1 = "Liste" Then
+                    Assert.Matches("NG\s+64,17 %", seite1)
+                    Assert.Matches("Mitarbeiter\s+2,00", seite1)
+                    Assert.Matches("Material fehlt\s+5,00 min.\s+1", seite1)
+                    Assert.Matches("Rüsten\s+15,00 min.\s+1", seite1)
+                    Assert.Equal(ansicht.Item2 <> "", seite1.Contains(t.Key & vbLf))
+                ElseIf ansicht.Item1 = "Takte" Then
+                    Assert.Contains("Schichtstart", seite1)
+                    Assert.Contains("Storno", seite1)
+                End If
             Next
         Finally
             Schliessen(f)
         End Try
     End Sub
 
-    ' J35: the print preview opens and renders the evaluation's pages into the preview, also after
-    ' a print (whose dialog leaves its printer controller on the document).
+    ' J35: the print preview of one team draws its pages as a team's (Mono disables the form behind
+    ' the dialog, cbTeam with it; a group's list would head the team in red), and Drucken after the
+    ' preview prints.
     <Fact>
     Public Sub Druckvorschau_zeigt_die_Auswertung()
         Dim t = Team()
         Schicht_schreiben(t)
-        Dim seiten As Integer = 0
+        Dim seiten As Integer = 0, rot As Integer = 0
         Dim f = Oeffnen()
         Try
-            Auswerten(f, t.Key, vorbereiten:=Sub() f.rbTakte.Checked = True)
+            Auswerten(f, t.Key, vorbereiten:=Sub() f.rbListe.Checked = True)
             Programm.Ausfuehren(Sub()
-                                    Dialog_beantworten("Dialog", True)
-                                    f.btnDrucken.PerformClick()
-                                End Sub)
-            Dim gesehen As Func(Of Boolean) = Nothing
-            Programm.Ausfuehren(Sub()
-                                    AddHandler f.AnzeigeDrucken.PrintPage, Sub() If f.AnzeigeDrucken.PrintController.IsPreview Then seiten += 1
-                                    gesehen = Dialog_beantworten("PrintPreviewDialog", False)
+                                    Dim uhr As New Timer With {.Interval = 500}
+                                    AddHandler uhr.Tick, Sub()
+                                                             Dim d = System.Windows.Forms.Application.OpenForms.OfType(Of PrintPreviewDialog)().FirstOrDefault(Function(x) x.Visible)
+                                                             If d Is Nothing Then Exit Sub
+                                                             Dim feld = GetType(PrintPreviewControl).GetField("page_infos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                                             Dim infos = CType(feld.GetValue(d.PrintPreviewControl), Printing.PreviewPageInfo())
+                                                             If infos Is Nothing Then Exit Sub
+                                                             uhr.Stop()
+                                                             seiten = infos.Length
+                                                             Dim bild = CType(infos(0).Image, Bitmap)
+                                                             For x As Integer = 0 To bild.Width - 1
+                                                                 For y As Integer = 0 To bild.Height - 1
+                                                                     If bild.GetPixel(x, y).ToArgb() = Color.IndianRed.ToArgb() Then rot += 1
+                                                                 Next
+                                                             Next
+                                                             d.Close()
+                                                         End Sub
+                                    uhr.Start()
                                     f.btnDruckenVorsch.PerformClick()
                                 End Sub)
-            Assert.True(gesehen(), "Druckvorschau nicht gezeigt")
             Assert.True(seiten > 0, "keine Seite in der Vorschau")
+            Assert.Equal(0, rot)
+            Dim text As String = Programm.PDF_Text(Sub() Programm.Ausfuehren(Sub()
+                                                                               Dialog_beantworten("Dialog", True)
+                                                                               f.btnDrucken.PerformClick()
+                                                                           End Sub))
+            Assert.Contains("Team: " & t.Key, text)
+            Assert.Matches("Material fehlt\s+5,00 min.\s+1", text)
         Finally
             Schliessen(f)
         End Try
@@ -548,6 +565,12 @@ Public Class AuswertungenTests
             Dim maerz = Function(c As Object) CDbl(c.Series(0).Points(3).YValues(0)).ToString("0.00")
             Assert.Equal({"66,28", "15,00", "5,00"}, {maerz(charts(0)), maerz(charts(2)), maerz(charts(4))})
             Assert.Equal(80.0, CDbl(charts(0).Series(1).Points(0).YValues(0)))
+            ' Drucken prints the report panel on a landscape page, with its headings.
+            Dim text As String = Programm.PDF_Text(Sub() Programm.Ausfuehren(Sub()
+                                                                               Dialog_beantworten("Dialog", True)
+                                                                               f.btnDrucken.PerformClick()
+                                                                           End Sub))
+            Assert.Contains("Linienkennzahlen " & t.Key, text)
         Finally
             Schliessen(f)
             Dim tabelle = reporting.GetData()

@@ -95,6 +95,27 @@ Public NotInheritable Class Programm
         Loop
     End Sub
 
+    ' Runs the print and returns the text of the PDF that the PDF printer writes for it, its pages
+    ' separated by form feeds.
+    Public Shared Function PDF_Text(drucken As Action) As String
+        Dim ordner As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim vorher As New HashSet(Of String)(If(Directory.Exists(ordner), Directory.GetFiles(ordner, "*.pdf"), {}))
+        drucken()
+        For i As Integer = 1 To 300
+            Dim neu As String = If(Directory.Exists(ordner), Directory.GetFiles(ordner, "*.pdf").FirstOrDefault(Function(p) Not vorher.Contains(p)), Nothing)
+            If neu IsNot Nothing Then
+                Dim start As New ProcessStartInfo("pdftotext", "-layout -enc UTF-8 """ & neu & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .StandardOutputEncoding = Text.Encoding.UTF8}
+                Using p As Process = Process.Start(start)
+                    Dim text As String = p.StandardOutput.ReadToEnd()
+                    p.WaitForExit()
+                    If p.ExitCode = 0 Then Return text
+                End Using
+            End If
+            Thread.Sleep(200)
+        Next
+        Throw New TimeoutException("kein PDF in " & ordner)
+    End Function
+
     Private Shared Sub Meldung_beantworten()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.GetType().Name.Contains("MessageBox") AndAlso f.Visible Then

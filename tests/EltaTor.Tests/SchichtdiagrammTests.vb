@@ -178,7 +178,10 @@ Public Class SchichtdiagrammTests
         Assert.Equal({0.0, 60.0, 60.0}, ist)
     End Sub
 
-    ' Presses OK in the print dialog and closes the print preview while the UI thread waits in them.
+    ' Presses OK in the print dialog and closes the print preview, once it has drawn its pages, while
+    ' the UI thread waits in them; keeps the size of the preview's first page.
+    Private Shared Vorschauseite As Size
+
     Private Shared Function Dialoge_beantworten(form As Control, bis As Threading.ManualResetEvent) As Threading.Thread
         Dim th As New Threading.Thread(Sub()
                                            Do Until bis.WaitOne(300)
@@ -186,6 +189,10 @@ Public Class SchichtdiagrammTests
                                                form.BeginInvoke(New Action(Sub()
                                                                                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                                                                    If TypeOf f Is PrintPreviewDialog Then
+                                                                                       Dim feld = GetType(PrintPreviewControl).GetField("page_infos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                                                                       Dim seiten = CType(feld.GetValue(CType(f, PrintPreviewDialog).PrintPreviewControl), Printing.PreviewPageInfo())
+                                                                                       If seiten Is Nothing Then Continue For
+                                                                                       Vorschauseite = seiten(0).Image.Size
                                                                                        f.Close()
                                                                                    ElseIf f.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm" AndAlso TypeOf f.AcceptButton Is Button Then
                                                                                        CType(f.AcceptButton, Button).PerformClick()
@@ -199,13 +206,12 @@ Public Class SchichtdiagrammTests
         Return th
     End Function
 
-    ' J26: preview first, then print, as a user checks the page before printing: the preview
-    ' closes, and the print writes a PDF through the CUPS PDF printer (~/PDF).
+    ' J26: preview first, then print, as a user checks the page before printing: the preview shows
+    ' a landscape page and closes, and the print writes a PDF through the CUPS PDF printer (~/PDF)
+    ' whose page holds the diagram's labels with their values.
     <Fact>
     Public Sub J26_Schichtdiagramm_drucken_und_Vorschau()
         Dim t = Schicht_anlegen()
-        Dim ordner = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        Dim vorher As Integer = If(Directory.Exists(ordner), Directory.GetFiles(ordner, "*.pdf").Length, 0)
         Dim fertig As New Threading.ManualResetEvent(False)
         Dim ziel As Control = Nothing
         Programm.Ausfuehren(Sub()
@@ -213,20 +219,20 @@ Public Class SchichtdiagrammTests
                                 ziel = MyProject.Forms.Schichtdiagramm
                             End Sub)
         Dialoge_beantworten(ziel, fertig)
+        Dim text As String
         Try
-            Programm.Ausfuehren(Sub()
-                                    MyProject.Forms.Schichtdiagramm.btnDruckvorschau.PerformClick()
-                                    MyProject.Forms.Schichtdiagramm.btnDrucken.PerformClick()
-                                End Sub, 90)
+            text = Programm.PDF_Text(Sub() Programm.Ausfuehren(Sub()
+                                                                   MyProject.Forms.Schichtdiagramm.btnDruckvorschau.PerformClick()
+                                                                   MyProject.Forms.Schichtdiagramm.btnDrucken.PerformClick()
+                                                               End Sub, 90))
         Finally
             fertig.Set()
         End Try
         Assert.Empty(Programm.Meldungen)
-        Dim ende = DateTime.Now.AddSeconds(90)
-        Do While (Not Directory.Exists(ordner) OrElse Directory.GetFiles(ordner, "*.pdf").Length <= vorher) AndAlso DateTime.Now < ende
-            Threading.Thread.Sleep(500)
-        Loop
-        Assert.True(Directory.Exists(ordner) AndAlso Directory.GetFiles(ordner, "*.pdf").Length > vorher, "kein PDF in " & ordner)
+        Assert.True(Vorschauseite.Width > Vorschauseite.Height, "Vorschau nicht quer: " & Vorschauseite.ToString())
+        For Each teil In {t, "Datum", "Schicht", "SOLL-NG:", "IST-NG:", "66,67 %", "Materialmangel", "30,00 min."}
+            Assert.Contains(teil, text)
+        Next
     End Sub
 
     ' J27: the read-only stoppage list shows the stoppage with start, end, minutes, kind and reason.
