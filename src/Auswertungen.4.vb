@@ -323,8 +323,8 @@ Partial Public Class Auswertungen
                                 PosDruckZeile += 30
                                 ListeStoerungentech.Rows.Remove(ListeStoerungentech.Rows(index))
                                 ' Unlike the other categories, this list breaks only while rows
-                                ' remain. Its last row never forces a new page by itself.
-                                If PosDruckZeile > AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height - 50 And ListeStoerungentech.Rows.Count > 0 Then
+                                ' remain, here or in the planned stoppages that follow on the page.
+                                If PosDruckZeile > AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height - 50 And (ListeStoerungentech.Rows.Count > 0 Or ListeStoerungengepl.Rows.Count > 0) Then
                                     e.HasMorePages = True
                                     e.Graphics.DrawString("Seite: " & Seitenanzahl, BeschriftungsFontklein, schwarzerPinsel, New Rectangle(450, CInt(AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height) - 20, 300, 30), horzRechts)
                                     Exit Sub

@@ -18,10 +18,11 @@ Friend Module Druckseite
         If Einstellungen.PrintableArea.IsEmpty Then
             GetType(PageSettings).GetField("printableArea", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(Einstellungen, New RectangleF(0, 0, Einstellungen.PaperSize.Width, Einstellungen.PaperSize.Height))
         End If
-        ' Only Mono's printer Graphics has no visible area; the preview draws into bitmaps.
+        ' Only Mono's printer Graphics has no visible area; the preview draws into bitmaps. Mono
+        ' keeps one Graphics for all pages, so the scale is set, not added.
         If e.Graphics.VisibleClipBounds.IsEmpty Then
             e.Graphics.PageUnit = GraphicsUnit.Point
-            e.Graphics.ScaleTransform(0.72F, 0.72F)
+            e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
         End If
     End Sub
 

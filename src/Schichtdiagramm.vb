@@ -664,6 +664,7 @@ Public Class Schichtdiagramm
 
     Private Sub btnDrucken_Click(sender As Object, e As EventArgs) Handles btnDrucken.Click
         btnaktualisieren_Click(Nothing, Nothing)
+        Anzeigedrucken.DefaultPageSettings.Landscape = True
         Druckeinstellung.AllowSomePages = True
         If Druckeinstellung.ShowDialog = DialogResult.OK Then
             ' Mono's print preview leaves its own controller on the document.

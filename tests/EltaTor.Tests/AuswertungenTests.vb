@@ -457,7 +457,8 @@ Public Class AuswertungenTests
     ' J34: printing on the default printer (the PDF printer) gives the evaluation as on screen, in
     ' every view: the stoppage list of the team (title, key figures with their values, the list with
     ' sum and count, all rows on one page), of its group (each team under its name), the stoppage
-    ' chart under its title, and the cycle list (all rows on one page).
+    ' chart under its title, and the cycle list, 62 rows on two landscape pages with the columns at
+    ' the same place on both.
     <Fact>
     Public Sub Drucken_erzeugt_ein_PDF()
         Dim gruppe As String = "AWD-" & Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -467,6 +468,11 @@ Public Class AuswertungenTests
         Dim f = Oeffnen()
         Try
             For Each ansicht In {("Liste", ""), ("Liste", gruppe), ("Diagramm", ""), ("Takte", "")}
+                If ansicht.Item1 = "Takte" Then
+                    For minute As Integer = 10 To 59
+                        Zeile(t.Value, Tag, "08:" & minute & ":00", 0, 60D, " ", 1D, 2)
+                    Next
+                End If
                 Auswerten(f, t.Key, gruppe:=ansicht.Item2, vorbereiten:=Sub()
                                                                             f.rbDiagramm.Checked = (ansicht.Item1 = "Diagramm")
                                                                             f.rbListe.Checked = (ansicht.Item1 = "Liste")
@@ -474,11 +480,21 @@ Public Class AuswertungenTests
                                                                             f.rbStoerungen.Checked = (ansicht.Item1 <> "Takte")
                                                                         End Sub)
                 Dim gesehen As Func(Of Boolean) = Nothing
-                Dim seite1 As String = Programm.PDF_Text(Sub() Programm.Ausfuehren(Sub()
-                                                                                     gesehen = Dialog_beantworten("Dialog", True)
-                                                                                     f.btnDrucken.PerformClick()
-                                                                                 End Sub)).Split(ChrW(12))(0)
+                Dim text As String = Programm.PDF_Text(Sub() Programm.Ausfuehren(Sub()
+                                                                                   gesehen = Dialog_beantworten("Dialog", True)
+                                                                                   f.btnDrucken.PerformClick()
+                                                                               End Sub), If(ansicht.Item1 = "Takte", "-bbox", "-layout"))
                 Assert.True(gesehen(), "Druckdialog nicht gezeigt: " & ansicht.ToString())
+                If ansicht.Item1 = "Takte" Then
+                    Dim seiten As String() = text.Split({"<page "}, StringSplitOptions.None).Skip(1).ToArray()
+                    Dim spalte = Function(seite As String) System.Text.RegularExpressions.Regex.Match(seite, "xMin=""([\d.]+)""[^>]*>Werkstück<").Groups(1).Value
+                    Assert.Equal(2, seiten.Length)
+                    Assert.All(seiten, Sub(seite) Assert.Matches("^width=""841[\d.]*"" height=""595", seite))
+                    Assert.Equal(spalte(seiten(0)), spalte(seiten(1)))
+                    Assert.Contains(">08:59:00<", seiten(1))
+                    Continue For
+                End If
+                Dim seite1 As String = text.Split(ChrW(12))(0)
                 Assert.Contains(If(ansicht.Item2 = "", "Team: " & t.Key, "Gruppe: " & gruppe), seite1)
                 Assert.Contains("Zeitraum: 10-03-2025 - 10-03-2025", seite1)
                 If ansicht.Item1 = "Liste" Then
@@ -487,9 +503,6 @@ Public Class AuswertungenTests
                     Assert.Matches("Material fehlt\s+5,00 min.\s+1", seite1)
                     Assert.Matches("Rüsten\s+15,00 min.\s+1", seite1)
                     Assert.Equal(ansicht.Item2 <> "", seite1.Contains(t.Key & vbLf))
-                ElseIf ansicht.Item1 = "Takte" Then
-                    Assert.Contains("Schichtstart", seite1)
-                    Assert.Contains("Storno", seite1)
                 End If
             Next
         Finally

@@ -96,19 +96,20 @@ Public NotInheritable Class Programm
     End Sub
 
     ' Runs the print and returns the text of the PDF that the PDF printer writes for it, its pages
-    ' separated by form feeds.
-    Public Shared Function PDF_Text(drucken As Action) As String
+    ' separated by form feeds (or, with "-bbox", each word with its place on its page).
+    Public Shared Function PDF_Text(drucken As Action, Optional art As String = "-layout") As String
         Dim ordner As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         Dim vorher As New HashSet(Of String)(If(Directory.Exists(ordner), Directory.GetFiles(ordner, "*.pdf"), {}))
         drucken()
         For i As Integer = 1 To 300
             Dim neu As String = If(Directory.Exists(ordner), Directory.GetFiles(ordner, "*.pdf").FirstOrDefault(Function(p) Not vorher.Contains(p)), Nothing)
             If neu IsNot Nothing Then
-                Dim start As New ProcessStartInfo("pdftotext", "-layout -enc UTF-8 """ & neu & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .StandardOutputEncoding = Text.Encoding.UTF8}
+                Dim start As New ProcessStartInfo("pdftotext", art & " -enc UTF-8 """ & neu & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .StandardOutputEncoding = Text.Encoding.UTF8}
                 Using p As Process = Process.Start(start)
                     Dim text As String = p.StandardOutput.ReadToEnd()
                     p.WaitForExit()
-                    If p.ExitCode = 0 Then Return text
+                    ' Ligatures such as "ff" in a team's name come out as one character.
+                    If p.ExitCode = 0 Then Return text.Normalize(System.Text.NormalizationForm.FormKC)
                 End Using
             End If
             Thread.Sleep(200)
