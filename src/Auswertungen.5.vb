@@ -44,14 +44,14 @@ Partial Public Class Auswertungen
         If chbtopdrei.Checked Then
             ' Shift numbers are converted with CByte, so the shift fields must hold whole numbers
             ' from 0 to 255.
-            ListeStoerungenalle = SQL_Abfragen.SQL_AnweisungBereich(SQL_Abfragen.TextStoerungAlle, dtpvon.Value.Date, dtpbis.Value.Date, cbTeam.Text, CByte(nudvonSchicht.Text), CByte(nudbisSchicht.Text), FilterWerkstueck, "keine Gruppe", 1)
+            ListeStoerungenalle = SQL_Abfragen.SQL_AnweisungBereich(SQL_Abfragen.TextStoerungAlle, dtpvon.Value.Date, dtpbis.Value.Date, TeamName, CByte(nudvonSchicht.Text), CByte(nudbisSchicht.Text), FilterWerkstueck, "keine Gruppe", 1)
             Exit Sub
         End If
         ' Index 0 loads all categories and splits them by Vorgang. Indexes 1 to 4 query a single
         ' category, passing the index as the Vorgang code.
         Select Case cbStoerungen.SelectedIndex
             Case 0
-                ListeStoerungenalle = SQL_Abfragen.SQL_AnweisungBereich(SQL_Abfragen.TextStoerungAlle, dtpvon.Value.Date, dtpbis.Value.Date, cbTeam.Text, CByte(nudvonSchicht.Text), CByte(nudbisSchicht.Text), FilterWerkstueck, "keine Gruppe", 1)
+                ListeStoerungenalle = SQL_Abfragen.SQL_AnweisungBereich(SQL_Abfragen.TextStoerungAlle, dtpvon.Value.Date, dtpbis.Value.Date, TeamName, CByte(nudvonSchicht.Text), CByte(nudbisSchicht.Text), FilterWerkstueck, "keine Gruppe", 1)
                 ' Checked first because CopyToDataTable throws on an empty row set, so a category
                 ' without rows keeps its previous table.
                 If ListeStoerungenalle.Select("Vorgang = 4").Length > 0 Then ListeStoerungenunb = ListeStoerungenalle.Select("Vorgang = 4", "SummeZeit").CopyToDataTable
@@ -59,13 +59,13 @@ Partial Public Class Auswertungen
                 If ListeStoerungenalle.Select("Vorgang = 2").Length > 0 Then ListeStoerungentech = ListeStoerungenalle.Select("Vorgang = 2", "SummeZeit ASC").CopyToDataTable
                 If ListeStoerungenalle.Select("Vorgang = 3").Length > 0 Then ListeStoerungengepl = ListeStoerungenalle.Select("Vorgang = 3", "SummeZeit ASC").CopyToDataTable
             Case 1
-                ListeStoerungenorg = SQL_Abfragen.SQL_AnweisungBereich(SQL_Abfragen.TextSoerungenFilter, dtpvon.Value.Date, dtpbis.Value.Date, cbTeam.Text, CByte(nudvonSchicht.Text), CByte(nudbisSchicht.Text), FilterWerkstueck, "keine Gruppe", 1)
+                ListeStoerungenorg = SQL_Abfragen.SQL_AnweisungBereich(SQL_Abfragen.TextSoerungenFilter, dtpvon.Value.Date, dtpbis.Value.Date, TeamName, CByte(nudvonSchicht.Text), CByte(nudbisSchicht.Text), FilterWerkstueck, "keine Gruppe", 1)
             Case 2
-                ListeStoerungentech = SQL_Abfragen.SQL_AnweisungBereich(SQL_Abfragen.TextSoerungenFilter, dtpvon.Value.Date, dtpbis.Value.Date, cbTeam.Text, CByte(nudvonSchicht.Text), CByte(nudbisSchicht.Text), FilterWerkstueck, "keine Gruppe", 2)
+                ListeStoerungentech = SQL_Abfragen.SQL_AnweisungBereich(SQL_Abfragen.TextSoerungenFilter, dtpvon.Value.Date, dtpbis.Value.Date, TeamName, CByte(nudvonSchicht.Text), CByte(nudbisSchicht.Text), FilterWerkstueck, "keine Gruppe", 2)
             Case 3
-                ListeStoerungengepl = SQL_Abfragen.SQL_AnweisungBereich(SQL_Abfragen.TextSoerungenFilter, dtpvon.Value.Date, dtpbis.Value.Date, cbTeam.Text, CByte(nudvonSchicht.Text), CByte(nudbisSchicht.Text), FilterWerkstueck, "keine Gruppe", 3)
+                ListeStoerungengepl = SQL_Abfragen.SQL_AnweisungBereich(SQL_Abfragen.TextSoerungenFilter, dtpvon.Value.Date, dtpbis.Value.Date, TeamName, CByte(nudvonSchicht.Text), CByte(nudbisSchicht.Text), FilterWerkstueck, "keine Gruppe", 3)
             Case 4
-                ListeStoerungenunb = SQL_Abfragen.SQL_AnweisungBereich(SQL_Abfragen.TextSoerungenFilter, dtpvon.Value.Date, dtpbis.Value.Date, cbTeam.Text, CByte(nudvonSchicht.Text), CByte(nudbisSchicht.Text), FilterWerkstueck, "keine Gruppe", 4)
+                ListeStoerungenunb = SQL_Abfragen.SQL_AnweisungBereich(SQL_Abfragen.TextSoerungenFilter, dtpvon.Value.Date, dtpbis.Value.Date, TeamName, CByte(nudvonSchicht.Text), CByte(nudbisSchicht.Text), FilterWerkstueck, "keine Gruppe", 4)
         End Select
     End Sub
     ''' <summary>

@@ -11,6 +11,7 @@ Public Class AuswertungenUebersicht
         Timeraktualisieren.Enabled = False
         Auswertungen.MdiParent = NGMain
         Auswertungen.Show()
+        Auswertungen.Activate()
         Close()
     End Sub
     Private Sub AuswertungenUebersicht_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -56,6 +57,7 @@ Public Class AuswertungenUebersicht
     Private Sub btnDiagramm_Click(sender As Object, e As EventArgs) Handles btnDiagramm.Click
         Timeraktualisieren.Enabled = False
         Schichtdiagramm.Show()
+        Schichtdiagramm.Activate()
         Close()
     End Sub
     Private Sub Diagramm_anzeigen(sender As Object, e As EventArgs)
@@ -73,6 +75,7 @@ Public Class AuswertungenUebersicht
         Timeraktualisieren.Enabled = False
         Schichtbearbeiten.MdiParent = NGMain
         Schichtbearbeiten.Show()
+        Schichtbearbeiten.Activate()
         Close()
     End Sub
     Private Sub Anzeige_aktualisieren(Aufbau As Boolean)

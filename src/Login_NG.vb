@@ -25,7 +25,7 @@ Public Class Login_NG
             Dim CheckBenutzer As DataTable = Me.NG_BenutzerverwaltungTableAdapter.GetZeileBenutzer(NGMain.Benutzer)
             If CheckBenutzer.Rows.Count = 0 Then
                 MsgBox("Benutzer im Parameter ist nicht bekannt!", vbOKOnly, "Achtung")
-                NGMain.Close()
+                NGMain.BeginInvoke(New MethodInvoker(AddressOf NGMain.Close))
                 Exit Sub
             End If
 

@@ -517,6 +517,7 @@ Partial Public Class Monitor
 
     Private Sub btnAuswertungen_Click(sender As Object, e As EventArgs) Handles btnAuswertungen.Click
         AuswertungenUebersicht.Show()
+        AuswertungenUebersicht.Activate()
     End Sub
 
     ''' <summary>
@@ -559,6 +560,7 @@ Partial Public Class Monitor
 
     Private Sub btnEinstellungen_Click(sender As Object, e As EventArgs) Handles btnEinstellungen.Click
         Einstellungen.Show()
+        Einstellungen.Activate()
     End Sub
 
     Private Sub btnzurueck_Click(sender As Object, e As EventArgs) Handles btnzurueck.Click

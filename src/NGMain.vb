@@ -36,7 +36,7 @@ Partial Public Class NGMain
         If Arguments(0) = "Auswertungen" Then
             If Arguments.Length < 2 Then
                 MsgBox("Es wurde kein Benutzer angegeben!" & vbNewLine & "Bitte Eingabe anpassen: 'Auswertungen;Benutzername'", MsgBoxStyle.OkOnly, "Achtung")
-                Me.Close()
+                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
                 Exit Sub
             End If
 

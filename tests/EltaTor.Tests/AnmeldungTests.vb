@@ -26,8 +26,10 @@ Public Class AnmeldungTests
 
     ' Start arguments are read from the process's command line (Command()), so the built program
     ' runs as its own process, on this run's database, from a copy of its folder whose config names
-    ' this run's server. Returns whether a window whose title holds the text appeared.
-    Private Shared Function Fenster_nach_Start(argument As String, titel As String) As Boolean
+    ' this run's server. Returns whether a window whose title holds the text appeared; with
+    ' "antworten", whether the program ended by itself with exit code 0 once that window (a
+    ' message) was answered with Return.
+    Private Shared Function Fenster_nach_Start(argument As String, titel As String, Optional antworten As Boolean = False) As Boolean
         Dim ordner As String = Path.Combine(Path.GetTempPath(), "eltator-start-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(ordner)
         For Each datei In Directory.GetFiles(Path.Combine(Programm.Ordner, ".."))
@@ -42,13 +44,18 @@ Public Class AnmeldungTests
             Do While DateTime.Now < ende
                 Dim suche As New ProcessStartInfo("xdotool", "search --name """ & titel & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}
                 Using s = Process.Start(suche)
-                    If s.StandardOutput.ReadToEnd().Trim() <> "" Then Return True
+                    Dim fenster As String = s.StandardOutput.ReadToEnd().Trim()
+                    If fenster <> "" Then
+                        If Not antworten Then Return True
+                        Process.Start("xdotool", "key --window " & fenster.Split()(0) & " Return").WaitForExit()
+                        If prozess.WaitForExit(5000) Then Return prozess.ExitCode = 0
+                    End If
                 End Using
                 Threading.Thread.Sleep(500)
             Loop
             Return False
         Finally
-            prozess.Kill()
+            If Not prozess.HasExited Then prozess.Kill()
             prozess.WaitForExit()
         End Try
     End Function
@@ -67,6 +74,10 @@ Public Class AnmeldungTests
 
         Team_anlegen("Autostart", "K-Autostart")
         Assert.True(Fenster_nach_Start("autostart", "NG-Monitor\]"))
+
+        ' An unknown user, or none, gets the program's message and then a clean end.
+        Assert.True(Fenster_nach_Start("Auswertungen;niemand", "Achtung", True))
+        Assert.True(Fenster_nach_Start("Auswertungen", "Achtung", True))
     End Sub
 
 End Class

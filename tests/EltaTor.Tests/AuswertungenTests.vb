@@ -279,6 +279,32 @@ Public Class AuswertungenTests
         End Try
     End Sub
 
+    ' J30 for a group: each team lists its own stoppages (not those of the team still in the team
+    ' box); a team without stoppages lists none.
+    <Fact>
+    Public Sub Stoergruende_einer_Gruppe_je_Team()
+        Dim gruppe As String = "AWS-" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Call New NG_GruppenTableAdapter().InsertGruppe(gruppe)
+        Dim a = Team(gruppe), b = Team(gruppe)
+        Zeile(a.Value, Tag, "06:10:00", 0, 600D, " ", 5D)
+        Zeile(a.Value, Tag, "06:20:00", 2, 600D, "Motor")
+        Zeile(b.Value, Tag, "06:10:00", 0, 600D, " ", 5D)
+        Dim f = Oeffnen()
+        Try
+            Auswerten(f, "", gruppe:=gruppe, vorbereiten:=Sub()
+                                                             f.cbTeam.SelectedItem = a.Key
+                                                             f.rbStoerungen.Checked = True
+                                                             f.rbListe.Checked = True
+                                                         End Sub)
+            Dim liste = Stoerliste(f)
+            Dim kopf = "|" & ProjektStrings.organisatStoerStr & "|" & ProjektStrings.technischeStoerStr & "|"
+            Assert.Contains(a.Key & kopf & "Motor|10,00 min.|1|" & ProjektStrings.geplanterStillStr, liste)
+            Assert.Contains(b.Key & kopf & ProjektStrings.geplanterStillStr, liste)
+        Finally
+            Schliessen(f)
+        End Try
+    End Sub
+
     ' J31: the trend by day: one NG column per day with rows.
     <Fact>
     Public Sub Trend_nach_Tagen()

@@ -109,6 +109,28 @@ Public Class StammdatenTests
         Assert.True(maschine)
     End Sub
 
+    ' J23: closing a screen opened from the settings brings the monitor to the front (Mono); the
+    ' monitor's Einstellungen button brings the settings page back, its typed fields kept.
+    <Fact>
+    Public Sub J23_Einstellungen_nach_Unterseite_wieder_vorn()
+        Dim vorn As Form = Nothing, name As String = Nothing
+        Programm.Ausfuehren(Sub()
+                                MyProject.Forms.Monitor.Show()
+                                MyProject.Forms.Monitor.btnEinstellungen.PerformClick()
+                                MyProject.Forms.Einstellungen.btnneuesTeam.PerformClick()
+                                MyProject.Forms.Einstellungen.tbTeamName.Text = "Halle A"
+                                MyProject.Forms.Einstellungen.btnGruppen.PerformClick()
+                                MyProject.Forms.Gruppen.btnzurueck.PerformClick()
+                            End Sub)
+        Programm.Ausfuehren(Sub()
+                                MyProject.Forms.Monitor.btnEinstellungen.PerformClick()
+                                vorn = MyProject.Forms.NGMain.ActiveMdiChild
+                                name = MyProject.Forms.Einstellungen.tbTeamName.Text
+                            End Sub)
+        Assert.IsType(Of Einstellungen)(vorn)
+        Assert.Equal("Halle A", name)
+    End Sub
+
     ' J23 rules: a new team needs numbers, a unique name and a PC of its own; a valid one is listed.
     <Fact>
     Public Sub J23_Neues_Team_wird_geprueft_und_angelegt()
