@@ -4,8 +4,8 @@ Imports System.Reflection
 ''' <summary>
 ''' Gives the print code under Mono what Windows gives it. Mono leaves PrintableArea empty, its
 ''' printer Graphics counts in points and draws no string in a layout rectangle unless the page
-''' unit is points, and its DrawToBitmap leaves out a panel's child controls. On Windows nothing
-''' here changes the page.
+''' unit is points, its preview draws every page on portrait paper, and its DrawToBitmap leaves
+''' out a panel's child controls. On Windows nothing here changes the page.
 ''' </summary>
 Friend Module Druckseite
 
