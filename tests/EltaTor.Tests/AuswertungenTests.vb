@@ -480,6 +480,17 @@ Public Class AuswertungenTests
                End Function
     End Function
 
+    ' Presses Drucken, confirms the print dialog and returns the text of the printed PDF.
+    Private Shared Function Drucken(f As Auswertungen, Optional art As String = "-layout") As String
+        Dim gesehen As Func(Of Boolean) = Nothing
+        Dim text As String = Programm.PDF_Text(Sub() Programm.Ausfuehren(Sub()
+                                                                           gesehen = Dialog_beantworten("Dialog", True)
+                                                                           f.btnDrucken.PerformClick()
+                                                                       End Sub), art)
+        Assert.True(gesehen(), "Druckdialog nicht gezeigt")
+        Return text
+    End Function
+
     ' J34: printing on the default printer (the PDF printer) gives the evaluation as on screen, in
     ' every view: the stoppage list of the team (title, key figures with their values, the list with
     ' sum and count, all rows on one page), of its group (each team under its name), the stoppage
@@ -505,12 +516,7 @@ Public Class AuswertungenTests
                                                                             f.rbTakte.Checked = (ansicht.Item1 = "Takte")
                                                                             f.rbStoerungen.Checked = (ansicht.Item1 <> "Takte")
                                                                         End Sub)
-                Dim gesehen As Func(Of Boolean) = Nothing
-                Dim text As String = Programm.PDF_Text(Sub() Programm.Ausfuehren(Sub()
-                                                                                   gesehen = Dialog_beantworten("Dialog", True)
-                                                                                   f.btnDrucken.PerformClick()
-                                                                               End Sub), If(ansicht.Item1 = "Takte", "-bbox", "-layout"))
-                Assert.True(gesehen(), "Druckdialog nicht gezeigt: " & ansicht.ToString())
+                Dim text As String = Drucken(f, If(ansicht.Item1 = "Takte", "-bbox", "-layout"))
                 If ansicht.Item1 = "Takte" Then
                     Dim seiten As String() = text.Split({"<page "}, StringSplitOptions.None).Skip(1).ToArray()
                     Dim spalte = Function(seite As String) System.Text.RegularExpressions.Regex.Match(seite, "xMin=""([\d.]+)""[^>]*>Werkstück<").Groups(1).Value
@@ -552,8 +558,7 @@ Public Class AuswertungenTests
                                     AddHandler uhr.Tick, Sub()
                                                              Dim d = System.Windows.Forms.Application.OpenForms.OfType(Of PrintPreviewDialog)().FirstOrDefault(Function(x) x.Visible)
                                                              If d Is Nothing Then Exit Sub
-                                                             Dim feld = GetType(PrintPreviewControl).GetField("page_infos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                                             Dim infos = CType(feld.GetValue(d.PrintPreviewControl), Printing.PreviewPageInfo())
+                                                             Dim infos = Programm.Vorschauseiten(d)
                                                              If infos Is Nothing Then Exit Sub
                                                              uhr.Stop()
                                                              seiten = infos.Length
@@ -570,10 +575,7 @@ Public Class AuswertungenTests
                                 End Sub)
             Assert.True(seiten > 0, "keine Seite in der Vorschau")
             Assert.Equal(0, rot)
-            Dim text As String = Programm.PDF_Text(Sub() Programm.Ausfuehren(Sub()
-                                                                               Dialog_beantworten("Dialog", True)
-                                                                               f.btnDrucken.PerformClick()
-                                                                           End Sub))
+            Dim text As String = Drucken(f)
             Assert.Contains("Team: " & t.Key, text)
             Assert.Matches("Material fehlt\s+5,00 min.\s+1", text)
         Finally
@@ -604,11 +606,8 @@ Public Class AuswertungenTests
             Dim maerz = Function(c As Object) CDbl(c.Series(0).Points(3).YValues(0)).ToString("0.00")
             Assert.Equal({"66,28", "15,00", "5,00"}, {maerz(charts(0)), maerz(charts(2)), maerz(charts(4))})
             Assert.Equal(80.0, CDbl(charts(0).Series(1).Points(0).YValues(0)))
-            ' Drucken prints the report panel on a landscape page, with its headings.
-            Dim text As String = Programm.PDF_Text(Sub() Programm.Ausfuehren(Sub()
-                                                                               Dialog_beantworten("Dialog", True)
-                                                                               f.btnDrucken.PerformClick()
-                                                                           End Sub))
+            ' Drucken prints the report panel with its headings.
+            Dim text As String = Drucken(f)
             Assert.Contains("Linienkennzahlen " & t.Key, text)
         Finally
             Schliessen(f)

@@ -333,6 +333,28 @@ Public Class ErfassungTests
         End Try
     End Sub
 
+    ' The team's monitor in scale mode: workpiece "Rad" (2 parts, 50 +- 1) and a scale row for
+    ' 127.0.0.1:port; closing removes the scale row again.
+    Private Shared Sub Waage_Monitor_oeffnen(team As String, port As Integer)
+        Monitor_oeffnen(team, maschine:=True, vorher:=Sub()
+                                                          Werkstueck_anlegen(team, "Rad", 60D, 2D)
+                                                          Call New Werkstueck_GewichtTableAdapter().UpdateEinstWaage(50D, 1D, "Rad", team)
+                                                          Dim waagen = New Waage_EinstellungenTableAdapter().GetData()
+                                                          waagen.AddWaage_EinstellungenRow(team, "127.0.0.1", port)
+                                                          Call New Waage_EinstellungenTableAdapter().Update(waagen)
+                                                      End Sub)
+    End Sub
+
+    Private Shared Sub Waage_Monitor_schliessen(team As String)
+        Monitor_schliessen()
+        Dim einstellungen As New Waage_EinstellungenTableAdapter()
+        Dim rest = einstellungen.GetData()
+        For Each zeile As DataRow In rest.Select("TeamName = '" & team & "'")
+            zeile.Delete()
+        Next
+        einstellungen.Update(rest)
+    End Sub
+
     ' J20: in scale mode the press signal (channel 7) starts weighing; a weight outside the
     ' tolerance opens the red WaageWarnung and is stored, weights within it are counted and the
     ' press is released (output 7) once the workpiece's number of parts was weighed and taken off.
@@ -354,14 +376,7 @@ Public Class ErfassungTests
                          Programm.Warten(300)
                      End Sub
         Dim gespeichert = Function() New Waage_HistorieTableAdapter().GetData().Select("TeamName = '" & team & "'", "IDNummer").Select(Function(z) CDec(z("GewichtIST"))).ToArray()
-        Dim einstellungen As New Waage_EinstellungenTableAdapter()
-        Monitor_oeffnen(team, maschine:=True, vorher:=Sub()
-                                                          Werkstueck_anlegen(team, "Rad", 60D, 2D)
-                                                          Call New Werkstueck_GewichtTableAdapter().UpdateEinstWaage(50D, 1D, "Rad", team)
-                                                          Dim waagen = einstellungen.GetData()
-                                                          waagen.AddWaage_EinstellungenRow(team, "127.0.0.1", port)
-                                                          einstellungen.Update(waagen)
-                                                      End Sub)
+        Waage_Monitor_oeffnen(team, port)
         Try
             Programm.Ausfuehren(Sub() MyProject.Forms.Monitor.cbWerkstueck.SelectedItem = "Rad")
             Schicht_starten(1)
@@ -387,12 +402,7 @@ Public Class ErfassungTests
             Assert.True(Warten_bis(Function() Ausgaenge().Substring(7) = "1"), "Presse nicht freigegeben")
             Assert.Equal({45D, 50.2D, 50.1D}, gespeichert())
         Finally
-            Monitor_schliessen()
-            Dim rest = einstellungen.GetData()
-            For Each zeile As DataRow In rest.Select("TeamName = '" & team & "'")
-                zeile.Delete()
-            Next
-            einstellungen.Update(rest)
+            Waage_Monitor_schliessen(team)
             If Not waage.HasExited Then waage.Kill()
         End Try
     End Sub
@@ -405,14 +415,7 @@ Public Class ErfassungTests
         Dim stumm As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         stumm.Start()
         Dim port As Integer = CType(stumm.LocalEndpoint, Net.IPEndPoint).Port
-        Dim einstellungen As New Waage_EinstellungenTableAdapter()
-        Monitor_oeffnen(team, maschine:=True, vorher:=Sub()
-                                                          Werkstueck_anlegen(team, "Rad", 60D, 2D)
-                                                          Call New Werkstueck_GewichtTableAdapter().UpdateEinstWaage(50D, 1D, "Rad", team)
-                                                          Dim waagen = einstellungen.GetData()
-                                                          waagen.AddWaage_EinstellungenRow(team, "127.0.0.1", port)
-                                                          einstellungen.Update(waagen)
-                                                      End Sub)
+        Waage_Monitor_oeffnen(team, port)
         Try
             Programm.Ausfuehren(Sub() MyProject.Forms.Monitor.cbWerkstueck.SelectedItem = "Rad")
             Schicht_starten(1)
@@ -420,12 +423,7 @@ Public Class ErfassungTests
             Assert.True(Warten_bis(Function() Lesen(Function() Application.OpenForms.OfType(Of Info_Waage)().Any()), 20), "keine Info")
             Assert.Equal("Daten können von der Waage nicht empfangen werden!", Lesen(Function() MyProject.Forms.Info_Waage.lblInfo.Text))
         Finally
-            Monitor_schliessen()
-            Dim rest = einstellungen.GetData()
-            For Each zeile As DataRow In rest.Select("TeamName = '" & team & "'")
-                zeile.Delete()
-            Next
-            einstellungen.Update(rest)
+            Waage_Monitor_schliessen(team)
             stumm.Stop()
         End Try
     End Sub

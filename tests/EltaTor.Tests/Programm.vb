@@ -95,6 +95,13 @@ Public NotInheritable Class Programm
         Loop
     End Sub
 
+    ' The pages a print preview has drawn (Nothing until it has drawn them); Mono's preview control
+    ' keeps them in a private field.
+    Public Shared Function Vorschauseiten(vorschau As PrintPreviewDialog) As Printing.PreviewPageInfo()
+        Dim feld = GetType(PrintPreviewControl).GetField("page_infos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return CType(feld.GetValue(vorschau.PrintPreviewControl), Printing.PreviewPageInfo())
+    End Function
+
     ' Runs the print and returns the text of the PDF that the PDF printer writes for it, its pages
     ' separated by form feeds (or, with "-bbox", each word with its place on its page).
     Public Shared Function PDF_Text(drucken As Action, Optional art As String = "-layout") As String

@@ -189,8 +189,7 @@ Public Class SchichtdiagrammTests
                                                form.BeginInvoke(New Action(Sub()
                                                                                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                                                                    If TypeOf f Is PrintPreviewDialog Then
-                                                                                       Dim feld = GetType(PrintPreviewControl).GetField("page_infos", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                                                                       Dim seiten = CType(feld.GetValue(CType(f, PrintPreviewDialog).PrintPreviewControl), Printing.PreviewPageInfo())
+                                                                                       Dim seiten = Programm.Vorschauseiten(CType(f, PrintPreviewDialog))
                                                                                        If seiten Is Nothing Then Continue For
                                                                                        Vorschauseite = seiten(0).Image.Size
                                                                                        f.Close()
