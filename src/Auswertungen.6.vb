@@ -112,7 +112,13 @@ Partial Public Class Auswertungen
 
         Me.Cursor = Cursors.Default
         If MsgBox("Soll die Excel-Datei geöffnet werden?", MsgBoxStyle.YesNo, "Abfrage") = MsgBoxResult.Yes Then
-            System.Diagnostics.Process.Start(filepath)
+            ' Mono runs a file given alone as a program ("Access denied"): there the desktop's opener
+            ' gets the file, its path with "/" as the export wrote it.
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then
+                System.Diagnostics.Process.Start("xdg-open", """" & filepath.Replace("\", "/") & """")
+            Else
+                System.Diagnostics.Process.Start(filepath)
+            End If
         End If
 
     End Sub

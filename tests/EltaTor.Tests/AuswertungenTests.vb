@@ -386,7 +386,8 @@ Public Class AuswertungenTests
     End Sub
 
     ' J36: the Excel export writes the shown cycle list to Exportfile.xlsx and asks whether to open
-    ' it; "No" leaves it, "Yes" opens it with the desktop's opener (xdg-open).
+    ' it; "Yes" opens it with the desktop's opener (xdg-open) and the evaluation stays open, "No"
+    ' leaves it.
     <Fact>
     Public Sub Excel_Export_der_Taktliste()
         Dim t = Team()
@@ -396,6 +397,9 @@ Public Class AuswertungenTests
         Try
             Auswerten(f, t.Key, vorbereiten:=Sub() f.rbTakte.Checked = True)
             Dim gezeigt = Taktliste(f)
+            Programm.Antwort = "Yes"
+            Assert.Equal({datei}, Programm.Geoeffnet(Sub() f.btnexcel.PerformClick()))
+            Assert.True(f.Visible)
             Programm.Antwort = "No"
             Programm.Ausfuehren(Sub() f.btnexcel.PerformClick())
             Assert.Contains(Programm.Meldungen, Function(m) m.Contains("Soll die Excel-Datei geöffnet werden?"))

@@ -124,6 +124,19 @@ Public NotInheritable Class Programm
         Throw New TimeoutException("kein PDF in " & ordner)
     End Function
 
+    ' Runs the action and returns the lines that the xdg-open stand-in logs for it (waits up to
+    ' 10 s for the first).
+    Public Shared Function Geoeffnet(aktion As Action) As String()
+        Dim log = Path.Combine(Environment.GetEnvironmentVariable("XDG_OPEN_LOG_DIR"), "xdg-open.log")
+        Dim vorher As Integer = If(File.Exists(log), File.ReadAllLines(log).Length, 0)
+        Ausfuehren(aktion)
+        Dim ende = DateTime.Now.AddSeconds(10)
+        Do While (Not File.Exists(log) OrElse File.ReadAllLines(log).Length <= vorher) AndAlso DateTime.Now < ende
+            Thread.Sleep(200)
+        Loop
+        Return If(File.Exists(log), File.ReadAllLines(log).Skip(vorher).ToArray(), {})
+    End Function
+
     Private Shared Sub Meldung_beantworten()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.GetType().Name.Contains("MessageBox") AndAlso f.Visible Then

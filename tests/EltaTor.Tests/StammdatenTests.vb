@@ -613,19 +613,13 @@ Public Class StammdatenTests
     ' stays usable.
     <Fact>
     Public Sub J46_Logo_oeffnet_Herstellerseite()
-        Dim log = Path.Combine(Environment.GetEnvironmentVariable("XDG_OPEN_LOG_DIR"), "xdg-open.log")
-        Dim vorher As Integer = If(File.Exists(log), File.ReadAllLines(log).Length, 0)
-        Programm.Ausfuehren(Sub()
-                                MyProject.Forms.Einstellungen.Show()
-                                Dim klick = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                klick.Invoke(MyProject.Forms.Einstellungen.pbBrasanex, {EventArgs.Empty})
-                            End Sub)
-        Dim ende = DateTime.Now.AddSeconds(10)
-        Do While (Not File.Exists(log) OrElse File.ReadAllLines(log).Length <= vorher) AndAlso DateTime.Now < ende
-            Threading.Thread.Sleep(200)
-        Loop
+        Dim geoeffnet = Programm.Geoeffnet(Sub()
+                                               MyProject.Forms.Einstellungen.Show()
+                                               Dim klick = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                               klick.Invoke(MyProject.Forms.Einstellungen.pbBrasanex, {EventArgs.Empty})
+                                           End Sub)
         Assert.Empty(Programm.Meldungen)
-        Assert.Contains("www.hersteller.example", File.ReadAllLines(log).Skip(vorher).FirstOrDefault())
+        Assert.Contains("www.hersteller.example", geoeffnet.FirstOrDefault())
         Assert.True(Offen("Einstellungen"))
     End Sub
 
