@@ -45,7 +45,7 @@ Public Module TsqlFunctions
         Return TypeOf v Is String AndAlso DateOnlyRx.IsMatch(CStr(v))
     End Function
 
-    ' CAST / CONVERT into the stored form of the target type.
+    ' CAST into the stored form of the target type.
     Public Function CastValue(v As Object, typeText As String) As Object
         If IsNull(v) Then Return DBNull.Value
         Dim t = SqlType.Parse(typeText)
