@@ -829,7 +829,7 @@ Partial Public Class Auswertugen
                                 ' The hour and shift roll over only after the last team, so every
                                 ' team is queried for the same hour.
                                 If AktPosStunde > 23 Then
-                                    If SchichtNrT = CInt(tbbisSchicht.Text) And anzPlätze = AnzTeam Then
+                                    If SchichtNrT >= CInt(tbbisSchicht.Text) And anzPlätze = AnzTeam Then
                                         dateInTrendStart = dateInTrendStart.AddDays(1)
                                         SchichtNrT = CInt(tbvonSchicht.Text)
                                     ElseIf anzPlätze = AnzTeam Then
@@ -845,7 +845,7 @@ Partial Public Class Auswertugen
                             If rbSchicht.Checked = True Then
                                 TeamTabelle = NG_Historie_BeideTableAdapter.GetZeileAbfrageFilter(dateInTrendStart.Date, dateInTrendStart.Date, SchichtNrT, SchichtNrT, NameTeam, FilterWerkstueck)
                                 TitelText = dateInTrendStart.ToString("dd.MM.yyyy") + " [" + SchichtNrT.ToString + "]"
-                                If SchichtNrT = CInt(tbbisSchicht.Text) And anzPlätze = AnzTeam Then
+                                If SchichtNrT >= CInt(tbbisSchicht.Text) And anzPlätze = AnzTeam Then
                                     dateInTrendStart = dateInTrendStart.AddDays(1)
                                     SchichtNrT = CInt(tbvonSchicht.Text)
                                 ElseIf anzPlätze = AnzTeam Then
@@ -867,12 +867,12 @@ Partial Public Class Auswertugen
 
                             If rbWoche.Checked = True Then
                                 Dim KW As Integer
-                                ' DayOfWeek counts Sunday as 0, so this reaches the next Sunday.
-                                ' Monday + 6 gives Sunday, and Sunday + 7 gives the following
-                                ' Sunday. The week is cut off at the end date.
-                                datumBisEnde = dateInTrendStart.AddDays(7 - dateInTrendStart.DayOfWeek)
+                                ' DayOfWeek counts Sunday as 0, so this reaches the Sunday that ends
+                                ' the current week. Monday + 6 gives Sunday, and a Sunday stays on
+                                ' that same Sunday. The week is cut off at the end date.
+                                datumBisEnde = dateInTrendStart.AddDays((7 - dateInTrendStart.DayOfWeek) Mod 7)
                                 If datumBisEnde.Date < dtpbis.Value.Date Then
-                                    dateInTrendEnde = dateInTrendStart.AddDays(7 - dateInTrendStart.DayOfWeek)
+                                    dateInTrendEnde = dateInTrendStart.AddDays((7 - dateInTrendStart.DayOfWeek) Mod 7)
                                 Else
                                     dateInTrendEnde = dtpbis.Value
                                 End If
