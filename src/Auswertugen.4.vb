@@ -171,7 +171,7 @@ Partial Public Class Auswertugen
         Dim SummeZeit As Double
         'Für die Funktion Transformation Image
         Dim sourceRect As Rectangle
-        Dim bmBuffer As Bitmap
+        Dim bmBuffer As Bitmap = Nothing
         Dim destRect As RectangleF
         Dim faktor As Double
 
@@ -193,6 +193,7 @@ Partial Public Class Auswertugen
             plAuswertung.BackColor = Color.White
             plAuswertung.DrawToBitmap(bmBuffer, sourceRect)
             e.Graphics.DrawImage(bmBuffer, destRect, sourceRect, GraphicsUnit.Pixel)
+            bmBuffer.Dispose()
             plAuswertung.Height = gridHoehe
             plAuswertung.AutoScroll = True
             plAuswertung.BackColor = SystemColors.GradientInactiveCaption
@@ -210,6 +211,7 @@ Partial Public Class Auswertugen
         Dim format2 As New StringFormat
         format.Alignment = StringAlignment.Far
         format2.Alignment = StringAlignment.Near
+        Try
 
         Seitenanzahl += 1
         e.HasMorePages = False
@@ -403,7 +405,7 @@ Partial Public Class Auswertugen
                 End If
                 ParatmeterText = My.Resources.ProjektStrings.ZeitraumStr & ": " & dtpvon.Value.ToString("dd-MM-yyyy") & " - " & dtpbis.Value.ToString("dd-MM-yyyy") & "          " & My.Resources.ProjektStrings.SchichtenStr & "  " & tbvonSchicht.Text & " - " & tbbisSchicht.Text
                 e.Graphics.DrawString(Titel, SchriftTitel, Brush, 100, yPos)
-                e.Graphics.DrawString(DatumZeitTableAdapter.GetDatumZeit.ToString, SchriftParameter, Brush, New Rectangle(CInt(AnzeigeDrucken.DefaultPageSettings.PrintableArea.Width) - 350, yPos, 300, 30), format)
+                e.Graphics.DrawString(DatumZeitTableAdapter.GetDatumZeit.ToString, SchriftParameter, Brush, New Rectangle(CInt(If(AnzeigeDrucken.DefaultPageSettings.Landscape, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Width)) - 350, yPos, 300, 30), format)
 
                 'Parameter
                 yPos = yPos + 40
@@ -424,9 +426,9 @@ Partial Public Class Auswertugen
                 destRect = New RectangleF(80, yPos, CInt(faktor * ChartWaage.Width) - 100, CInt(faktor * ChartWaage.Height))
                 ' If the scaled chart does not fit below yPos, the page ends and the next call
                 ' tries again at the top of a fresh page.
-                If yPos + faktor * bmBuffer.Height > AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height - 30 Then
+                If yPos + faktor * bmBuffer.Height > If(AnzeigeDrucken.DefaultPageSettings.Landscape, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Width, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height) - 30 Then
                     e.HasMorePages = True
-                    e.Graphics.DrawString(My.Resources.ProjektStrings.SeiteStr & ": " & Seitenanzahl, SchriftGrid, Brush, New Rectangle(450, CInt(AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height) - 20, 300, 30), format)
+                    e.Graphics.DrawString(My.Resources.ProjektStrings.SeiteStr & ": " & Seitenanzahl, SchriftGrid, Brush, New Rectangle(450, CInt(If(AnzeigeDrucken.DefaultPageSettings.Landscape, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Width, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height)) - 20, 300, 30), format)
                     Exit Sub 'Weil die ganzen If-Bedingungen bis zum Ende ablaufen würde oder ausgeführt werden würden
                 End If
                 ChartWaage.DrawToBitmap(bmBuffer, sourceRect)  'Trendgrafik ins Image übertragen
@@ -446,6 +448,7 @@ Partial Public Class Auswertugen
                 'erster Test ob die beiden Grafiken auf die Druckseite passen
                 If yPos + faktor * chAnzeige1.Height * 2 > AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height - 30 Then
                     e.HasMorePages = True
+                    bmBuffer2.Dispose()
                     e.Graphics.DrawString(My.Resources.ProjektStrings.SeiteStr & ": " & Seitenanzahl, SchriftGrid, Brush, New Rectangle(450, CInt(AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height) - 20, 300, 30), format)
                     Exit Sub 'Weil die ganzen If-Bedingungen bis zum Ende ablaufen würde
                 End If
@@ -455,13 +458,14 @@ Partial Public Class Auswertugen
                 chAnzeige2.DrawToBitmap(bmBuffer2, sourceRect)  'Trendgrafik ins Image übertragen
                 e.Graphics.DrawImage(bmBuffer, destRect, sourceRect, GraphicsUnit.Pixel)  'Image ins Dokument übertragen
                 e.Graphics.DrawImage(bmBuffer2, destRect2, sourceRect, GraphicsUnit.Pixel)  'Image ins Dokument übertragen
+                bmBuffer2.Dispose()
                 chAnzeige2.BorderSkin.PageColor = SystemColors.GradientInactiveCaption
                 chAnzeige1.BorderSkin.PageColor = SystemColors.GradientInactiveCaption
             End If
         End If
 
         'Seitennummer einfügen
-        e.Graphics.DrawString(My.Resources.ProjektStrings.SeiteStr & ": " & Seitenanzahl, SchriftGrid, Brush, New Rectangle(450, CInt(AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height) - 20, 300, 30), format)
+        e.Graphics.DrawString(My.Resources.ProjektStrings.SeiteStr & ": " & Seitenanzahl, SchriftGrid, Brush, New Rectangle(450, CInt(If(AnzeigeDrucken.DefaultPageSettings.Landscape, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Width, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height)) - 20, 300, 30), format)
 
         'wenn überhaupt noch was zu drucken ist läuft das drucken weiter sonst wird zum aufräumen der hilfstabellen gesprungen
         If yPos <= AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height - 50 Then
@@ -471,6 +475,16 @@ Partial Public Class Auswertugen
             Stoergrundliste_fuellen()
             Seitenanzahl = 0
         End If
+        Finally
+            SchriftTitel.Dispose()
+            SchriftUeberschrift.Dispose()
+            SchriftParameter.Dispose()
+            SchriftGrid.Dispose()
+            Brush.Dispose()
+            format.Dispose()
+            format2.Dispose()
+            If bmBuffer IsNot Nothing Then bmBuffer.Dispose()
+        End Try
 
     End Sub
 
