@@ -113,7 +113,7 @@ Partial Public Class Auswertugen
                 Case "Prestoj"
 
                     ListeStoerungenunb = NG_StoergruendeFilter_BeideTableAdapter.GetStoergruendeFilter(tbvonSchicht.Text, tbbisSchicht.Text, cbTeam.Text, "Störung", dtpvon.Value.Date, dtpbis.Value.Date, FilterWerkstueck)
-                    ListeStoerungenorg = NG_StoergruendeFilter_BeideTableAdapter.GetStoergruendeFilter(tbvonSchicht.Text, tbbisSchicht.Text, cbTeam.Text, "organisat.Störung", dtpvon.Value.Date, dtpbis.Value.Date, FilterWerkstueck)
+                    ListeStoerungenorg = NG_StoergruendeFilter_BeideTableAdapter.GetStoergruendeFilter(tbvonSchicht.Text, tbbisSchicht.Text, cbTeam.Text, "organisat. Störung", dtpvon.Value.Date, dtpbis.Value.Date, FilterWerkstueck)
                     ListeStoerungentech = NG_StoergruendeFilter_BeideTableAdapter.GetStoergruendeFilter(tbvonSchicht.Text, tbbisSchicht.Text, cbTeam.Text, "technische Störung", dtpvon.Value.Date, dtpbis.Value.Date, FilterWerkstueck)
 
             End Select
