@@ -26,7 +26,9 @@ Public Class AuswertungenUebersicht
         ' combo box, preset to their own group when BereichGruppe is set.
         If NGMain.Rechte <> "AdminRecht" And NGMain.Rechte <> My.Resources.ProjektStrings.alleStr Then
             If NGMain.BereichGruppe = True Then
+                RemoveHandler cbGruppe.SelectedIndexChanged, AddressOf cbGruppe_SelectedIndexChanged
                 cbGruppe.SelectedItem = NGMain.Rechte
+                AddHandler cbGruppe.SelectedIndexChanged, AddressOf cbGruppe_SelectedIndexChanged
             End If
             cbGruppe.Enabled = False
         End If
@@ -141,7 +143,7 @@ Public Class AuswertungenUebersicht
             End If
         End If
         'Alle NG Elemente löschen wenn nicht Anzahl in Einstellungen = ANzahl Charts
-        If EinstellungenTakt.Rows.Count <> Me.Controls.OfType(Of DataVisualization.Charting.Chart)().Count And Aufbau = False Then
+        If (EinstellungenTakt.Rows.Count <> Me.Controls.OfType(Of DataVisualization.Charting.Chart)().Count Or EinstellungenTakt.Rows.Cast(Of DataRow)().Any(Function(r) Not Me.Controls.ContainsKey("ch" & r("TeamName").ToString))) And Aufbau = False Then
             ' Counting backwards, because Dispose removes the control from Me.Controls and would
             ' shift the indexes that follow.
             For i As Integer = Me.Controls.Count - 1 To 0 Step -1
@@ -159,6 +161,7 @@ Public Class AuswertungenUebersicht
             Schicht = 1                                         'Defaultwert Schichtgröße  auf 1
             BildHinzufügen = False
             RestIst = 0
+            Var_modus = 0
             VorjahresProduktion = 0
             ' Mitarbeiter is only cleared when MAAnzeige is on. Otherwise it stays "" from its
             ' declaration.
