@@ -117,6 +117,7 @@ Public Class Bemerkung
             btnupdate.Enabled = True
         End If
         rbTextlesen.ReadOnly = True
+        btnupdate.Text = "Text ändern"
 
     End Sub
 
