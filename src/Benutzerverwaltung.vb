@@ -8,10 +8,6 @@ Public Class Benutzerverwaltung
 
     Private Sub Benutzerverwaltung_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         MdiParent = NGMain
-        ' The user list must be filled before setting the text, because a DropDownList only
-        ' selects text that matches an item, and that selection loads the user's rights.
-        cbBenutzer_DropDown(Nothing, Nothing)
-        cbBenutzer.Text = Login_NG.tbBenutzer.Text
         cbBereich.Items.Add(My.Resources.ProjektStrings.alleStr)
         For Each Team As DataRow In NG_EinstellungenTableAdapter.GetaktiveTeams().Rows
             cbBereich.Items.Add(Team.Item("TeamName"))
@@ -29,6 +25,10 @@ Public Class Benutzerverwaltung
         End If
 
             cbBereich.SelectedIndex = 0
+        ' The user list must be filled before setting the text, because a DropDownList only
+        ' selects text that matches an item, and that selection loads the user's rights.
+        cbBenutzer_DropDown(Nothing, Nothing)
+        cbBenutzer.Text = Login_NG.tbBenutzer.Text
     End Sub
 
     Private Sub cbBenutzer_DropDown(sender As Object, e As EventArgs) Handles cbBenutzer.DropDown
