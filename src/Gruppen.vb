@@ -127,6 +127,7 @@ Public Class Gruppen
                     NG_EinstellungenTableAdapter.UpdateGruppe2loeschen(selected_gruppenname)
                     Me.NG_GruppeZuweisen.FillGruppe(Me.Tuning_DatenbankDataSet.NG_GruppeZuweisen)
                     Einstellungen.cbGruppe1.Items.Remove(selected_gruppenname)
+                    Einstellungen.cbGruppe2.Items.Remove(selected_gruppenname)
                     cbGruppe.SelectedIndex = 0
                     cbGruppe.Items.Remove(selected_gruppenname)
                     dgvcbGruppe1.Items.Remove(selected_gruppenname)
