@@ -113,8 +113,8 @@ Public Class Login_NG
     '---------------------------------------------------------------------------------------------------------------------
 
     Public Function Abfrage_Spalte(ByVal Tabelle As String, ByVal Spalte As String) As String
-        Dim verbindung___ou As New SqlConnection(My.Settings.Tuning_DatenbankConnectionString)
-        Dim sql_cmd As New SqlCommand
+        Using verbindung___ou As New SqlConnection(My.Settings.Tuning_DatenbankConnectionString)
+        Using sql_cmd As New SqlCommand
 
 
         sql_cmd.CommandText = "IF EXISTS (SELECT * FROM INFORMATION_SCHEMA.COLUMNS WHERE TABLE_NAME = @Tabelle AND COLUMN_NAME = @Spalte)
@@ -125,6 +125,8 @@ Public Class Login_NG
         sql_cmd.Connection = verbindung___ou
         verbindung___ou.Open()
         Return sql_cmd.ExecuteScalar.ToString
+        End Using
+        End Using
     End Function
 
 
