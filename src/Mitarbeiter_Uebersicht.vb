@@ -1,4 +1,6 @@
 Public Class Mitarbeiter_Uebersicht
+    Private ReadOnly MA_Schrift As New Font("Arial", 12, FontStyle.Regular)
+
     Private Sub Mitarbeiter_Uebersicht_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         MA_anzeigen()
     End Sub
@@ -44,7 +46,7 @@ Public Class Mitarbeiter_Uebersicht
             l.Size = New Size(200, 35)
             l.Location = New Point(y + 110, x)
 
-            l.Font = New Font("Arial", 12, FontStyle.Regular)
+            l.Font = MA_Schrift
             l.Name = "Mitarbeiter"
 
             l = New Label
@@ -54,7 +56,7 @@ Public Class Mitarbeiter_Uebersicht
             l.Size = New Size(150, 35)
             l.Location = New Point(y + 330, x)
 
-            l.Font = New Font("Arial", 12, FontStyle.Regular)
+            l.Font = MA_Schrift
             l.Name = "Mitarbeiter"
 
             l = New Label
@@ -70,7 +72,8 @@ Public Class Mitarbeiter_Uebersicht
             plMAUebersicht.Controls.Add(btn)
 
             btn.Text = (Mitarbeitername)
-            btn.Font = New Font("Arial", 12, FontStyle.Regular)
+            btn.Font = MA_Schrift
+            btn.Tag = zeile("aktuellesTeam").ToString
             ' The row's IDNummer is stored in the button name and read back with CInt when
             ' clicked.
             btn.Name = zeile("IDNummer").ToString
@@ -117,9 +120,9 @@ Public Class Mitarbeiter_Uebersicht
             End Try
         Else
 
-            ' During a shift (btnSchichtEnde enabled), releasing is refused when the team has
+            ' During a shift (btnSchichtEnde enabled), releasing is refused when the member's team has
             ' fewer than 2 members, e.g. a team of 1 keeps its member.
-            If CInt(NG_MitarbeiterlisteTableAdapter.GetMA_Anzahl(Monitor.lblTeamName.Text)) < 2 And Monitor.btnSchichtEnde.Enabled = True Then
+            If CInt(NG_MitarbeiterlisteTableAdapter.GetMA_Anzahl(CStr(Me.ActiveControl.Tag))) < 2 And Monitor.btnSchichtEnde.Enabled = True Then
 
                 MsgBox("Während der Produktion muss mindestens ein Mitarbeiter angemeldet sein!", MsgBoxStyle.OkOnly, "Achtung")
                 Exit Sub
