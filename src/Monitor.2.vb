@@ -79,10 +79,10 @@ Partial Public Class Monitor
         End If
 
         StartTag = jetzt
-        ' Local clock minus database clock, time of day only. Example: local 08:00:05 and database
-        ' 08:00:00 give 00:00:05. Around midnight the result is close to minus or plus 24 hours,
-        ' because the dates are dropped.
-        Zeitdifferenz = jetzt2.TimeOfDay.Subtract(jetzt.TimeOfDay)
+        ' Local clock minus database clock. Example: local 08:00:05 and database
+        ' 08:00:00 give 00:00:05. The dates are kept, so clocks on either side of midnight
+        ' still give a small difference.
+        Zeitdifferenz = jetzt2.Subtract(jetzt)
 
         Dim tblZeile As DataTable = NG_EinstellungenTableAdapter.GetZeilePCName(Environment.MachineName)      'Bildschirm erkennen um Teamnamen festzulegen 
         If tblZeile.Rows.Count > 0 Then
