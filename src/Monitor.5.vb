@@ -51,6 +51,7 @@ Partial Public Class Monitor
             ' Turned off so the timer cannot fire again while this run is still working. It is
             ' turned back on at the end.
             TimerPlanzeiten.Enabled = False
+            Try
 
             If File.Exists(pfad) Then
                 Try
@@ -97,16 +98,19 @@ Partial Public Class Monitor
                         plneu = Replace(Daten, ".", ",")
                     End If
 
-                    If IsNumeric(plneu) And CDec(plneu) > 0 Then
+                    If IsNumeric(plneu) AndAlso CDec(plneu) > 0 Then
                         Taktmax = CDec(plneu)
                     End If
 
                     plneu = ""
                     pstueckneu = ""
-                    ' The file is deleted only after it was parsed. Any exception leaves it in
-                    ' place, and the next tick reads it again.
+                    ' The file is deleted only after it was parsed. A read error leaves it in
+                    ' place, and the next tick reads it again. Content that cannot be parsed is
+                    ' logged and deleted.
                     My.Computer.FileSystem.DeleteFile(pfad)
-                Catch
+                Catch ex As Exception
+                    log_schreiben(ex.Message, TraceEventType.Error)
+                    If Not TypeOf ex Is IOException Then File.Delete(pfad)
                     TimerPlanzeiten.Enabled = True
                     Exit Sub
                 End Try
@@ -122,6 +126,7 @@ Partial Public Class Monitor
                 Else
                     werkstuecknamealt = ""
                 End If
+                neueWerkstueck = False
 
                 If Not werkstuecknamealt Is Nothing Then
                     For Each item As String In cbWerkstueck.Items
@@ -227,7 +232,7 @@ Partial Public Class Monitor
                 If My.Settings.Zeit_Puffern And produktiv Then
                     If Not btnplus.Visible Then
                         'Wird bei getakteten Prozessen die Taktzeit des Pufferns übernommen.
-                        pfT = Taktmax - Zeit * MA_Anzahl
+                        pfT = Taktmax / MA_Anzahl - Zeit
                     Else
                         pfT = Taktmax - Zeit
                     End If
@@ -283,7 +288,9 @@ Partial Public Class Monitor
             End If
             Call Update_Status()
 
-            TimerPlanzeiten.Enabled = True
+            Finally
+                TimerPlanzeiten.Enabled = True
+            End Try
         End If
 
         ' Shows mm:ss since the last downtime. Minutes are not capped: 3725 s gives 62:05.
