@@ -251,11 +251,6 @@ Partial Public Class Monitor
             If MsgBox("Schicht wirklich abschließen?", MsgBoxStyle.YesNo, "Abfrage") <> MsgBoxResult.Yes Then Exit Sub
         End If
 
-        btnSchichtStart.Enabled = True
-        btnSchichtEnde.Enabled = False
-        btnPause.Enabled = False
-        btnStorno.Enabled = False
-
         Dim dimDateEnd As DateTime
         Try
 
@@ -268,6 +263,12 @@ Partial Public Class Monitor
             MsgBox("Verbindung zum Server ist fehlgeschlagen!", vbOKOnly, "Achtung")
             Exit Sub
         End Try
+
+        btnSchichtStart.Enabled = True
+        btnSchichtEnde.Enabled = False
+        btnPause.Enabled = False
+        btnStorno.Enabled = False
+
         Dim clientDate As DateTime = DateTime.Now
 
         Dim timeDiff As Decimal = clientDate.Subtract(letzterTakt).TotalSeconds
@@ -373,7 +374,8 @@ Partial Public Class Monitor
                 MsgBox("Das hinterlegte Schichtmodell existiert nicht mehr. Bitte ein anderes Schichtmodell auswählen!",, "Achtung")
                 TimerSchichtmodell.Enabled = False
                 chbganzeSchicht.Visible = False
-                ' Leaving here also skips closing Stoergrunderfassung.
+                ' Stoergrunderfassung is closed before leaving here.
+                Stoergrunderfassung.Close()
                 Exit Sub
             End If
             SchichtZeiten = NG_SchichtmodelleTableAdapter.GetSchichtmodell(ZeileEinst("Schichtmodell").ToString)
