@@ -131,7 +131,7 @@ Partial Public Class Monitor
             If ProdNG Then
                 StillZeit = 0
             Else
-                StillZeit = aktJetzt.Subtract(letzterTakt).TotalSeconds * MA_Anzahl
+                StillZeit = aktJetzt.Subtract(letzterTakt).TotalSeconds
             End If
 
 
@@ -574,9 +574,14 @@ Partial Public Class Monitor
         Dim result As MsgBoxResult
         Dim jetzt As Date = Now
 
-        ' Not inside a Try. A failed server read here raises out of Closing.
-        Dim datumServer = DatumZeitTableAdapter.GetDatumZeit
-        Dim serverZeit As Date = datumServer.Value
+        ' A failed server read here is logged and does not raise out of Closing.
+        Dim serverZeit As Date
+        Try
+            Dim datumServer = DatumZeitTableAdapter.GetDatumZeit
+            serverZeit = datumServer.Value
+        Catch ex As Exception
+            log_schreiben(ex.Message, TraceEventType.Error)
+        End Try
 
         Dim ProdNG As Boolean = cbStoergrund.Text = My.Resources.ProjektStrings.keineProdStr And My.Settings.keineProd
 
