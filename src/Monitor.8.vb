@@ -205,11 +205,19 @@ Partial Public Class Monitor
                 Exit Sub
             End Try
         Else
-            If My.Settings.keineProd And (cbStoergrund.Text = My.Resources.ProjektStrings.keineProdStr) Then
-                NG_EinstellungenTableAdapter.UpdateStatus(1, lblTeamName.Text)
-            Else
-                NG_EinstellungenTableAdapter.UpdateStatus(3, lblTeamName.Text)
-            End If
+            Try
+                If My.Settings.keineProd And (cbStoergrund.Text = My.Resources.ProjektStrings.keineProdStr) Then
+                    NG_EinstellungenTableAdapter.UpdateStatus(1, lblTeamName.Text)
+                Else
+                    NG_EinstellungenTableAdapter.UpdateStatus(3, lblTeamName.Text)
+                End If
+            Catch ex As Exception
+                log_schreiben(ex.Message, TraceEventType.Error)
+                Stoergrunderfassung.Close()
+                TimerDiagrammzeichnen.Enabled = False
+                MsgBox("Verbindung zum Server ist fehlgeschlagen!", MsgBoxStyle.OkOnly, "Achtung")
+                Exit Sub
+            End Try
 
         End If
 
@@ -343,8 +351,8 @@ Partial Public Class Monitor
         ' every tick. A value of 1500 shows as "2 sek".
         pbarTaktzeit.PerformStep()
         If My.Settings.Status_Taktzeit_anzeigen Then
-            Using g As System.Drawing.Graphics = pbarTaktzeit.CreateGraphics
-                g.DrawString(Math.Ceiling((pbarTaktzeit.Value) / 1000).ToString + " sek", New System.Drawing.Font("Microsoft Sans Serif", 12, System.Drawing.FontStyle.Bold),
+            Using g As System.Drawing.Graphics = pbarTaktzeit.CreateGraphics, f As New System.Drawing.Font("Microsoft Sans Serif", 12, System.Drawing.FontStyle.Bold)
+                g.DrawString(Math.Ceiling((pbarTaktzeit.Value) / 1000).ToString + " sek", f,
                 System.Drawing.Brushes.Black, New PointF(CInt(pbarTaktzeit.Width / 2 - 20), 6))
             End Using
         End If
@@ -404,7 +412,6 @@ Partial Public Class Monitor
 #Region "Waage"
     'Client Objekt, Network stream , stream reader, writer
     Private Sub Waage_verbinden()
-        Dim Werkstuecktable As DataTable = Waage_EinstellungenTableAdapter.GetZeileWaage(lblTeamName.Text)
 
         ' A new client is created for every connect attempt. Connect blocks, hence the wait
         ' cursor.
@@ -413,6 +420,7 @@ Partial Public Class Monitor
         client.ReceiveTimeout = 2000
 
         Try
+            Dim Werkstuecktable As DataTable = Waage_EinstellungenTableAdapter.GetZeileWaage(lblTeamName.Text)
             Cursor = Cursors.WaitCursor
             client.Connect(Werkstuecktable.Rows(0).Item("IPNummer").ToString(), Werkstuecktable.Rows(0).Item("Port"))
             Cursor = Cursors.Default
