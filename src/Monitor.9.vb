@@ -36,9 +36,9 @@ Partial Public Class Monitor
             btnwaage.Enabled = True
             btnwaage.BackgroundImage = My.Resources.Symbol_Waage_grün
 
-            ' Replies of 29 characters or fewer are logged as errors and not parsed. Polling
+            ' Replies of 30 characters or fewer are logged as errors and not parsed. Polling
             ' restarts here only while Wiegenaktiv is set.
-            If Antwort = "" Or Antwort.Length <= 29 Then
+            If Antwort = "" Or Antwort.Length <= 30 Then
                 log_schreiben("Antwort von Waage: " & Antwort, TraceEventType.[Error])
                 If Wiegenaktiv = True Then TimerWaage.Enabled = True
                 Exit Sub
@@ -279,6 +279,7 @@ Partial Public Class Monitor
                         ModulID = 41
                         Ausgangsmodul = Eingangsmodul
                     End If
+                    Ausgangsmodul = Eingangsmodul
                     Me.Cursor = Cursors.Default
             End Select
         Catch
