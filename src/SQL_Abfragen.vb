@@ -30,7 +30,7 @@ Partial Public Class SQL_Abfragen
 
     Public Function SQL_Anweisung(Anweisungtxt As String, Datum As DateTime, Team As String, Schicht As Integer) As DataTable
         Dim Verbindungstring As String = My.Settings.Tuning_DatenbankConnectionString
-        Dim Verbindung As New SqlConnection(Verbindungstring)
+        Using Verbindung As New SqlConnection(Verbindungstring)
         Dim Befehl As New SqlCommand
         Befehl.Parameters.AddWithValue("@Datum", Datum)
         Befehl.Parameters.AddWithValue("@Team", Team)
@@ -44,6 +44,7 @@ Partial Public Class SQL_Abfragen
         Dim DataTabe As New DataTable
         DataTabe.Load(DatReder)
         Return DataTabe
+        End Using
     End Function
 
     ''' <summary>
@@ -52,7 +53,7 @@ Partial Public Class SQL_Abfragen
     ''' </summary>
     Public Function SQL_AnweisungBereich(Anweisungtxt As String, StartDatum As DateTime, EndeDatum As DateTime, Team As String, StartSchicht As Integer, EndeSchicht As Integer, Werkstueck As String, Gruppe As String, Vorgang As Integer) As DataTable
         Dim Verbindungstring As String = My.Settings.Tuning_DatenbankConnectionString
-        Dim Verbindung As New SqlConnection(Verbindungstring)
+        Using Verbindung As New SqlConnection(Verbindungstring)
         Dim Befehl As New SqlCommand
         Befehl.Parameters.AddWithValue("@StartDatum", StartDatum)
         Befehl.Parameters.AddWithValue("@EndeDatum", EndeDatum)
@@ -73,6 +74,7 @@ Partial Public Class SQL_Abfragen
         Dim DataTabe As New DataTable
         DataTabe.Load(DatReder)
         Return DataTabe
+        End Using
     End Function
 
 End Class
