@@ -10,7 +10,7 @@ Public Class Schichtbearbeiten
     Dim IDletzterTakt As Integer
     Public uebergabe As Integer
     ''' <summary>
-    ''' Reject count as last loaded; saving inserts only the change against it.
+    ''' Reject count as last loaded or saved; saving inserts only the change against it.
     ''' </summary>
     Dim SchlechtSt As Integer
     Dim ZeileTakt As DataRow
@@ -52,6 +52,7 @@ Public Class Schichtbearbeiten
 
     Sub aktualisieren()
         'Funktion um den letzten Takt und die letzte Schicht des Teams zu finden 
+        If nudSchicht.Text = "" Then Exit Sub
         Dim SchichtNr As Byte = nudSchicht.Text
         Dim Uhrzeit As DateTime = DatumZeitTableAdapter.GetDatumZeit
         Dim AnzahlSt As Integer
@@ -301,8 +302,9 @@ Public Class Schichtbearbeiten
                 NG_HistorieTableAdapter.UpdateTakt(dtpTaktendeEnde.Value.Subtract(CDate(tbTaktStartEnde.Text)).TotalSeconds, dtpTaktendeEnde.Value.Date.ToString, dtpTaktendeEnde.Value.TimeOfDay.ToString, dtpTaktendeEnde.Value.Date.Subtract(dtpDatum.Value.Date).TotalDays, IDletzterTakt)
                 If CDec(tbSchlechtSt.Text) - SchlechtSt <> 0 Then NG_HistorieTableAdapter.InsertStatusDatumZeit(ZeileTakt.Item("Datum").ToString, ZeileTakt.Item("Zeit").ToString, ZeileTakt.Item("TeamID"), False, 6, 0, "", CType(nudSchicht.Text, Byte?), ZeileTakt.Item("Mitarbeiter"), ZeileTakt.Item("Tagwechsel"), ZeileTakt.Item("Modus"), CDec(tbSchlechtSt.Text) - SchlechtSt, 0)
             End If
+            SchlechtSt = CInt(CDec(tbSchlechtSt.Text))
+            MsgBox("Speichern erfolgreich!", vbOKOnly, "Info")
         End If
-        MsgBox("Speichern erfolgreich!", vbOKOnly, "Info")
     End Sub
 
     Private Sub btnStoerungen_Click(sender As Object, e As EventArgs) Handles btnStoerungen.Click
