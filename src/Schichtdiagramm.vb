@@ -61,6 +61,12 @@ Public Class Schichtdiagramm
 
         dtpDatum.Value = DatumZeitTableAdapter.GetDatum
 
+        If Login_NG.Abfrage_Spalte("NG_Einstellungen", "TaktSchnitt") = "JA" Then
+            chbStueckanzeige.Visible = True
+            chbStueckanzeige.Checked = True
+            chMonitor.ChartAreas("ChartArea1").AxisY.Title = "Stück"
+        End If
+
         ' When the form is not opened through btnDiagramm, the overview's team is preselected and
         ' the chart is drawn right away.
         If AuswertungenUebersicht.ActiveControl.Name <> "btnDiagramm" Then
@@ -85,12 +91,6 @@ Public Class Schichtdiagramm
             End If
 
             btnaktualisieren_Click(Nothing, Nothing)
-        End If
-
-        If Login_NG.Abfrage_Spalte("NG_Einstellungen", "TaktSchnitt") = "JA" Then
-            chbStueckanzeige.Visible = True
-            chbStueckanzeige.Checked = True
-            chMonitor.ChartAreas("ChartArea1").AxisY.Title = "Stück"
         End If
 
     End Sub
@@ -143,6 +143,7 @@ Public Class Schichtdiagramm
 
         ' Rows(0) requires a settings row for the selected team.
         ZeileEinstell = NG_EinstellungenTableAdapter.GetZeileTeam(cbTeamName.Text).Rows(0)
+        chbganzeSchicht.Visible = False
         ' In manual start/end mode there is no model, so chbganzeSchicht stays hidden and no shift
         ' end is drawn.
         If ZeileEinstell("Schichtmodell").ToString <> "manuelles Schicht-Start/Ende" Then
@@ -420,7 +421,7 @@ Public Class Schichtdiagramm
             End If
 
             'Ende des Schichtmodells einzeichnen
-            If aktStatus > 1 And chbganzeSchicht.Checked = True And CByte(nudSchicht.Text) <= 3 And CByte(nudSchicht.Text) <> 0 Then
+            If aktStatus > 1 And chbganzeSchicht.Checked = True And SchichtmodellVorhanden = True And CByte(nudSchicht.Text) <= 3 And CByte(nudSchicht.Text) <> 0 Then
                 ' The schedule row is picked by DayOfWeek (0 = Sunday), so the model table needs
                 ' seven rows in Sunday-first order. The columns read are Start1..Start3 and
                 ' Ende1..Ende3.
@@ -645,6 +646,7 @@ Public Class Schichtdiagramm
         Dim zc As New RectangleF(30, 50, Anzeigedrucken.DefaultPageSettings.PrintableArea.Height - 40, Anzeigedrucken.DefaultPageSettings.PrintableArea.Width - 60)
         plganzesBild.DrawToBitmap(ch, ec)
         e.Graphics.DrawImage(ch, zc, ec, GraphicsUnit.Pixel)
+        ch.Dispose()
         Kinder_zeichnen(plganzesBild, e.Graphics, zc)
 
     End Sub
