@@ -33,6 +33,7 @@ Public Class Schlechtstueck_eingeben
     End Sub
 
     Private Sub btnminus_Click(sender As Object, e As EventArgs) Handles btnminus.Click
+        If IsNumeric(tbStueck.Text) = False Then Exit Sub
         If (CInt(tbStueck.Text) > 0) Then
             tbStueck.Text = (CInt(tbStueck.Text) - 1).ToString()
         End If
@@ -40,6 +41,7 @@ Public Class Schlechtstueck_eingeben
 
     Private Sub btnplus_Click(sender As Object, e As EventArgs) Handles btnplus.Click
         ' Plus and minus keep the count between 0 and 9999.
+        If IsNumeric(tbStueck.Text) = False Then Exit Sub
         If (CInt(tbStueck.Text) < 9999) Then
             tbStueck.Text = (CInt(tbStueck.Text) + 1).ToString()
         End If
