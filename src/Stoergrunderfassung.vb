@@ -113,8 +113,8 @@ Public Class Stoergrunderfassung
                 .AutoSize = True
                 .Location = New Point(abstandlinks, abstand)
                 .Font = New Font("Arial", 14, FontStyle.Regular)
-                ' boostSchriftG is not reset here, so shrinking starts from the last reason
-                ' button's size.
+                ' boostSchriftG is reset here, so shrinking starts again from 14 pt.
+                boostSchriftG = 14
                 While .Size.Width > buttonBreite
                     boostSchriftG -= 0.5D
                     .Font = New Font("Arial", boostSchriftG, FontStyle.Bold)
