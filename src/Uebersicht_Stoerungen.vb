@@ -80,7 +80,8 @@ Public Class Uebersicht_Stoerungen
                 plStoerungen.Controls.Add(Zeit)
                 ' The row stores the end time and the duration in seconds, so the start is end
                 ' minus duration. For example, 10:15:00 with Dauer 90 gives 10:13:30.
-                Zeit.Text = CType(Historie("Zeit"), TimeSpan).Subtract(TimeSpan.FromSeconds(CType(Historie("Dauer"), Integer))).ToString("hh\:mm\:ss")
+                ' One day is added first, so a stop that began before midnight still shows its clock time.
+                Zeit.Text = CType(Historie("Zeit"), TimeSpan).Add(TimeSpan.FromDays(1)).Subtract(TimeSpan.FromSeconds(CType(Historie("Dauer"), Integer))).ToString("hh\:mm\:ss")
                 Zeit.TextAlign = HorizontalAlignment.Center
                 Zeit.Size = New Size(100, 32)
                 Zeit.Location = New Point(l, t)
