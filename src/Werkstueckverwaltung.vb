@@ -223,6 +223,7 @@ Public Class Werkstueckverwaltung
 
         ' Reads column A from row 1 downward and stops at the first empty cell. An empty cell
         ' reads as Nothing, which VB's = treats as equal to "".
+        Try
         For i = 1 To 999999
 
             celltext = CStr(objSheet.Range("A" + CStr(zaehler)).Value)
@@ -247,6 +248,7 @@ Public Class Werkstueckverwaltung
 
         cbTeam_SelectedIndexChanged(Nothing, Nothing)
 
+        Finally
         objBook.Close()
         objExcel.Quit()
 
@@ -257,6 +259,7 @@ Public Class Werkstueckverwaltung
         Marshal.ReleaseComObject(objExcel)
 
         Me.Cursor = Cursors.Default
+        End Try
 
     End Sub
 
