@@ -1203,11 +1203,11 @@ Partial Public Class Auswertungen
                     End If
                     If rbWoche.Checked Then 'Auswertung einer Woche des Termines
 
-                        ' A week ends on the Sunday after dt, or at dtpbis if that comes
+                        ' A week ends on the Sunday of dt's week, or at dtpbis if that comes
                         ' first. Example: a Wednesday has DayOfWeek 3, so 7 - 3 = 4 days later
-                        ' is Sunday.
-                        If dt.AddDays(7 - dt.DayOfWeek).Date < dtpbis.Value.Date Then
-                            WochenstartLast = dt.AddDays(7 - dt.DayOfWeek)
+                        ' is Sunday; a Sunday ends its own week.
+                        If dt.AddDays((7 - dt.DayOfWeek) Mod 7).Date < dtpbis.Value.Date Then
+                            WochenstartLast = dt.AddDays((7 - dt.DayOfWeek) Mod 7)
 
                         Else
                             WochenstartLast = dtpbis.Value
