@@ -391,7 +391,7 @@ Partial Public Class Auswertungen
                     My.Resources.ProjektStrings.SchichtenStr + "  " + nudvonSchicht.Text + " - " + nudbisSchicht.Text
 
                     e.Graphics.DrawString(Text1, NGFont, schwarzerPinsel, 100, PosDruckZeile)
-                    e.Graphics.DrawString(DatumZeitTableAdapter.GetDatumZeit.ToString, BeschriftungsFont, schwarzerPinsel, New Rectangle(CInt(AnzeigeDrucken.DefaultPageSettings.PrintableArea.Width) - 350, PosDruckZeile, 300, 30), horzRechts)
+                    e.Graphics.DrawString(DatumZeitTableAdapter.GetDatumZeit.ToString, BeschriftungsFont, schwarzerPinsel, New Rectangle(CInt(If(AnzeigeDrucken.DefaultPageSettings.Landscape, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Width)) - 350, PosDruckZeile, 300, 30), horzRechts)
                     PosDruckZeile += 40
                     e.Graphics.DrawString(Text2, BeschriftungsFont, schwarzerPinsel, 100, PosDruckZeile)
                     PosDruckZeile += 30
@@ -413,9 +413,9 @@ Partial Public Class Auswertungen
                     ' The fit check comes before drawing, so on overflow nothing is drawn and the
                     ' whole chart moves to the next page. It moves only once: page 2 draws it
                     ' whether it fits or not, so a chart taller than the page cannot page forever.
-                    If Seitenanzahl = 1 And PosDruckZeile + (Faktor * bmp.Height) > AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height - 30 Then
+                    If Seitenanzahl = 1 And PosDruckZeile + (Faktor * bmp.Height) > If(AnzeigeDrucken.DefaultPageSettings.Landscape, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Width, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height) - 30 Then
                         e.HasMorePages = True
-                        e.Graphics.DrawString(My.Resources.ProjektStrings.SeiteStr + ": " & Seitenanzahl, BeschriftungsFontklein, schwarzerPinsel, New Rectangle(450, CInt(AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height) - 20, 300, 30), horzRechts)
+                        e.Graphics.DrawString(My.Resources.ProjektStrings.SeiteStr + ": " & Seitenanzahl, BeschriftungsFontklein, schwarzerPinsel, New Rectangle(450, CInt(If(AnzeigeDrucken.DefaultPageSettings.Landscape, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Width, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height)) - 20, 300, 30), horzRechts)
                         Exit Sub
                     End If
                     ChartWaage.DrawToBitmap(bmp, position)
@@ -453,7 +453,7 @@ Partial Public Class Auswertungen
                 End If
             End If
 
-            e.Graphics.DrawString(My.Resources.ProjektStrings.SeiteStr + ": " & Seitenanzahl, BeschriftungsFontklein, schwarzerPinsel, New Rectangle(450, CInt(AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height) - 20, 300, 30), horzRechts)
+            e.Graphics.DrawString(My.Resources.ProjektStrings.SeiteStr + ": " & Seitenanzahl, BeschriftungsFontklein, schwarzerPinsel, New Rectangle(450, CInt(If(AnzeigeDrucken.DefaultPageSettings.Landscape, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Width, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height)) - 20, 300, 30), horzRechts)
 
             ' When the last content ended inside the page, the job counts as finished. The lists
             ' are reloaded for the first team and the counter is reset, so the next print starts
