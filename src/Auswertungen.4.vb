@@ -36,6 +36,7 @@ Partial Public Class Auswertungen
         Dim DGVBreiten(20) As Integer
         Dim Berechnung As Double
         Dim i As Integer = 51
+        Try
 
         ' An 1800-wide panel is printed as a single image instead of the paged report, and
         ' Seitenanzahl is not touched.
@@ -55,6 +56,7 @@ Partial Public Class Auswertungen
             plAuswertung.DrawToBitmap(bmp, rect)
             e.Graphics.DrawImage(bmp, position, rect, GraphicsUnit.Pixel)
             Kinder_zeichnen(plAuswertung, e.Graphics, position)
+            bmp.Dispose()
 
             plAuswertung.Height = PanelHoehe
             plAuswertung.AutoScroll = True
@@ -415,11 +417,13 @@ Partial Public Class Auswertungen
                     ' whether it fits or not, so a chart taller than the page cannot page forever.
                     If Seitenanzahl = 1 And PosDruckZeile + (Faktor * bmp.Height) > If(AnzeigeDrucken.DefaultPageSettings.Landscape, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Width, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height) - 30 Then
                         e.HasMorePages = True
+                        bmp.Dispose()
                         e.Graphics.DrawString(My.Resources.ProjektStrings.SeiteStr + ": " & Seitenanzahl, BeschriftungsFontklein, schwarzerPinsel, New Rectangle(450, CInt(If(AnzeigeDrucken.DefaultPageSettings.Landscape, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Width, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height)) - 20, 300, 30), horzRechts)
                         Exit Sub
                     End If
                     ChartWaage.DrawToBitmap(bmp, position)
                     e.Graphics.DrawImage(bmp, NeuePosi, position, GraphicsUnit.Pixel)
+                    bmp.Dispose()
                     ChartWaage.BorderSkin.PageColor = System.Drawing.SystemColors.GradientInactiveCaption
                 Else
                     chAnzeige2.BorderSkin.PageColor = Nothing
@@ -441,6 +445,8 @@ Partial Public Class Auswertungen
                     ' drawn whether they fit or not.
                     If Seitenanzahl = 1 And PosDruckZeile + (Faktor * chAnzeige1.Height * 2) > AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height - 30 Then
                         e.HasMorePages = True
+                        bmp1.Dispose()
+                        bmp2.Dispose()
                         e.Graphics.DrawString(My.Resources.ProjektStrings.SeiteStr + ": " & Seitenanzahl, BeschriftungsFontklein, schwarzerPinsel, New Rectangle(450, CInt(AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height) - 20, 300, 30), horzRechts)
                         Exit Sub
                     End If
@@ -448,6 +454,8 @@ Partial Public Class Auswertungen
                     chAnzeige2.DrawToBitmap(bmp2, position)
                     e.Graphics.DrawImage(bmp1, NeuePosi1, position, GraphicsUnit.Pixel)
                     e.Graphics.DrawImage(bmp2, NeuePosi2, position, GraphicsUnit.Pixel)
+                    bmp1.Dispose()
+                    bmp2.Dispose()
                     chAnzeige2.BorderSkin.PageColor = System.Drawing.SystemColors.GradientInactiveCaption
                     chAnzeige1.BorderSkin.PageColor = System.Drawing.SystemColors.GradientInactiveCaption
                 End If
@@ -469,6 +477,16 @@ Partial Public Class Auswertungen
                 Seitenanzahl = 0
             End If
         End If
+        Finally
+            NGFont.Dispose()
+            UeberschriftFont.Dispose()
+            BeschriftungsFont.Dispose()
+            BeschriftungsFontklein.Dispose()
+            schwarzerPinsel.Dispose()
+            roterPinsel.Dispose()
+            horzRechts.Dispose()
+            horzLinks.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
