@@ -230,6 +230,7 @@ Partial Public Class Auswertungen
         ' The loop runs backwards because Dispose removes the control from Controls, which would
         ' shift later indexes.
         For k = plAuswertung.Controls.Count - 1 To 0 Step -1
+            If TypeOf plAuswertung.Controls(k) Is PictureBox AndAlso plAuswertung.Controls(k).Name Like "Liste*" AndAlso DirectCast(plAuswertung.Controls(k), PictureBox).Image IsNot Nothing Then DirectCast(plAuswertung.Controls(k), PictureBox).Image.Dispose()
             If plAuswertung.Controls(k).Name Like "Liste*" Then plAuswertung.Controls(k).Dispose()
         Next
 
@@ -441,11 +442,11 @@ Partial Public Class Auswertungen
 
                     For i As Integer = 0 To 12
                         If i = 0 Then
-                            ' The label has three lines: year or month, actual value, target. CInt
-                            ' rounds the target before formatting, so 87.6 shows as "88.0".
-                            .Points.AddXY((dtpvon.Value.Year - 1).ToString & vbCrLf & IstWerte(i).ToString("0.0") & vbCrLf & CInt(Team.Rows(0).Item("Ziel" & iLoop)).ToString("0.0"), IstWerte(i))
+                            ' The label has three lines: year or month, actual value, target. The
+                            ' target is formatted with one decimal, so 87.6 shows as "87.6".
+                            .Points.AddXY((dtpvon.Value.Year - 1).ToString & vbCrLf & IstWerte(i).ToString("0.0") & vbCrLf & CDec(Team.Rows(0).Item("Ziel" & iLoop)).ToString("0.0"), IstWerte(i))
                         Else
-                            .Points.AddXY(MonthName(i, False).Substring(0, 3) & vbCrLf & IstWerte(i).ToString("0.0") & vbCrLf & CInt(Team.Rows(0).Item("Ziel" & iLoop)).ToString("0.0"), IstWerte(i))
+                            .Points.AddXY(MonthName(i, False).Substring(0, 3) & vbCrLf & IstWerte(i).ToString("0.0") & vbCrLf & CDec(Team.Rows(0).Item("Ziel" & iLoop)).ToString("0.0"), IstWerte(i))
                         End If
 
                     Next
@@ -542,7 +543,7 @@ Partial Public Class Auswertungen
             NRFTDaldaro = 0.0
         End If
 
-        If SummePauseDauer > 0 Then
+        If SummePauseDauer > 0 AndAlso SummePauseDauer - Ruesten <> 0 Then
             ' Setup time is removed from the base. For example, 1000 s total, 100 s setup and 720
             ' s productive gives 180/900 = 20 %.
             StillstandDaldaro = ((SummePauseDauer - Ruesten - Produktivzeit) / (SummePauseDauer - Ruesten)) * 100
