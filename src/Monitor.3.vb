@@ -25,9 +25,9 @@ Partial Public Class Monitor
         Dim TabHistorie As New DataTable
         Dim TabWerkstueck As New DataTable
 
-        ' Local clock time of day minus server time of day, with the dates ignored. For example,
-        ' local 08:00:05 against server 08:00:00 gives 5 seconds.
-        Zeitdifferenz = Timeraktuell.TimeOfDay.Subtract(Datumakt.TimeOfDay)
+        ' Local clock minus server clock, dates kept. For example, local 08:00:05 against
+        ' server 08:00:00 gives 5 seconds.
+        Zeitdifferenz = Timeraktuell.Subtract(Datumakt)
         ' Both placeholder values count as no key stored. A key used by more than one team also
         ' blocks the start.
         If KeyCodeTeam = "-------------------" Or KeyCodeTeam = "-------dummy-------" Then

@@ -225,7 +225,7 @@ Partial Public Class Monitor
                 Dim Taktstart As Date
                 Try
                     ' The start time comes from the database server, so Zeitdifferenz is the
-                    ' offset between local and server time of day, e.g. 08:00:05 local against
+                    ' offset between local and server clock, e.g. 08:00:05 local against
                     ' 08:00:02 server gives 3 s.
                     Taktstart = CType(DatumZeitTableAdapter.GetDatumZeit.Value, DateTime)
                 Catch ex As Exception
@@ -250,7 +250,7 @@ Partial Public Class Monitor
                     TimerStatusAbfrage.Interval = 1800
                     Takteauslassen = 0
                 End If
-                Zeitdifferenz = Taktende.TimeOfDay.Subtract(Taktstart.TimeOfDay)
+                Zeitdifferenz = Taktende.Subtract(Taktstart)
                 TimerTakt.Enabled = False
                 Timerpbar.Enabled = False
                 pbarTaktzeit.Value = 0
@@ -451,7 +451,7 @@ Partial Public Class Monitor
                     Exit Sub
                 End Try
                 Taktende = Now
-                Zeitdifferenz = Taktende.TimeOfDay.Subtract(Taktstart.TimeOfDay)
+                Zeitdifferenz = Taktende.Subtract(Taktstart)
                 Taktzeit = Taktende.Subtract(letzterTakt).TotalSeconds
 
                 ' A SignalStueck of 8 or more skips the piece counter. The result overwrites the

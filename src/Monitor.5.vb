@@ -47,7 +47,7 @@ Partial Public Class Monitor
 
         If NG_ZeitübergabeTableAdapter.GetPlanzeiten(lblTeamName.Text).Rows.Count > 0 Or File.Exists(pfad) Then
             'Zeit
-            Zeitdifferenz = AktuelleZeit.TimeOfDay.Subtract(Startzeit.TimeOfDay)
+            Zeitdifferenz = AktuelleZeit.Subtract(Startzeit)
             ' Turned off so the timer cannot fire again while this run is still working. It is
             ' turned back on at the end.
             TimerPlanzeiten.Enabled = False
@@ -322,7 +322,7 @@ Partial Public Class Monitor
         End Try
 
         AktuelleZeit = Now
-        Zeitdifferenz = AktuelleZeit.TimeOfDay.Subtract(Startzeit.TimeOfDay)
+        Zeitdifferenz = AktuelleZeit.Subtract(Startzeit)
         'Pufferübernahme nach Pause
         If PuffernachPause > 0 Then
             pfT = 0

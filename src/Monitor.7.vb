@@ -349,7 +349,7 @@ Partial Public Class Monitor
 
 
         'Verschiebung eintragen 
-        Zeitdifferenz = Now.TimeOfDay.Subtract(serverZeit.TimeOfDay)
+        Zeitdifferenz = Now.Subtract(serverZeit)
 
 
         lblDatum.Text = serverZeit.ToString("dd.MM.yyyy")
