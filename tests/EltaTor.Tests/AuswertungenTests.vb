@@ -342,6 +342,26 @@ Public Class AuswertungenTests
         End Try
     End Sub
 
+    ' J31 by week: a week that starts on a Sunday ends that Sunday, under that week's number.
+    <Fact>
+    Public Sub Trend_nach_Wochen()
+        Dim t = Team()
+        Zeile(t.Value, Tag.AddDays(-1), "06:10:00", 0, 600D, " ", 10D)
+        Zeile(t.Value, Tag, "06:10:00", 0, 600D, " ", 10D)
+        Zeile(t.Value, Tag, "06:13:20", 2, 200D, "Motor")
+        Dim f = Oeffnen()
+        Try
+            Auswerten(f, t.Key, bis:=Tag.AddDays(1), vorbereiten:=Sub()
+                                                                    f.rbTrend.Checked = True
+                                                                    f.rbWoche.Checked = True
+                                                                    f.dtpvon.Value = Tag.AddDays(-1)
+                                                                End Sub)
+            Assert.Equal({"KW10=100,00", "KW11=75,00"}, Punkte(f.chAnzeige1, "Balken10"))
+        Finally
+            Schliessen(f)
+        End Try
+    End Sub
+
     ' The points of a chart series as "category=value".
     Private Shared Function Punkte(chart As Object, serie As String) As String()
         Dim werte As String() = Nothing
