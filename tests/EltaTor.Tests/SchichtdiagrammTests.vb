@@ -251,7 +251,7 @@ Public Class SchichtdiagrammTests
     End Sub
 
     ' J28: Schichtbearbeiten (opened from the cockpit) moves the shift start, books scrap as the
-    ' difference, and deletes the shift.
+    ' difference (once, however often it is saved), and deletes the shift.
     <Fact>
     Public Sub J28_Schicht_bearbeiten_und_loeschen()
         Dim t = Schicht_anlegen()
@@ -265,6 +265,8 @@ Public Class SchichtdiagrammTests
                                 ende = s.tbTaktEndeStart.Text
                                 s.dtpTaktstartStart.Value = Heute().AddHours(7.5)
                                 s.tbSchlechtSt.Text = "2"
+                                s.btnspeichern.PerformClick()
+                                ' Saving again without a change books no further scrap.
                                 s.btnspeichern.PerformClick()
                             End Sub)
         Assert.True(Programm.Meldungen.Any(Function(m) m.Contains("Speichern erfolgreich!")), String.Join("|", Programm.Meldungen))
