@@ -194,6 +194,8 @@ Public Class ErfassungTests
             Assert.InRange(CDec(takt("Dauer")), 1.5D, 4D)
 
             Programm.Warten(1000)
+            ' A file whose time is not a number does not hold up the signals from the database.
+            Programm.Ausfuehren(Sub() File.WriteAllText(datei, "x"))
             Dim uebergabe As New NG_ZeitübergabeTableAdapter()
             Dim signale = uebergabe.GetData()
             signale.AddNG_ZeitübergabeRow(team, 2D, 4D, Nothing)
@@ -203,6 +205,7 @@ Public Class ErfassungTests
             Assert.False(CBool(warten("produktiv")))
             Assert.Equal(4, CInt(warten("Vorgang")))
             Assert.Equal(0, uebergabe.GetPlanzeiten(team).Rows.Count)
+            Assert.False(File.Exists(datei))
             Assert.True(Warten_bis(Function() Zeilen(team, 1).Length = 5), "zweiter Countdown nicht gebucht")
             Assert.Equal(4D, CDec(Zeilen(team, 1)(4)("Stueck")))
         Finally
