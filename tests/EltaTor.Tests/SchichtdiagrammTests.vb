@@ -132,10 +132,11 @@ Public Class SchichtdiagrammTests
         Dim z = a.GetZeileTeam(t)
         z.Rows(0)("TaktSchnitt") = 30D
         a.Update(z)
-        Dim soll As Double() = Nothing, ist As Double() = Nothing
+        Dim soll As Double() = Nothing, ist As Double() = Nothing, erst As Double() = Nothing
         Programm.Ausfuehren(Sub()
                                 Diagramm_oeffnen(t)
                                 Dim d = MyProject.Forms.Schichtdiagramm
+                                erst = Punkte(d, "SOLLprodZeit")
                                 d.chbStueckanzeige.Checked = True
                                 d.btnaktualisieren.PerformClick()
                                 soll = Punkte(d, "SOLLprodZeit")
@@ -143,6 +144,8 @@ Public Class SchichtdiagrammTests
                             End Sub)
         Assert.Empty(Programm.Meldungen)
         Assert.Equal({0.0, 102.0, 153.0}, soll)
+        ' The diagram opened from the team's button draws pieces at once.
+        Assert.Equal(soll, erst)
         Assert.Equal({0.0, 60.0, 60.0}, ist)
     End Sub
 
