@@ -519,7 +519,7 @@ Public Class AuswertungenTests
     ' every view: the stoppage list of the team (title, key figures with their values, the list with
     ' sum and count, all rows on one page), of its group (each team under its name), the stoppage
     ' chart under its title, and the cycle list, 62 rows on two landscape pages with the columns at
-    ' the same place on both.
+    ' the same place and a page number on both.
     <Fact>
     Public Sub Drucken_erzeugt_ein_PDF()
         Dim gruppe As String = "AWD-" & Guid.NewGuid().ToString("N").Substring(0, 6)
@@ -548,6 +548,7 @@ Public Class AuswertungenTests
                     Assert.All(seiten, Sub(seite) Assert.Matches("^width=""841[\d.]*"" height=""595", seite))
                     Assert.Equal(spalte(seiten(0)), spalte(seiten(1)))
                     Assert.Contains(">08:59:00<", seiten(1))
+                    Assert.Contains(">Seite:<", seiten(1))
                     Continue For
                 End If
                 Dim seite1 As String = text.Split(ChrW(12))(0)
