@@ -283,13 +283,13 @@ Partial Public Class Auswertungen
                             ' valid even for short or empty texts.
                             For index As Integer = zaehler - 1 To 0 Step -1
                                 i = 51
-                                Dim inneryi As Integer = 49
+                                Dim Versuche As Integer = 49
                                 Do
                                     i = i - 1
 
                                     If e.Graphics.MeasureString(CType(ListeStoerungenorg.Rows(index)("Text").ToString + "                                                                                                    ", String).Substring(0, i), BeschriftungsFont).Width < 375 Then Exit Do
-                                    inneryi = inneryi - 1
-                                Loop Until inneryi < 0
+                                    Versuche = Versuche - 1
+                                Loop Until Versuche < 0
 
                                 e.Graphics.DrawString((CType(ListeStoerungenorg.Rows(index)("Text").ToString + "                                                                                                    ", String)).Substring(0, i), BeschriftungsFont, schwarzerPinsel, 120, PosDruckZeile)
                                 e.Graphics.DrawString(((CType(ListeStoerungenorg.Rows(index)("SummeZeit"), Double) / 60)).ToString("0.00") + " min.", BeschriftungsFont, schwarzerPinsel, 500, PosDruckZeile)
@@ -311,13 +311,13 @@ Partial Public Class Auswertungen
 
                             For index As Integer = zaehler - 1 To 0 Step -1
                                 i = 51
-                                Dim inneryi As Integer = 49
+                                Dim Versuche As Integer = 49
                                 Do
                                     i = i - 1
 
                                     If e.Graphics.MeasureString(CType(ListeStoerungentech.Rows(index)("Text").ToString + "                                                                                                    ", String).Substring(0, i), BeschriftungsFont).Width < 375 Then Exit Do
-                                    inneryi = inneryi - 1
-                                Loop Until inneryi < 0
+                                    Versuche = Versuche - 1
+                                Loop Until Versuche < 0
 
                                 e.Graphics.DrawString((CType(ListeStoerungentech.Rows(index)("Text").ToString + "                                                                                                    ", String)).Substring(0, i), BeschriftungsFont, schwarzerPinsel, 120, PosDruckZeile)
                                 e.Graphics.DrawString(((CType(ListeStoerungentech.Rows(index)("SummeZeit"), Double) / 60)).ToString("0.00") + " min.", BeschriftungsFont, schwarzerPinsel, 500, PosDruckZeile)
@@ -340,13 +340,13 @@ Partial Public Class Auswertungen
 
                             For index As Integer = zaehler - 1 To 0 Step -1
                                 i = 51
-                                Dim inneryi As Integer = 49
+                                Dim Versuche As Integer = 49
                                 Do
                                     i = i - 1
 
                                     If e.Graphics.MeasureString(CType(ListeStoerungengepl.Rows(index)("Text").ToString + "                                                                                                    ", String).Substring(0, i), BeschriftungsFont).Width < 375 Then Exit Do
-                                    inneryi = inneryi - 1
-                                Loop Until inneryi < 0
+                                    Versuche = Versuche - 1
+                                Loop Until Versuche < 0
 
                                 e.Graphics.DrawString((CType(ListeStoerungengepl.Rows(index)("Text").ToString + "                                                                                                    ", String)).Substring(0, i), BeschriftungsFont, schwarzerPinsel, 120, PosDruckZeile)
                                 e.Graphics.DrawString(((CType(ListeStoerungengepl.Rows(index)("SummeZeit"), Double) / 60)).ToString("0.00") + " min.", BeschriftungsFont, schwarzerPinsel, 500, PosDruckZeile)

@@ -113,7 +113,7 @@ Public Class Login_NG
     '---------------------------------------------------------------------------------------------------------------------
 
     Public Function Abfrage_Spalte(ByVal Tabelle As String, ByVal Spalte As String) As String
-        Using verbindung___ou As New SqlConnection(My.Settings.Tuning_DatenbankConnectionString)
+        Using Verbindung As New SqlConnection(My.Settings.Tuning_DatenbankConnectionString)
         Using sql_cmd As New SqlCommand
 
 
@@ -122,8 +122,8 @@ Public Class Login_NG
         sql_cmd.Parameters.AddWithValue("@Tabelle", If(Tabelle, String.Empty))
         sql_cmd.Parameters.AddWithValue("@Spalte", If(Spalte, String.Empty))
 
-        sql_cmd.Connection = verbindung___ou
-        verbindung___ou.Open()
+        sql_cmd.Connection = Verbindung
+        Verbindung.Open()
         Return sql_cmd.ExecuteScalar.ToString
         End Using
         End Using

@@ -23,7 +23,7 @@ Partial Public Class Monitor
         Dim neueZeit As Boolean
         Dim Startzeit As DateTime
         Dim AktuelleZeit As DateTime
-        Dim ü As Decimal
+        Dim Uebergabestueck As Decimal
         Dim ze As String
         Dim neueWerkstueck As Boolean = False
         Dim pz As Integer = 0
@@ -204,10 +204,10 @@ Partial Public Class Monitor
                     ' With no downtime type selected, SelectedIndex is -1, which gives type 0.
                     StoerungVorhanden = CByte(cbStoertyp.SelectedIndex + 1)
                     Uebergabetext = cbStoergrund.Text
-                    ü = 0
+                    Uebergabestueck = 0
                     letzteStoerung = AktuelleZeit
                 Else
-                    ü = Stueck
+                    Uebergabestueck = Stueck
 
                 End If
 
@@ -220,8 +220,8 @@ Partial Public Class Monitor
                     Uebergabetext = " "
                 End If
 
-                NG_HistorieTableAdapter.InsertStatus(TeamID, produktiv, StoerungVorhanden, Zeit, Uebergabetext, CByte(lblSchicht.Text), MA_Anzahl, DateDiff("d", StartTag, Startzeit.Date), ProdModi, ü, Werkstueckaktuell)
-                ZeilezuTabelle(StoerungVorhanden, Zeit, Uebergabetext, ü)
+                NG_HistorieTableAdapter.InsertStatus(TeamID, produktiv, StoerungVorhanden, Zeit, Uebergabetext, CByte(lblSchicht.Text), MA_Anzahl, DateDiff("d", StartTag, Startzeit.Date), ProdModi, Uebergabestueck, Werkstueckaktuell)
+                ZeilezuTabelle(StoerungVorhanden, Zeit, Uebergabetext, Uebergabestueck)
 
                 If ProdModi = 6 Then
                     produktiv = False
@@ -301,7 +301,7 @@ Partial Public Class Monitor
     Private Sub TimerTakt_Tick(sender As Object, e As EventArgs) Handles TimerTakt.Tick
         Dim Zeit As Decimal
         ' The piece count of the cycle is booked with the productive time.
-        Dim pfT As Decimal = Stueck
+        Dim StueckTakt As Decimal = Stueck
         Dim Startzeit As DateTime
         Dim AktuelleZeit As DateTime
 
@@ -325,7 +325,7 @@ Partial Public Class Monitor
         Zeitdifferenz = AktuelleZeit.Subtract(Startzeit)
         'Pufferübernahme nach Pause
         If PuffernachPause > 0 Then
-            pfT = 0
+            StueckTakt = 0
             PuffernachPause = 0
             Pauseaktiv = False
         End If
@@ -334,8 +334,8 @@ Partial Public Class Monitor
 
         letzterTakt = AktuelleZeit
         letzteStoerung = AktuelleZeit
-        NG_HistorieTableAdapter.InsertStatus(TeamID, produktiv, 0, Zeit, "", CByte(lblSchicht.Text), MA_Anzahl, DateDiff("d", StartTag, Startzeit.Date), ProdModi, pfT, Werkstueckaktuell)
-        ZeilezuTabelle(0, Zeit, "", pfT)
+        NG_HistorieTableAdapter.InsertStatus(TeamID, produktiv, 0, Zeit, "", CByte(lblSchicht.Text), MA_Anzahl, DateDiff("d", StartTag, Startzeit.Date), ProdModi, StueckTakt, Werkstueckaktuell)
+        ZeilezuTabelle(0, Zeit, "", StueckTakt)
 
         Call lv_eintragen(Zeit, 1)
 

@@ -23,7 +23,7 @@ Partial Public Class Monitor
 
 
         Dim pufferabziehen As Decimal = 0
-        Dim macheplus As Drawing.Color
+        Dim Punktfarbe As Drawing.Color
         Dim war_produktiv As Boolean = False
 
         ' The timer is stopped during the redraw and restarted at the end.
@@ -84,13 +84,13 @@ Partial Public Class Monitor
                         ' The target grows by minutes times the percentage times the staff count.
                         ' Example: 600 s at 85 % with 2 staff gives 600*85/100/60*2 = 17.
                         WertAnzahl = WertAnzahl + ((((dauerSekunden - pufferabziehen) * dblMinus / 100) / 60) * CInt(DiagrammTabelle.Rows(s1).Item("Mitarbeiter")))
-                        macheplus = Drawing.Color.Teal
+                        Punktfarbe = Drawing.Color.Teal
                     Else
                         If CByte(DiagrammTabelle.Rows(s1).Item("Vorgang")) = 5 Then
-                            macheplus = Drawing.Color.Blue
+                            Punktfarbe = Drawing.Color.Blue
                         End If
                         If CByte(DiagrammTabelle.Rows(s1).Item("Vorgang")) = 11 Then
-                            macheplus = Drawing.Color.DarkGray
+                            Punktfarbe = Drawing.Color.DarkGray
                         End If
                     End If
                 Else
@@ -102,13 +102,13 @@ Partial Public Class Monitor
                     End If
                     If Not CByte(DiagrammTabelle.Rows(s1).Item("Vorgang")) = 5 And Not (CInt(DiagrammTabelle.Rows(s1).Item("Vorgang")) = 11) Then
                         WertAnzahl = WertAnzahl + (((dauerSekunden - pufferabziehen) * dblMinus / 100) / 60)
-                        macheplus = Drawing.Color.Teal
+                        Punktfarbe = Drawing.Color.Teal
                     Else
                         If CByte(DiagrammTabelle.Rows(s1).Item("Vorgang")) = 5 Then
-                            macheplus = Drawing.Color.Blue
+                            Punktfarbe = Drawing.Color.Blue
                         End If
                         If CByte(DiagrammTabelle.Rows(s1).Item("Vorgang")) = 11 Then
-                            macheplus = Drawing.Color.DarkGray
+                            Punktfarbe = Drawing.Color.DarkGray
                         End If
                     End If
                 End If
@@ -125,20 +125,20 @@ Partial Public Class Monitor
                     Else
                         WertAnzahl = WertAnzahl + ((((dauerSekunden - pufferabziehen) / CType(DiagrammTabelle.Rows(s1).Item("TaktSchnitt"), Decimal)) * (dblMinus / 100)) * CInt(DiagrammTabelle.Rows(s1).Item("Mitarbeiter")))
                     End If
-                    macheplus = Drawing.Color.Teal
+                    Punktfarbe = Drawing.Color.Teal
                 Else
                     If CByte(DiagrammTabelle.Rows(s1).Item("Vorgang")) = 5 Then
-                        macheplus = Drawing.Color.Blue
+                        Punktfarbe = Drawing.Color.Blue
                     End If
                     If CByte(DiagrammTabelle.Rows(s1).Item("Vorgang")) = 11 Then
-                        macheplus = Drawing.Color.DarkGray
+                        Punktfarbe = Drawing.Color.DarkGray
                     End If
                 End If
             End If
 
             Dim i As Integer = chMonitor.Series(SOLL).Points.AddXY(ZeitAnzahl, WertAnzahl)
             chMonitor.Series(IST).Points.AddXY(StueckTime, StueckAnzahl)
-            chMonitor.Series(SOLL).Points(i).Color = macheplus
+            chMonitor.Series(SOLL).Points(i).Color = Punktfarbe
         Next
 
         If btnSchichtEnde.Enabled Then
@@ -162,14 +162,14 @@ Partial Public Class Monitor
             If chbStueckanzeige.Checked = False Then 'Auf Zeitanzeige wechseln
                 If ProdModi > 3 Then
                     If Not Pauseaktiv Then
-                        macheplus = Drawing.Color.Teal
+                        Punktfarbe = Drawing.Color.Teal
                         If Not produktiv2 Then
                             WertAnzahl = WertAnzahl + (((CType(zeitjetzt.Subtract(letzterTakt).TotalSeconds - pufferabziehenAkt, Decimal) * dblMinus / 100) / 60) * MA_Anzahl)
                         Else
-                            macheplus = Drawing.Color.DarkGray
+                            Punktfarbe = Drawing.Color.DarkGray
                         End If
                     Else
-                        macheplus = Drawing.Color.Blue
+                        Punktfarbe = Drawing.Color.Blue
                     End If
                     ' Actual output grows only while producing, and never in ProdModi 6.
                     If produktiv And Not ProdModi = 6 Then
@@ -177,14 +177,14 @@ Partial Public Class Monitor
                     End If
                 Else
                     If Not Pauseaktiv Then
-                        macheplus = Drawing.Color.Teal
+                        Punktfarbe = Drawing.Color.Teal
                         If Not produktiv2 Then
                             WertAnzahl = WertAnzahl + ((CType(zeitjetzt.Subtract(letzterTakt).TotalSeconds - pufferabziehenAkt, Decimal) * dblMinus / 100) / 60)
                         Else
-                            macheplus = Drawing.Color.DarkGray
+                            Punktfarbe = Drawing.Color.DarkGray
                         End If
                     Else
-                        macheplus = Drawing.Color.Blue
+                        Punktfarbe = Drawing.Color.Blue
                     End If
                     If produktiv And Not ProdModi = 6 Then
                         StueckAnzahl = StueckAnzahl + (CType(zeitjetzt.Subtract(letzterTakt).TotalSeconds, Decimal) / 60)
@@ -192,7 +192,7 @@ Partial Public Class Monitor
                 End If
             Else
                 If Not Pauseaktiv Then
-                    macheplus = Drawing.Color.Teal
+                    Punktfarbe = Drawing.Color.Teal
                     If Not produktiv2 Then
                         If CBool(ZeileEinst("Maschine")) Then
                             WertAnzahl = WertAnzahl + ((CType(zeitjetzt.Subtract(letzterTakt).TotalSeconds - pufferabziehenAkt, Decimal) / TaktSchnitt) * (dblMinus / 100))
@@ -200,15 +200,15 @@ Partial Public Class Monitor
                             WertAnzahl = WertAnzahl + (((CType(zeitjetzt.Subtract(letzterTakt).TotalSeconds - pufferabziehenAkt, Decimal) / TaktSchnitt) * (dblMinus / 100)) * MA_Anzahl)
                         End If
                     Else
-                        macheplus = Drawing.Color.DarkGray
+                        Punktfarbe = Drawing.Color.DarkGray
                     End If
                 Else
-                    macheplus = Drawing.Color.Blue
+                    Punktfarbe = Drawing.Color.Blue
                 End If
             End If
 
             Dim i As Integer = chMonitor.Series(SOLL).Points.AddXY(ZeitAnzahl, WertAnzahl)
-            chMonitor.Series(SOLL).Points(i).Color = macheplus
+            chMonitor.Series(SOLL).Points(i).Color = Punktfarbe
 
             chMonitor.Series(IST).Points.AddXY(StueckTime, StueckAnzahl)
         End If
@@ -218,7 +218,7 @@ Partial Public Class Monitor
         If chbganzeSchicht.Checked And Schichtaktuell <= 3 And Schichtaktuell <> 0 Then
             Dim SchichtEnde As DateTime = CType(CType(StartTag.Date, String) & " " & SchichtZeiten.Rows(StartTag.DayOfWeek)("Ende" & Schichtaktuell).ToString(), DateTime)
             Dim SchichtStart As DateTime = CType(CType(StartTag.Date, String) & " " & SchichtZeiten.Rows(StartTag.DayOfWeek)("Start" & Schichtaktuell).ToString(), DateTime)
-            macheplus = Drawing.Color.Teal
+            Punktfarbe = Drawing.Color.Teal
             ' Equal start and end mean that day has no shift.
             If SchichtEnde <> SchichtStart Then
                 ' Handles a night shift. Example: start 22:00, end 06:00, now 23:00; today's 06:00

@@ -5,7 +5,7 @@ Partial Public Class Monitor
 
     Public Sub NG_Anzeige()
 
-        Dim neuneng As Decimal = 0 'NG
+        Dim NGIst As Decimal = 0 'NG
         Dim aktTeam As String = lblTeamName.Text
         Dim ZeitSumOhneStör As Decimal = 0
         Dim prodZeit As Decimal = 0
@@ -95,16 +95,16 @@ Partial Public Class Monitor
                         ' both including the running interval. Example: prodZeit 3000,
                         ' ProdZeitJetzt 0, ZeitSumOhneStör 4000, StillZeit 1200, deduction 900
                         ' gives 3000 / 4300 * 100 = 69.77 %.
-                        neuneng = (prodZeit + ProdZeitJetzt) / (ZeitSumOhneStör + StillZeit - AbzgStillAktuell) * 100
+                        NGIst = (prodZeit + ProdZeitJetzt) / (ZeitSumOhneStör + StillZeit - AbzgStillAktuell) * 100
                     End If
 
                 Else ' Auswertungsmodus
-                    If ZeitSumOhneStör > 0 Then neuneng = prodZeit / ZeitSumOhneStör * 100
+                    If ZeitSumOhneStör > 0 Then NGIst = prodZeit / ZeitSumOhneStör * 100
                 End If
-                ' neuneng stays 0 when the inner denominator is not positive, so the label then
+                ' NGIst stays 0 when the inner denominator is not positive, so the label then
                 ' shows 0 %.
-                neuneng = Math.Round(neuneng, 2)
-                lblNGIST.Text = neuneng.ToString & " %"
+                NGIst = Math.Round(NGIst, 2)
+                lblNGIST.Text = NGIst.ToString & " %"
             End If 'verhindert Div/0
 
         Else  'keine Unterscheidung zwischen MA-Anz. in Prozentrechnung.
@@ -155,7 +155,7 @@ Partial Public Class Monitor
                     End If
 
                     If (ZeitSumOhneStör + StillZeit - AbzgStillAktuell) > 0 Then
-                        neuneng = (prodZeit + ProdZeitJetzt) / (ZeitSumOhneStör + StillZeit - AbzgStillAktuell) * 100
+                        NGIst = (prodZeit + ProdZeitJetzt) / (ZeitSumOhneStör + StillZeit - AbzgStillAktuell) * 100
                     End If
 
                     If Schlechtstueck > 0 Then
@@ -191,11 +191,11 @@ Partial Public Class Monitor
 
                 Else
 
-                    If ZeitSumOhneStör > 0 Then neuneng = prodZeit / ZeitSumOhneStör * 100
+                    If ZeitSumOhneStör > 0 Then NGIst = prodZeit / ZeitSumOhneStör * 100
 
                 End If
-                neuneng = Math.Round(neuneng, 2)
-                lblNGIST.Text = neuneng.ToString & " %"
+                NGIst = Math.Round(NGIst, 2)
+                lblNGIST.Text = NGIst.ToString & " %"
             End If
 
 

@@ -110,7 +110,7 @@ Public Class Schichtdiagramm
         ' date order.
         Dim StoerungDauer As Date = "01.01.2000 12:00:00.00"
         Dim Stoerzeit As Decimal
-        Dim Seriencap As Integer
+        Dim Punktindex As Integer
         Dim Punktfarbe As Color
         Dim ZeitstempelAkt As Date = DatumZeitTableAdapter.GetDatumZeit.Value
         Dim ZeitstempelNachtrag As Date = ZeitstempelAkt
@@ -124,7 +124,7 @@ Public Class Schichtdiagramm
         Dim TabelleStoergruende As New DataTable
         Dim Nutzungsgrad As Decimal
         Dim HistID As Integer = 0
-        Dim TeamIstRich As Boolean = False
+        Dim VorherProduktiv As Boolean = False
 
         chMonitor.Series(SerieSoll).Points.Clear()
         chMonitor.Series(SerieIst).Points.Clear()
@@ -214,7 +214,7 @@ Public Class Schichtdiagramm
                 ' row already counted as productive. StoerungDauer is then not moved on, so the
                 ' next processed row measures its interval from the last processed timestamp, and
                 ' consecutive productive stretches merge into one interval.
-                If CBool(DatenListe.Rows(int + 1)("produktiv")) = True And CBool(DatenListe.Rows(int)("produktiv")) = True And TeamIstRich = True Then
+                If CBool(DatenListe.Rows(int + 1)("produktiv")) = True And CBool(DatenListe.Rows(int)("produktiv")) = True And VorherProduktiv = True Then
                     Continue For
                 End If
             End If
@@ -251,9 +251,9 @@ Public Class Schichtdiagramm
                 If Modustemp > 3 Then 'Taktzeit mitberecnen
                     If CBool(DatenListe.Rows(int)("produktiv")) = True And CDec(DatenListe.Rows(int)("Dauer")) > 0 Then
                         prodZeitIst = prodZeitIst + ((prodZeit / 60) * CInt(DatenListe.Rows(int)("Mitarbeiter")))
-                        TeamIstRich = True
+                        VorherProduktiv = True
                     Else
-                        TeamIstRich = False
+                        VorherProduktiv = False
                     End If
 
                     ' Pause (5) and Vorgang 11 add nothing to the target; they only change the
@@ -275,9 +275,9 @@ Public Class Schichtdiagramm
                 Else 'Kein Taktbetrieb
                     If CBool(DatenListe.Rows(int)("produktiv")) = True And CDec(DatenListe.Rows(int)("Dauer")) > 0 Then
                         prodZeitIst = prodZeitIst + (prodZeit / 60)
-                        TeamIstRich = True
+                        VorherProduktiv = True
                     Else
-                        TeamIstRich = False
+                        VorherProduktiv = False
                     End If
                     If CByte(DatenListe.Rows(int)("Vorgang")) <> 5 And CInt(DatenListe.Rows(int)("Vorgang")) <> 11 Then 'kein Pause oder Vorgang 11
                         ISTNGsumme = ISTNGsumme + ((prodZeit - Stoerzeit) * Nutzungsgrad / 100 / 60)
@@ -317,9 +317,9 @@ Public Class Schichtdiagramm
                 End If
             End If
 
-            Seriencap = chMonitor.Series(SerieSoll).Points.AddXY(ZeitstempelIST, ISTNGsumme)
+            Punktindex = chMonitor.Series(SerieSoll).Points.AddXY(ZeitstempelIST, ISTNGsumme)
             chMonitor.Series(SerieIst).Points.AddXY(ZeitstempelZeile, prodZeitIst)
-            chMonitor.Series(SerieSoll).Points(Seriencap).Color = Punktfarbe
+            chMonitor.Series(SerieSoll).Points(Punktindex).Color = Punktfarbe
         Next
 
         'Hilfslinie für prodzeit SOLL bis jetzt:
@@ -408,8 +408,8 @@ Public Class Schichtdiagramm
                         Punktfarbe = Color.Blue
                     End If
                 End If
-                Seriencap = chMonitor.Series(SerieSoll).Points.AddXY(ZeitstempelIST, ISTNGsumme)
-                chMonitor.Series(SerieSoll).Points(Seriencap).Color = Punktfarbe
+                Punktindex = chMonitor.Series(SerieSoll).Points.AddXY(ZeitstempelIST, ISTNGsumme)
+                chMonitor.Series(SerieSoll).Points(Punktindex).Color = Punktfarbe
                 chMonitor.Series(SerieIst).Points.AddXY(ZeitstempelZeile, prodZeitIst)
                 If NG_WerkstueckdatenTableAdapter.GetWerkstueckName(CInt(ZeileHist("WerkstueckID"))).Rows.Count = 0 Then
                     lblwekstueck.Text = "allgemeines Werkstück"
@@ -471,7 +471,7 @@ Public Class Schichtdiagramm
         Dim ZeitstempelAkt As Date = DatumZeitTableAdapter.GetDatumZeit
 
         Dim NGGES As Decimal = 0
-        Dim GesaGer As Decimal = 0
+        Dim Bezugszeit As Decimal = 0
         Dim Team As String = cbTeamName.Text
         Dim Schicht As Byte = CByte(nudSchicht.Text)
         Dim datum As Date = dtpDatum.Value.Date
@@ -508,9 +508,9 @@ Public Class Schichtdiagramm
         End If
 
         If dtSummen.Select("Reihe = 'EZ'").Length = 0 Then
-            GesaGer = CDec(0) + Ausschuss
+            Bezugszeit = CDec(0) + Ausschuss
         Else
-            GesaGer = CDec(dtSummen.Select("Reihe = 'EZ'")(0)("Summe")) - StoerzeitSoll + Ausschuss
+            Bezugszeit = CDec(dtSummen.Select("Reihe = 'EZ'")(0)("Summe")) - StoerzeitSoll + Ausschuss
         End If
 
         If dtSummen.Select("Reihe = 'STK'").Length = 0 Then
@@ -537,8 +537,8 @@ Public Class Schichtdiagramm
         End If
 
 
-        If GesaGer < 0 Then
-            GesaGer = 0
+        If Bezugszeit < 0 Then
+            Bezugszeit = 0
         End If
         ' From here StoerzeitSoll holds the allowance of the current disturbance, capped at the
         ' elapsed ZeitabTakt.
@@ -562,27 +562,27 @@ Public Class Schichtdiagramm
         End If
 
         ' When both values are 0, the label keeps the "00,00 %" set at the start of the refresh.
-        If GesaGer + ZeitabTakt > 0 Then
+        If Bezugszeit + ZeitabTakt > 0 Then
             If ZeitabTakt > 0 Then
-                If GesaGer > 0 Then
+                If Bezugszeit > 0 Then
                     ' This value stays in effect for statuses outside 1 to 4.
-                    NGIstProz = ((NGGES + ZeitabTakt) / (GesaGer + ZeitabTakt)) * 100
+                    NGIstProz = ((NGGES + ZeitabTakt) / (Bezugszeit + ZeitabTakt)) * 100
                 End If
 
                 Select Case aktStatus
                     Case 1
-                        If GesaGer > 0 Then
-                            NGIstProz = (NGGES / GesaGer) * 100
+                        If Bezugszeit > 0 Then
+                            NGIstProz = (NGGES / Bezugszeit) * 100
                         End If
                         pbproduktiv.BackColor = Color.Gray
                     Case 2
                         If Modustemp = 6 Then
                             pbproduktiv.BackColor = Color.Yellow
-                            If GesaGer > 0 Then
-                                NGIstProz = (NGGES / GesaGer) * 100
+                            If Bezugszeit > 0 Then
+                                NGIstProz = (NGGES / Bezugszeit) * 100
                             End If
                         Else
-                            NGIstProz = ((NGGES + ZeitabTakt) / (GesaGer + ZeitabTakt)) * 100
+                            NGIstProz = ((NGGES + ZeitabTakt) / (Bezugszeit + ZeitabTakt)) * 100
                             pbproduktiv.BackColor = Color.Green
                         End If
 
@@ -591,27 +591,27 @@ Public Class Schichtdiagramm
                             pbproduktiv.BackColor = Color.Yellow
                             ' In mode 6 the running disturbance time enlarges only the
                             ' denominator.
-                            NGIstProz = (NGGES / (GesaGer + ZeitabTakt)) * 100
+                            NGIstProz = (NGGES / (Bezugszeit + ZeitabTakt)) * 100
                         Else
-                            If (GesaGer + ZeitabTakt - StoerzeitSoll) > 0 Then
+                            If (Bezugszeit + ZeitabTakt - StoerzeitSoll) > 0 Then
                                 ' The planned allowance is taken out of the denominator so that
                                 ' planned standstill does not lower the rate.
-                                NGIstProz = (NGGES / (GesaGer + ZeitabTakt - StoerzeitSoll)) * 100
+                                NGIstProz = (NGGES / (Bezugszeit + ZeitabTakt - StoerzeitSoll)) * 100
                             End If
                             pbproduktiv.BackColor = Color.Red
                         End If
                     Case 4
                         pbproduktiv.BackColor = Color.Blue
-                        If GesaGer > 0 Then
-                            NGIstProz = (NGGES / GesaGer) * 100
+                        If Bezugszeit > 0 Then
+                            NGIstProz = (NGGES / Bezugszeit) * 100
                         End If
                     Case Else
 
                 End Select
 
             Else
-                If GesaGer > 0 Then
-                    NGIstProz = (NGGES / GesaGer) * 100
+                If Bezugszeit > 0 Then
+                    NGIstProz = (NGGES / Bezugszeit) * 100
                 End If
                 pbproduktiv.BackColor = Color.Gray
             End If

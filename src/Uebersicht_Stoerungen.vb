@@ -19,7 +19,7 @@ Public Class Uebersicht_Stoerungen
         Dim Zeit As New TextBox
         Dim vorgangsbox As New ComboBox
         Dim Historie As DataRowView
-        Dim Storeindex As Byte
+        Dim SchichtNr As Byte
         Dim ErfassungDV As DataView = New DataView
         Dim Schriftgroesse As Font = New Font("Arial", 18, FontStyle.Regular)
         Dim Teiler As Decimal
@@ -36,14 +36,14 @@ Public Class Uebersicht_Stoerungen
                 MsgBox("Zur Zeit keine Daten vorhanden!", 0, "Info")
                 Return
             End If
-            Storeindex = Schichtbearbeiten.nudSchicht.Text
+            SchichtNr = Schichtbearbeiten.nudSchicht.Text
             Datum = Schichtbearbeiten.dtpDatum.Value.Date
             Datumtemp = NG_HistorieTableAdapter.GetminDatum(TeamName).ToString
             If Datum < Datumtemp Then
                 'über data Adapter historie_ALt
-                ErfassungDV.Table = NG_Historie_ALTTableAdapter.Get_IST_Verlauf(Storeindex, Datum, TeamName)
+                ErfassungDV.Table = NG_Historie_ALTTableAdapter.Get_IST_Verlauf(SchichtNr, Datum, TeamName)
             Else
-                ErfassungDV.Table = NG_HistorieTableAdapter.Get_IST_Verlauf(Storeindex, Datum, TeamName)
+                ErfassungDV.Table = NG_HistorieTableAdapter.Get_IST_Verlauf(SchichtNr, Datum, TeamName)
             End If
 
         Else
@@ -53,9 +53,9 @@ Public Class Uebersicht_Stoerungen
                 MsgBox("Zur Zeit keine aktive Schicht!", 0, "Info")
                 Return
             Else
-                Storeindex = Monitor.lblSchicht.Text
+                SchichtNr = Monitor.lblSchicht.Text
                 Datum = Monitor.StartTag
-                ErfassungDV.Table = NG_HistorieTableAdapter.Get_IST_Verlauf(Storeindex, Datum, TeamName)
+                ErfassungDV.Table = NG_HistorieTableAdapter.Get_IST_Verlauf(SchichtNr, Datum, TeamName)
                 aktiverArbeitsplatz = True
             End If
 
