@@ -1,6 +1,5 @@
 Imports EltaTor.My.Resources.ProjektStrings
-Imports DRALAVIA.DE
-Imports DRALAVIA
+Imports DELib
 Imports System.Threading
 Partial Public Class Monitor
     Inherits Form
