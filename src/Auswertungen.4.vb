@@ -230,7 +230,7 @@ Partial Public Class Auswertungen
                                 ' Padding with 100 spaces and cutting at 35 gives a fixed
                                 ' 35-character column. "Motor" prints as "Motor" plus 30 spaces,
                                 ' and longer texts are cut off.
-                                e.Graphics.DrawString((CType(ListeStoerungenalle.Rows(index)("Text").ToString + "                                                                                                    ", String)).Substring(0, 35), BeschriftungsFont, schwarzerPinsel, 120, PosDruckZeile)
+                                e.Graphics.DrawString((ListeStoerungenalle.Rows(index)("Text").ToString + "                                                                                                    ").Substring(0, 35), BeschriftungsFont, schwarzerPinsel, 120, PosDruckZeile)
                                 e.Graphics.DrawString(((CType(ListeStoerungenalle.Rows(index)("SummeZeit"), Double) / 60)).ToString("0.00") + " min.", BeschriftungsFont, schwarzerPinsel, 500, PosDruckZeile)
                                 e.Graphics.DrawString(ListeStoerungenalle.Rows(index)("Anzahl").ToString, BeschriftungsFont, schwarzerPinsel, 680, PosDruckZeile)
                                 PosDruckZeile += 40
@@ -259,7 +259,7 @@ Partial Public Class Auswertungen
                                 If Berechnung < 0 Then
                                     Berechnung = 0
                                 End If
-                                e.Graphics.DrawString((CType(ListeStoerungenunb.Rows(index)("Text").ToString + "                                                                                                    ", String)).Substring(0, 35), BeschriftungsFont, schwarzerPinsel, 120, PosDruckZeile)
+                                e.Graphics.DrawString((ListeStoerungenunb.Rows(index)("Text").ToString + "                                                                                                    ").Substring(0, 35), BeschriftungsFont, schwarzerPinsel, 120, PosDruckZeile)
                                 e.Graphics.DrawString((Berechnung / 60).ToString("0.00") + " min.", BeschriftungsFont, schwarzerPinsel, 500, PosDruckZeile)
                                 e.Graphics.DrawString(ListeStoerungenunb.Rows(index)("Anzahl").ToString, BeschriftungsFont, schwarzerPinsel, 680, PosDruckZeile)
                                 PosDruckZeile += 30
@@ -287,11 +287,11 @@ Partial Public Class Auswertungen
                                 Do
                                     i = i - 1
 
-                                    If e.Graphics.MeasureString(CType(ListeStoerungenorg.Rows(index)("Text").ToString + "                                                                                                    ", String).Substring(0, i), BeschriftungsFont).Width < 375 Then Exit Do
+                                    If e.Graphics.MeasureString(ListeStoerungenorg.Rows(index)("Text").ToString + "                                                                                                    ".Substring(0, i), BeschriftungsFont).Width < 375 Then Exit Do
                                     Versuche = Versuche - 1
                                 Loop Until Versuche < 0
 
-                                e.Graphics.DrawString((CType(ListeStoerungenorg.Rows(index)("Text").ToString + "                                                                                                    ", String)).Substring(0, i), BeschriftungsFont, schwarzerPinsel, 120, PosDruckZeile)
+                                e.Graphics.DrawString((ListeStoerungenorg.Rows(index)("Text").ToString + "                                                                                                    ").Substring(0, i), BeschriftungsFont, schwarzerPinsel, 120, PosDruckZeile)
                                 e.Graphics.DrawString(((CType(ListeStoerungenorg.Rows(index)("SummeZeit"), Double) / 60)).ToString("0.00") + " min.", BeschriftungsFont, schwarzerPinsel, 500, PosDruckZeile)
                                 e.Graphics.DrawString(ListeStoerungenorg.Rows(index)("Anzahl").ToString, BeschriftungsFont, schwarzerPinsel, 680, PosDruckZeile)
                                 PosDruckZeile += 30
@@ -315,11 +315,11 @@ Partial Public Class Auswertungen
                                 Do
                                     i = i - 1
 
-                                    If e.Graphics.MeasureString(CType(ListeStoerungentech.Rows(index)("Text").ToString + "                                                                                                    ", String).Substring(0, i), BeschriftungsFont).Width < 375 Then Exit Do
+                                    If e.Graphics.MeasureString(ListeStoerungentech.Rows(index)("Text").ToString + "                                                                                                    ".Substring(0, i), BeschriftungsFont).Width < 375 Then Exit Do
                                     Versuche = Versuche - 1
                                 Loop Until Versuche < 0
 
-                                e.Graphics.DrawString((CType(ListeStoerungentech.Rows(index)("Text").ToString + "                                                                                                    ", String)).Substring(0, i), BeschriftungsFont, schwarzerPinsel, 120, PosDruckZeile)
+                                e.Graphics.DrawString((ListeStoerungentech.Rows(index)("Text").ToString + "                                                                                                    ").Substring(0, i), BeschriftungsFont, schwarzerPinsel, 120, PosDruckZeile)
                                 e.Graphics.DrawString(((CType(ListeStoerungentech.Rows(index)("SummeZeit"), Double) / 60)).ToString("0.00") + " min.", BeschriftungsFont, schwarzerPinsel, 500, PosDruckZeile)
                                 e.Graphics.DrawString(ListeStoerungentech.Rows(index)("Anzahl").ToString, BeschriftungsFont, schwarzerPinsel, 680, PosDruckZeile)
                                 PosDruckZeile += 30
@@ -344,11 +344,11 @@ Partial Public Class Auswertungen
                                 Do
                                     i = i - 1
 
-                                    If e.Graphics.MeasureString(CType(ListeStoerungengepl.Rows(index)("Text").ToString + "                                                                                                    ", String).Substring(0, i), BeschriftungsFont).Width < 375 Then Exit Do
+                                    If e.Graphics.MeasureString(ListeStoerungengepl.Rows(index)("Text").ToString + "                                                                                                    ".Substring(0, i), BeschriftungsFont).Width < 375 Then Exit Do
                                     Versuche = Versuche - 1
                                 Loop Until Versuche < 0
 
-                                e.Graphics.DrawString((CType(ListeStoerungengepl.Rows(index)("Text").ToString + "                                                                                                    ", String)).Substring(0, i), BeschriftungsFont, schwarzerPinsel, 120, PosDruckZeile)
+                                e.Graphics.DrawString((ListeStoerungengepl.Rows(index)("Text").ToString + "                                                                                                    ").Substring(0, i), BeschriftungsFont, schwarzerPinsel, 120, PosDruckZeile)
                                 e.Graphics.DrawString(((CType(ListeStoerungengepl.Rows(index)("SummeZeit"), Double) / 60)).ToString("0.00") + " min.", BeschriftungsFont, schwarzerPinsel, 500, PosDruckZeile)
                                 e.Graphics.DrawString(ListeStoerungengepl.Rows(index)("Anzahl").ToString, BeschriftungsFont, schwarzerPinsel, 680, PosDruckZeile)
                                 PosDruckZeile += 30

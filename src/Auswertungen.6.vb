@@ -313,16 +313,16 @@ Partial Public Class Auswertungen
                 timeto = "31.12."
             Else
                 tag = 0
-                from = ("1." & pLoop & ".").ToString
+                from = "1." & pLoop & "."
                 ' DaysInMonth uses the selected year, so February ends on 29 in a leap year such
                 ' as 2024.
-                timeto = (System.DateTime.DaysInMonth(dtpvon.Value.Year, pLoop) & "." & pLoop & ".").ToString
+                timeto = System.DateTime.DaysInMonth(dtpvon.Value.Year, pLoop) & "." & pLoop & "."
             End If
             ' `&` binds looser than `-`, so Year - tag is computed first. Index 0 covers
             ' 1.1.–31.12. of the previous year, and 1–12 cover each month of the selected year.
             ' The date string, e.g. "1.3.2024", is parsed by CDate in the current culture, so it
             ' relies on day-before-month order.
-            table = Me.NG_Historie_BeideTableAdapter.GetZeileAbfrageFilter(CDate(from & CDate(dtpvon.Value).Year - tag), CDate(timeto & CDate(dtpvon.Value).Year - tag), 1, 3, cbTeam.Text, "%")
+            table = Me.NG_Historie_BeideTableAdapter.GetZeileAbfrageFilter(CDate(from & dtpvon.Value.Year - tag), CDate(timeto & dtpvon.Value.Year - tag), 1, 3, cbTeam.Text, "%")
             ' The array elements are passed ByRef, so the results are written straight into
             ' OEE(pLoop) and the other arrays.
             Berechnungen_Daldaro(table, OEE(pLoop), PRODI(pLoop), Stillstand(pLoop), Ruesten(pLoop), NRFT(pLoop))

@@ -428,12 +428,11 @@ Partial Public Class Monitor
 
             Modul_bestimmen()
             If Ausgangsmodul > 0 Then
-                Dim RueckGabe8 As Integer
                 ' Output channel 0 is switched on, channels 1 to 3 off.
-                RueckGabe8 = DELib.DapiDOSet1(Ausgangsmodul, 0, 1)
-                RueckGabe8 = DELib.DapiDOSet1(Ausgangsmodul, 1, 0)
-                RueckGabe8 = DELib.DapiDOSet1(Ausgangsmodul, 2, 0)
-                RueckGabe8 = DELib.DapiDOSet1(Ausgangsmodul, 3, 0)
+                DELib.DapiDOSet1(Ausgangsmodul, 0, 1)
+                DELib.DapiDOSet1(Ausgangsmodul, 1, 0)
+                DELib.DapiDOSet1(Ausgangsmodul, 2, 0)
+                DELib.DapiDOSet1(Ausgangsmodul, 3, 0)
             End If
         End If
 

@@ -227,7 +227,7 @@ Partial Public Class Monitor
                     ' The start time comes from the database server, so Zeitdifferenz is the
                     ' offset between local and server clock, e.g. 08:00:05 local against
                     ' 08:00:02 server gives 3 s.
-                    Taktstart = CType(DatumZeitTableAdapter.GetDatumZeit.Value, DateTime)
+                    Taktstart = DatumZeitTableAdapter.GetDatumZeit.Value
                 Catch ex As Exception
                     log_schreiben(ex.Message, TraceEventType.Error)
                     TimerStatusAbfrage.Enabled = False
@@ -315,7 +315,7 @@ Partial Public Class Monitor
                         End If
                         Try
                             ' The day value counts calendar days from StartTag to the server date.
-                            NG_HistorieTableAdapter.InsertStatus(TeamID, produktiv, Modi_Ursache, Taktzeit, Anmerkung, lblSchicht.Text, MA_Anzahl, DateDiff("d", StartTag, CType(Taktstart.Date, Date)), CByte(ProdModi), StückProdModi, Werkstueckaktuell)
+                            NG_HistorieTableAdapter.InsertStatus(TeamID, produktiv, Modi_Ursache, Taktzeit, Anmerkung, lblSchicht.Text, MA_Anzahl, DateDiff("d", StartTag, Taktstart.Date), CByte(ProdModi), StückProdModi, Werkstueckaktuell)
                         Catch ex As Exception
                             log_schreiben(ex.Message, TraceEventType.Error)
                             TimerStatusAbfrage.Enabled = False
@@ -439,7 +439,7 @@ Partial Public Class Monitor
                 'Modi wechselt von produktiv auf unproduktiv'
                 Dim Taktstart As Date
                 Try
-                    Taktstart = CType(DatumZeitTableAdapter.GetDatumZeit.Value, DateTime)
+                    Taktstart = DatumZeitTableAdapter.GetDatumZeit.Value
                 Catch ex As Exception
                     log_schreiben(ex.Message, TraceEventType.Error)
                     TimerStatusAbfrage.Enabled = False
@@ -469,7 +469,7 @@ Partial Public Class Monitor
                 letzteStoerung = Taktende
 
                 Try
-                    NG_HistorieTableAdapter.InsertStatus(TeamID, produktiv, Modi_Ursache, Taktzeit, Anmerkung, lblSchicht.Text, MA_Anzahl, DateDiff("d", StartTag, CType(Taktstart.Date, Date)), CByte(ProdModi), Stueck, Werkstueckaktuell)
+                    NG_HistorieTableAdapter.InsertStatus(TeamID, produktiv, Modi_Ursache, Taktzeit, Anmerkung, lblSchicht.Text, MA_Anzahl, DateDiff("d", StartTag, Taktstart.Date), CByte(ProdModi), Stueck, Werkstueckaktuell)
                 Catch ex As Exception
                     log_schreiben(ex.Message, TraceEventType.Error)
                     TimerStatusAbfrage.Enabled = False

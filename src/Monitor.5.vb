@@ -67,7 +67,7 @@ Partial Public Class Monitor
                     ' One semicolon means time;pieces, two means time;pieces;workpiece.
                     If pz > 0 Then
                         'neues Schema, mit Werkstückübergabe
-                        teile = Daten.Split(CType(";", String))
+                        teile = Daten.Split(";"c)
                         ' CDec parses with the current culture, so a dot from the sender is turned
                         ' into the comma decimal separator.
                         plneu = Replace(teile(0), ".", ",")
@@ -77,7 +77,7 @@ Partial Public Class Monitor
 
                             If Not werkstuecknamealt Is Nothing Then
                                 For Each item As String In cbWerkstueck.Items
-                                    If CType(item, String) = werkstuecknamealt Then
+                                    If item = werkstuecknamealt Then
                                         neueWerkstueck = True
                                     End If
                                 Next
@@ -130,7 +130,7 @@ Partial Public Class Monitor
 
                 If Not werkstuecknamealt Is Nothing Then
                     For Each item As String In cbWerkstueck.Items
-                        If CType(item, String) = werkstuecknamealt Then
+                        If item = werkstuecknamealt Then
                             neueWerkstueck = True
                         End If
                     Next

@@ -425,8 +425,8 @@ Public Class Schichtdiagramm
                 ' The schedule row is picked by DayOfWeek (0 = Sunday), so the model table needs
                 ' seven rows in Sunday-first order. The columns read are Start1..Start3 and
                 ' Ende1..Ende3.
-                Dim Schichtwechsel1 As Date = CDate(CDate(dtpDatum.Value.Date) + " " + TabelleSchichtmodell.Rows(dtpDatum.Value.Date.DayOfWeek)("Ende" & CByte(nudSchicht.Text)).ToString)
-                Dim Schichtwechsel2 As Date = CDate(CDate(dtpDatum.Value.Date) + " " + TabelleSchichtmodell.Rows(dtpDatum.Value.Date.DayOfWeek)("Start" & CByte(nudSchicht.Text)).ToString)
+                Dim Schichtwechsel1 As Date = CDate(dtpDatum.Value.Date + " " + TabelleSchichtmodell.Rows(dtpDatum.Value.Date.DayOfWeek)("Ende" & CByte(nudSchicht.Text)).ToString)
+                Dim Schichtwechsel2 As Date = CDate(dtpDatum.Value.Date + " " + TabelleSchichtmodell.Rows(dtpDatum.Value.Date.DayOfWeek)("Start" & CByte(nudSchicht.Text)).ToString)
                 If Schichtwechsel1 <> Schichtwechsel2 Then
                     ' An end earlier than its start means the shift crosses midnight. Example:
                     ' start 22:00, end 06:00 moves the end to the next day.
@@ -508,7 +508,7 @@ Public Class Schichtdiagramm
         End If
 
         If dtSummen.Select("Reihe = 'EZ'").Length = 0 Then
-            Bezugszeit = CDec(0) + Ausschuss
+            Bezugszeit = Ausschuss
         Else
             Bezugszeit = CDec(dtSummen.Select("Reihe = 'EZ'")(0)("Summe")) - StoerzeitSoll + Ausschuss
         End If

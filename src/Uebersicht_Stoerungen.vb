@@ -195,7 +195,7 @@ Public Class Uebersicht_Stoerungen
             For Each vorgangsbox In plStoerungen.Controls.OfType(Of ComboBox)
                 If vorgangsbox.Name Like "*cbvorgang" Then
                     vorgangNr = Replace(vorgangsbox.Name, "cbvorgang", "")
-                    textNeu = plStoerungen.Controls(vorgangNr & "cbtext").Text.ToString
+                    textNeu = plStoerungen.Controls(vorgangNr & "cbtext").Text
                     ' Turns the list index back into the stored Vorgang code, for example index 5
                     ' gives code 6.
                     vIndex = CType(vorgangsbox.SelectedIndex + 1, Byte)

@@ -307,8 +307,7 @@ Public Module Values
             Case SqlKind.Date
                 Return ParseOrThrow(v, "date").Date
             Case SqlKind.DateTime, SqlKind.DateTime2
-                Dim d = ParseOrThrow(v, "datetime")
-                Return d
+                Return ParseOrThrow(v, "datetime")
             Case SqlKind.Time
                 Dim d = ParseOrThrow(v, "time")
                 Return d.TimeOfDay

@@ -244,8 +244,7 @@ End Class
 Public Module Tree
     Public Function Build(toks As List(Of Tok)) As List(Of Node)
         Dim pos = 0
-        Dim res = BuildLevel(toks, pos, False)
-        Return res
+        Return BuildLevel(toks, pos, False)
     End Function
 
     Private Function BuildLevel(toks As List(Of Tok), ByRef pos As Integer, inGroup As Boolean) As List(Of Node)

@@ -431,7 +431,7 @@ Public Class AuswertungenTests
                 Dim z As Integer = i + 2
                 Assert.Equal({"10.03.2025", gezeigt(i)(0), t.Key, gezeigt(i)(1), gezeigt(i)(2), gezeigt(i)(3).Trim(), gezeigt(i)(4), ProjektStrings.allgWerkstueckStr},
                              {CStr(blatt.Cells(z, 1).Value), CStr(blatt.Cells(z, 2).Value), CStr(blatt.Cells(z, 3).Value), CStr(blatt.Cells(z, 5).Value),
-                              CDec(blatt.Cells(z, 6).Value).ToString("0.####"), CStr(blatt.Cells(z, 7).Value & "").Trim(), CDec(blatt.Cells(z, 10).Value).ToString("0.####"), CStr(blatt.Cells(z, 11).Value)})
+                              CDec(blatt.Cells(z, 6).Value).ToString("0.####"), (blatt.Cells(z, 7).Value & "").Trim(), CDec(blatt.Cells(z, 10).Value).ToString("0.####"), CStr(blatt.Cells(z, 11).Value)})
             Next
         Finally
             Programm.Antwort = ""
