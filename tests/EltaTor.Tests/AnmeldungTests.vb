@@ -60,7 +60,7 @@ Public Class AnmeldungTests
         End Try
     End Function
 
-    ' J3 and autostart (J2): "Auswertungen;admin" opens the cockpit without a login on a PC that has
+    ' Start arguments: "Auswertungen;admin" opens the cockpit without a login on a PC that has
     ' no team; "autostart" opens the team's monitor without a login.
     <Fact>
     Public Sub Startargumente_oeffnen_Auswertungen_und_Monitor_ohne_Anmeldung()

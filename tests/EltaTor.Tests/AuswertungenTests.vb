@@ -1,4 +1,4 @@
-' Tests of the evaluation form Auswertungen (jobs J29-J38), opened from the cockpit as the program
+' Tests of the evaluation form Auswertungen, opened from the cockpit as the program
 ' does. Each test writes its own team with known archived history rows and evaluates them.
 Imports System.IO
 Imports EltaTor.My
@@ -130,7 +130,7 @@ Public Class AuswertungenTests
         Return String.Join("|", texte)
     End Function
 
-    ' J29: the key figures of one team's shift from known history rows. MA is the average staffing,
+    ' The key figures of one team's shift from known history rows. MA is the average staffing,
     ' 2,00 with 2 workers on every row (the allowed planned stoppage is taken out weighted).
     <Fact>
     Public Sub Kennzahlen_eines_Teams_aus_bekannten_Historienzeilen()
@@ -154,7 +154,7 @@ Public Class AuswertungenTests
         End Try
     End Sub
 
-    ' J29 for a group: the figures are summed over the group's teams; rows of shift 2, of another
+    ' Key figures for a group: the figures are summed over the group's teams; rows of shift 2, of another
     ' day and of a team outside the group are not counted.
     <Fact>
     Public Sub Kennzahlen_einer_Gruppe_summieren_nur_ihre_Teams_und_den_Bereich()
@@ -180,7 +180,7 @@ Public Class AuswertungenTests
         End Try
     End Sub
 
-    ' J29 workpiece filter: only the rows of the chosen workpiece are evaluated.
+    ' Key figures workpiece filter: only the rows of the chosen workpiece are evaluated.
     <Fact>
     Public Sub Kennzahlen_nur_fuer_das_gewaehlte_Werkstueck()
         Dim t = Team()
@@ -224,7 +224,7 @@ Public Class AuswertungenTests
         End Try
     End Sub
 
-    ' J30: the stoppage reasons per category (unjustified first, then organisational, technical,
+    ' The stoppage reasons per category (unjustified first, then organisational, technical,
     ' planned), with total minutes and count per reason, as list and as diagram.
     <Fact>
     Public Sub Stoergruende_als_Liste_und_Diagramm_nach_Kategorie()
@@ -251,7 +251,7 @@ Public Class AuswertungenTests
         End Try
     End Sub
 
-    ' J30 top 3: the three longest reasons, longest first, without the shorter ones.
+    ' Stoppage reasons top 3: the three longest reasons, longest first, without the shorter ones.
     <Fact>
     Public Sub Stoergruende_Top3_und_einzelne_Kategorie()
         Dim t = Team()
@@ -279,7 +279,7 @@ Public Class AuswertungenTests
         End Try
     End Sub
 
-    ' J30 for a group: each team lists its own stoppages (not those of the team still in the team
+    ' Stoppage reasons for a group: each team lists its own stoppages (not those of the team still in the team
     ' box); a team without stoppages lists none.
     <Fact>
     Public Sub Stoergruende_einer_Gruppe_je_Team()
@@ -305,7 +305,7 @@ Public Class AuswertungenTests
         End Try
     End Sub
 
-    ' J31: the trend by day: one NG column per day with rows.
+    ' The trend by day: one NG column per day with rows.
     <Fact>
     Public Sub Trend_nach_Tagen()
         Dim t = Team()
@@ -324,7 +324,7 @@ Public Class AuswertungenTests
         End Try
     End Sub
 
-    ' J31 by hour: each hour's rows by the hour of their end time.
+    ' Trend by hour: each hour's rows by the hour of their end time.
     <Fact>
     Public Sub Trend_nach_Stunden()
         Dim t = Team()
@@ -342,7 +342,7 @@ Public Class AuswertungenTests
         End Try
     End Sub
 
-    ' J31 by week: a week that starts on a Sunday ends that Sunday, under that week's number.
+    ' Trend by week: a week that starts on a Sunday ends that Sunday, under that week's number.
     <Fact>
     Public Sub Trend_nach_Wochen()
         Dim t = Team()
@@ -383,7 +383,7 @@ Public Class AuswertungenTests
         Return zeilen
     End Function
 
-    ' J32: the cycle list shows every row of the shift in time order, Vorgang as text.
+    ' The cycle list shows every row of the shift in time order, Vorgang as text.
     <Fact>
     Public Sub Taktliste_zeigt_alle_Zeilen_mit_Vorgang_als_Text()
         Dim t = Team()
@@ -405,7 +405,7 @@ Public Class AuswertungenTests
         End Try
     End Sub
 
-    ' J36: the Excel export writes the shown cycle list to Exportfile.xlsx and asks whether to open
+    ' The Excel export writes the shown cycle list to Exportfile.xlsx and asks whether to open
     ' it; "Yes" opens it with the desktop's opener (xdg-open) and the evaluation stays open, "No"
     ' leaves it.
     <Fact>
@@ -439,7 +439,7 @@ Public Class AuswertungenTests
         End Try
     End Sub
 
-    ' J33: the scale records of the team as list (Zeit as text) and as trend with the tolerance band.
+    ' The scale records of the team as list (Zeit as text) and as trend with the tolerance band.
     <Fact>
     Public Sub Waage_Auswertung_als_Liste_und_Trend()
         Dim t = Team()
@@ -515,7 +515,7 @@ Public Class AuswertungenTests
         Return text
     End Function
 
-    ' J34: printing on the default printer (the PDF printer) gives the evaluation as on screen, in
+    ' Printing on the default printer (the PDF printer) gives the evaluation as on screen, in
     ' every view: the stoppage list of the team (title, key figures with their values, the list with
     ' sum and count, all rows on one page), of its group (each team under its name), the stoppage
     ' chart under its title, and the cycle list, 62 rows on two landscape pages with the columns at
@@ -567,7 +567,7 @@ Public Class AuswertungenTests
         End Try
     End Sub
 
-    ' J35: the print preview of one team draws its pages as a team's (Mono disables the form behind
+    ' The print preview of one team draws its pages as a team's (Mono disables the form behind
     ' the dialog, cbTeam with it; a group's list would head the team in red), and Drucken after the
     ' preview prints.
     <Fact>
@@ -608,7 +608,7 @@ Public Class AuswertungenTests
         End Try
     End Sub
 
-    ' J37: with a report row the report button is shown; the report draws the year's monthly
+    ' With a report row the report button is shown; the report draws the year's monthly
     ' values of the team against the targets (OEE of March from the shift: 2400 / (4340 - 900)
     ' productive share x (100 - 5 % scrap) = 66,28 %; set-up 15 min; NRFT 5 %).
     <Fact>
@@ -644,7 +644,7 @@ Public Class AuswertungenTests
         End Try
     End Sub
 
-    ' J38: the key figures chosen in AnzeigenEinstellungen are saved for this PC and applied.
+    ' The key figures chosen in AnzeigenEinstellungen are saved for this PC and applied.
     <Fact>
     Public Sub Anzeigeeinstellungen_blenden_Kennzahlen_aus()
         Dim t = Team()
@@ -664,7 +664,7 @@ Public Class AuswertungenTests
         End Try
     End Sub
 
-    ' J38 targets: with a report row, the settings also list the report targets per team; a target
+    ' Display settings targets: with a report row, the settings also list the report targets per team; a target
     ' changed there is saved to NG_Reporting on closing, the report name kept.
     <Fact>
     Public Sub Anzeigeeinstellungen_speichern_Zielwerte()

@@ -1,4 +1,4 @@
-' Recording during a shift (jobs.md J8, J9, J17-J22): cycles from the signal input, plan-time
+' Recording during a shift: cycles from the signal input, plan-time
 ' cycles, employees, live display and lamps, stoppage follow-up, weighing, notes and messages.
 ' Each test sets up its own team for this PC, opens the monitor as the program does and closes it
 ' again, ending the shift it started.
@@ -92,7 +92,7 @@ Public Class ErfassungTests
         Return True
     End Function
 
-    ' J8 and J18: in mode 1 the first pulse burst on channel 0 closes the stoppage since the start,
+    ' Signal input and lamps: in mode 1 the first pulse burst on channel 0 closes the stoppage since the start,
     ' the next books a cycle with the workpiece's pieces per pulse, a pulse on channel 1 books scrap
     ' (and, by Takt_von_Schlechtteil, a cycle). The lamps go red, green and grey at the end; the chart
     ' shows the pieces and after the shift NG % is productive time over counted time of the history.
@@ -140,7 +140,7 @@ Public Class ErfassungTests
         End Try
     End Sub
 
-    ' J8 rules: with Takte_auslassen 1 only every second qualifying signal is booked; with
+    ' Signal input rules: with Takte_auslassen 1 only every second qualifying signal is booked; with
     ' mindest_Taktzeit a signal sooner than that after the last cycle counts as none.
     <Fact>
     Public Sub Takte_auslassen_und_mindest_Taktzeit_lassen_Signale_aus()
@@ -170,7 +170,7 @@ Public Class ErfassungTests
         End Try
     End Sub
 
-    ' J9: in a plan-time mode the file <Pfad_Zeituebergabe>\<Team>.txt "time;pieces" is read and
+    ' In a plan-time mode the file <Pfad_Zeituebergabe>\<Team>.txt "time;pieces" is read and
     ' removed and closes the stoppage since the start; the expired countdown books the productive
     ' interval with the pieces, and the wait for the next signal (here from NG_Zeitübergabe) is
     ' booked as stoppage.
@@ -214,7 +214,7 @@ Public Class ErfassungTests
         End Try
     End Sub
 
-    ' J4 in mode 6 (plan times without signal input): closing the program during a plan share books
+    ' Closing in mode 6 (plan times without signal input): closing the program during a plan share books
     ' the time since the last plan signal as a stop without pieces, as the shift end does.
     <Fact>
     Public Sub Beenden_im_Planzeitmodus_bucht_Stillstand()
@@ -252,7 +252,7 @@ Public Class ErfassungTests
         Return ordner & "\" & team & ".txt"
     End Function
 
-    ' J17: in mode 4 the shift needs an assigned employee; the overview assigns free employees to the
+    ' In mode 4 the shift needs an assigned employee; the overview assigns free employees to the
     ' team and releases them, but not the last one while the shift runs.
     <Fact>
     Public Sub Mitarbeiter_zuweisen_und_freigeben()
@@ -300,7 +300,7 @@ Public Class ErfassungTests
         End Try
     End Sub
 
-    ' J19: the stoppage overview of the running shift lists the stoppages longer than LFZeit; on
+    ' The stoppage overview of the running shift lists the stoppages longer than LFZeit; on
     ' closing, a chosen reason is saved with its type, and "keine Produktion" removes the stoppage
     ' from the evaluation (produktiv).
     <Fact>
@@ -358,7 +358,7 @@ Public Class ErfassungTests
         einstellungen.Update(rest)
     End Sub
 
-    ' J20: in scale mode the press signal (channel 7) starts weighing; a weight outside the
+    ' In scale mode the press signal (channel 7) starts weighing; a weight outside the
     ' tolerance opens the red WaageWarnung and is stored, weights within it are counted and the
     ' press is released (output 7) once the workpiece's number of parts was weighed and taken off.
     <Fact>
@@ -410,7 +410,7 @@ Public Class ErfassungTests
         End Try
     End Sub
 
-    ' J20 error path: a scale that takes the request but never answers ends the read after its
+    ' Weighing error path: a scale that takes the request but never answers ends the read after its
     ' timeout, and the program reports it in Info_Waage.
     <Fact>
     Public Sub Waage_ohne_Antwort_meldet_Info_Waage()
@@ -443,7 +443,7 @@ Public Class ErfassungTests
                             End Sub)
     End Sub
 
-    ' J21: notes are stored plain, for the next shift or as push (Status 0, 1, 2); the search finds
+    ' Notes are stored plain, for the next shift or as push (Status 0, 1, 2); the search finds
     ' a plain note by a word of it, and a single hit is edited and saved.
     <Fact>
     Public Sub Notizen_schreiben_suchen_und_aendern()
@@ -478,7 +478,7 @@ Public Class ErfassungTests
         End Try
     End Sub
 
-    ' J22: a note for the next shift is shown by Nachricht_lesen when the next shift starts, and the
+    ' A note for the next shift is shown by Nachricht_lesen when the next shift starts, and the
     ' note search then lists it as read.
     <Fact>
     Public Sub Nachricht_an_die_naechste_Schicht_erscheint_beim_Schichtstart()

@@ -1,10 +1,10 @@
-' Jobs of the team monitor (jobs.md J2-J16): kiosk login, exit, F11, shift start/continue with the
+' Functions of the team monitor: kiosk login, exit, F11, shift start/continue with the
 ' licence check, automatic shift change, pause, shift end, stoppage reason, new stoppage, scrap,
 ' workpiece and worker count. Each test sets up its own team for this PC (mode 3, "Maschine" only,
 ' so no I/O module is involved), logs in as the user "Monitor" as an operator does, and closes the
 ' monitor again at the end (which closes a running shift's interval).
 '
-' J3 (start argument "Auswertungen;<Benutzer>") and the J2 start argument "autostart" are read from
+' The start arguments "Auswertungen;<Benutzer>" and "autostart" are read from
 ' Command(), the command line of the running process; in the test process that is the xunit
 ' runner's command line, so those two paths cannot be driven in-process.
 Imports System.Reflection
@@ -117,33 +117,33 @@ Public Class MonitorTests
         End Get
     End Property
 
-    ' J2: the user "Monitor" needs no password and gets this PC's team monitor without the
+    ' The user "Monitor" needs no password and gets this PC's team monitor without the
     ' evaluations button, the team set online (status 1); with MASoll 100 the worker count buttons
     ' stay hidden.
     <Fact>
     Public Sub Anmeldung_Monitor_oeffnet_Teammonitor_ohne_Auswertungen()
-        Oeffnen("Mon-J2", Sub() Team_aendern("Mon-J2", Sub(z) z("Status") = 0))
+        Oeffnen("Mon-2", Sub() Team_aendern("Mon-2", Sub(z) z("Status") = 0))
         Try
             Assert.True(Lesen(Function() M.Visible))
             Assert.False(Offen(Of Login_NG)())
             Assert.False(Lesen(Function() M.btnAuswertungen.Visible))
             Assert.False(Lesen(Function() M.btnplus.Visible))
-            Assert.Equal("Mon-J2", Lesen(Function() M.lblTeamName.Text))
+            Assert.Equal("Mon-2", Lesen(Function() M.lblTeamName.Text))
             Assert.True(Lesen(Function() M.btnSchichtStart.Enabled))
             Assert.False(Lesen(Function() M.btnPause.Enabled))
             Assert.Equal("Monitor", Lesen(Function() MyProject.Forms.NGMain.Benutzer))
-            Assert.Equal(1, Status("Mon-J2"))
+            Assert.Equal(1, Status("Mon-2"))
         Finally
             Schliessen()
         End Try
     End Sub
 
-    ' J4: "Zurück" closes the program; with a running shift it asks first (No keeps it open) and
+    ' "Zurück" closes the program; with a running shift it asks first (No keeps it open) and
     ' then books the open interval as stoppage and sets the team offline (status 1). Without a
     ' shift it closes without a question or a row.
     <Fact>
     Public Sub Beenden_schliesst_das_offene_Intervall()
-        Const team As String = "Mon-J4"
+        Const team As String = "Mon-4"
         Oeffnen(team)
         Klicken(Function() M.btnzurueck)
         Assert.Empty(Programm.Meldungen)
@@ -171,10 +171,10 @@ Public Class MonitorTests
         End Try
     End Sub
 
-    ' J5: F11 hides the control boxes of the program window and the monitor, a second F11 shows them.
+    ' F11 hides the control boxes of the program window and the monitor, a second F11 shows them.
     <Fact>
     Public Sub F11_schaltet_die_Fensterknoepfe_um()
-        Oeffnen("Mon-J5")
+        Oeffnen("Mon-5")
         Try
             Ereignis(Function() M, "OnKeyDown", New KeyEventArgs(Keys.F11))
             Assert.False(Lesen(Function() MyProject.Forms.NGMain.ControlBox))
@@ -187,11 +187,11 @@ Public Class MonitorTests
         End Try
     End Sub
 
-    ' J6: a new shift writes the start row (Vorgang 10) and sets the team to status 3; after the
+    ' A new shift writes the start row (Vorgang 10) and sets the team to status 3; after the
     ' shift end, "letzte Schicht" continues it with Vorgang 11 and the same shift number.
     <Fact>
     Public Sub Schicht_starten_und_fortsetzen()
-        Const team As String = "Mon-J6"
+        Const team As String = "Mon-6"
         Oeffnen(team)
         Try
             Schicht_starten(team)
@@ -220,21 +220,21 @@ Public Class MonitorTests
         End Try
     End Sub
 
-    ' J6 licence check: a placeholder key, a key that two teams use and a key missing from the
+    ' Shift start licence check: a placeholder key, a key that two teams use and a key missing from the
     ' licence list each refuse the start with the program's message, and nothing is written.
     <Fact>
     Public Sub Schichtstart_ohne_gueltigen_Schluessel_wird_abgewiesen()
-        Const team As String = "Mon-J6-Key"
+        Const team As String = "Mon-6-Key"
         Oeffnen(team)
-        Team_anlegen("Mon-J6-Zweit", "K-Mon-J6-Doppelt", pcName:="Mon-J6-PC")
+        Team_anlegen("Mon-6-Zweit", "K-Mon-6-Doppelt", pcName:="Mon-6-PC")
         Try
             Dim faelle = {("-------------------", "Es wurde kein KEY-Code zum Aufzeichnen von Daten für dieses Team hinterlegt."),
-                          ("K-Mon-J6-Doppelt", "Der verwendete KEY-Code dieses Teams ist mehrmals angegeben worden."),
-                          ("K-Mon-J6-Fremd", "Der hinterlegte KEY-Code ist nicht gültig.")}
+                          ("K-Mon-6-Doppelt", "Der verwendete KEY-Code dieses Teams ist mehrmals angegeben worden."),
+                          ("K-Mon-6-Fremd", "Der hinterlegte KEY-Code ist nicht gültig.")}
             For Each fall In faelle
                 Team_aendern(team, Sub(z) z("KEYCODE") = fall.Item1)
                 Programm.Ausfuehren(Sub()
-                                        Schluessel_freigeben("K-Mon-J6-Doppelt")
+                                        Schluessel_freigeben("K-Mon-6-Doppelt")
                                         M.btnSchichtStart.PerformClick()
                                         MyProject.Forms.Schichtauswahl.btnSchichtStart.PerformClick()
                                     End Sub)
@@ -249,13 +249,13 @@ Public Class MonitorTests
         End Try
     End Sub
 
-    ' J6 rules of Schichtauswahl and SchichtStarten: a shift number below today's last one or below
+    ' Rules of Schichtauswahl and SchichtStarten: a shift number below today's last one or below
     ' 1 is refused; the same number asks to continue (No: nothing happens); continuing a shift of
     ' another production mode is refused; a team without machine (mode 6) cannot start without a
     ' worker.
     <Fact>
     Public Sub Schichtauswahl_und_Schichtstart_Regeln()
-        Const team As String = "Mon-J6-Regel"
+        Const team As String = "Mon-6-Regel"
         Oeffnen(team)
         Try
             Programm.Ausfuehren(Sub()
@@ -310,12 +310,12 @@ Public Class MonitorTests
         Assert.Equal(zeilen2, Historie(team).Length)
     End Sub
 
-    ' J7: with a shift model, the running shift 1 ends at its end time (without a question) and
+    ' With a shift model, the running shift 1 ends at its end time (without a question) and
     ' shift 2 starts by itself at its start time in the same minute.
     <Fact>
     Public Sub Schichtmodell_beendet_und_startet_Schichten()
-        Const team As String = "Mon-J7"
-        Const modell As String = "Mon-J7-Modell"
+        Const team As String = "Mon-7"
+        Const modell As String = "Mon-7-Modell"
         ' The model's times are compared with the server's clock, to the minute.
         Dim uhr As New DatumZeitTableAdapter()
         If uhr.GetDatumZeit().Value.Second > 45 Then Threading.Thread.Sleep((61 - uhr.GetDatumZeit().Value.Second) * 1000)
@@ -347,11 +347,11 @@ Public Class MonitorTests
         End Try
     End Sub
 
-    ' J7: a shift whose start day lies two days back is ended by the minute timer with the
+    ' A shift whose start day lies two days back is ended by the minute timer with the
     ' program's message.
     <Fact>
     Public Sub Schicht_endet_nach_zwei_Tagen()
-        Const team As String = "Mon-J7-Max"
+        Const team As String = "Mon-7-Max"
         Oeffnen(team)
         Try
             Schicht_starten(team)
@@ -366,12 +366,12 @@ Public Class MonitorTests
         End Try
     End Sub
 
-    ' J10 and J11 during a pause: "Pause Start" books the stoppage so far and sets status 4,
+    ' Pause, and the shift end during a pause: "Pause Start" books the stoppage so far and sets status 4,
     ' "Pause Ende" books the pause (Vorgang 5) and returns to stoppage (3); a shift ended during a
     ' pause books the pause.
     <Fact>
     Public Sub Pause_beginnen_und_beenden()
-        Const team As String = "Mon-J10"
+        Const team As String = "Mon-10"
         Oeffnen(team)
         Try
             Schicht_starten(team)
@@ -395,11 +395,11 @@ Public Class MonitorTests
         End Try
     End Sub
 
-    ' J11: the shift end asks first (No: the shift goes on), then books the running stoppage with
+    ' The shift end asks first (No: the shift goes on), then books the running stoppage with
     ' its type and reason, sets status 1 and releases the start button.
     <Fact>
     Public Sub Schicht_beenden()
-        Const team As String = "Mon-J11"
+        Const team As String = "Mon-11"
         Oeffnen(team)
         Try
             Schicht_starten(team)
@@ -424,12 +424,12 @@ Public Class MonitorTests
         End Try
     End Sub
 
-    ' J12: with simple reason entry, the red state opens Stoergrunderfassung; the button of a team
+    ' With simple reason entry, the red state opens Stoergrunderfassung; the button of a team
     ' reason sets it on the monitor (type from the reason list, aktStoerung on the server), and
     ' the next row (here the shift end) carries it.
     <Fact>
     Public Sub Stoergrund_ueber_Stoergrunderfassung()
-        Const team As String = "Mon-J12"
+        Const team As String = "Mon-12"
         Oeffnen(team, Sub()
                           Team_aendern(team, Sub(z) z("einfacheSGEingabe") = True)
                           Dim liste As New NG_StoergrundlisteTableAdapter()
@@ -458,11 +458,11 @@ Public Class MonitorTests
         End Try
     End Sub
 
-    ' J13 with the reason combo box: "sonstige technische Störung" sets the type technical; "neue
+    ' New stoppage with the reason combo box: "sonstige technische Störung" sets the type technical; "neue
     ' Störung" books the running stoppage with it (Vorgang 2) and starts a new, unjustified one.
     <Fact>
     Public Sub Neue_Stoerung_bucht_den_gewaehlten_Grund()
-        Const team As String = "Mon-J13"
+        Const team As String = "Mon-13"
         Oeffnen(team)
         Try
             Schicht_starten(team)
@@ -483,12 +483,12 @@ Public Class MonitorTests
         End Try
     End Sub
 
-    ' J14: scrap books only the difference to the scrap already booked (Vorgang 6, pieces in
+    ' Scrap books only the difference to the scrap already booked (Vorgang 6, pieces in
     ' Stueck, also negative), books nothing for an unchanged count, refuses non-numbers, and the
     ' monitor shows the scrap after the pieces.
     <Fact>
     Public Sub Ausschuss_bucht_die_Differenz()
-        Const team As String = "Mon-J14"
+        Const team As String = "Mon-14"
         Oeffnen(team)
         Try
             Schicht_starten(team)
@@ -522,11 +522,11 @@ Public Class MonitorTests
         End Try
     End Sub
 
-    ' J15: the workpiece list holds the team's workpieces and picks up a new one when it drops
+    ' The workpiece list holds the team's workpieces and picks up a new one when it drops
     ' down; the chosen workpiece goes into the shift's rows (WerkstueckID).
     <Fact>
     Public Sub Werkstueck_waehlen()
-        Const team As String = "Mon-J15"
+        Const team As String = "Mon-15"
         Oeffnen(team, Sub()
                           Call New NG_WerkstueckdatenTableAdapter().InsertWerkstueck(team, "Mon-Teil-A", 30D, 2D)
                           Call New NG_WerkstueckdatenTaktSchnittTableAdapter().UpdateTaktSchnitt(15D, team, "Mon-Teil-A")
@@ -548,11 +548,11 @@ Public Class MonitorTests
         End Try
     End Sub
 
-    ' J16: with a target staffing below 100 the worker count can be changed by hand (1 to 99);
+    ' With a target staffing below 100 the worker count can be changed by hand (1 to 99);
     ' the start row and the next rows carry it, and the monitor shows the last count with the target.
     <Fact>
     Public Sub Mitarbeiterzahl_aendern()
-        Const team As String = "Mon-J16"
+        Const team As String = "Mon-16"
         Dim soll = Sub()
                        Dim adapter As New NG_EinstellungenMATableAdapter()
                        Dim tabelle = adapter.GetZeileTeam(team)

@@ -1,4 +1,4 @@
-' Evaluation screens of one shift (J24-J28): cockpit, shift diagram with print and stoppage list,
+' Evaluation screens of one shift: cockpit, shift diagram with print and stoppage list,
 ' shift editing. Each test writes its own team and a finished shift of known history rows:
 ' start 08:00, 60 pieces productive until 09:00 (3600 s), organisational stoppage
 ' "Materialmangel" until 09:30 (1800 s). NG = 3600 / 5400 = 66,67 %.
@@ -49,9 +49,9 @@ Public Class SchichtdiagrammTests
         knopf.PerformClick()
     End Sub
 
-    ' J24: the cockpit shows the team's NG and its pie from the shift's sums, in the idle colour.
+    ' The cockpit shows the team's NG and its pie from the shift's sums, in the idle colour.
     <Fact>
-    Public Sub J24_Cockpit_zeigt_Team_mit_NG_und_Torte()
+    Public Sub Cockpit_zeigt_Team_mit_NG_und_Torte()
         Dim t = Schicht_anlegen()
         Dim text As String = Nothing, werte As Double() = Nothing, farbe As Color
         Programm.Ausfuehren(Sub()
@@ -67,9 +67,9 @@ Public Class SchichtdiagrammTests
         Assert.Equal(Color.LightSlateGray, farbe)
     End Sub
 
-    ' J25: a click on the team opens its shift diagram with the sums, NG and the SOLL/IST series.
+    ' A click on the team opens its shift diagram with the sums, NG and the SOLL/IST series.
     <Fact>
-    Public Sub J25_Schichtdiagramm_zeigt_Summen_und_Verlauf()
+    Public Sub Schichtdiagramm_zeigt_Summen_und_Verlauf()
         Dim t = Schicht_anlegen()
         Dim ng As String = Nothing, stueck As String = Nothing, stoer As String = Nothing, dauer As String = Nothing
         Dim soll As Double() = Nothing, ist As Double() = Nothing
@@ -92,10 +92,10 @@ Public Class SchichtdiagrammTests
         Assert.Equal({0.0, 60.0, 60.0}, ist)
     End Sub
 
-    ' J24 status and group: a stopped team is red with the minutes since its last row, and picking
+    ' Cockpit status and group: a stopped team is red with the minutes since its last row, and picking
     ' its group shows only the group's teams.
     <Fact>
-    Public Sub J24_Cockpit_Stoerung_rot_mit_Minuten_und_Gruppenfilter()
+    Public Sub Cockpit_Stoerung_rot_mit_Minuten_und_Gruppenfilter()
         Dim t = Eindeutig("R")
         Dim id = Team_anlegen(t, Eindeutig("K"), pcName:="pc-" & t)
         Dim g = Eindeutig("G")
@@ -123,10 +123,10 @@ Public Class SchichtdiagrammTests
         Assert.Equal(": 10 " & EltaTor.My.Resources.ProjektStrings.MinutenStr, minuten)
     End Sub
 
-    ' J25 piece chart: with "Stückanzeige" the target counts pieces from the team's seconds per
+    ' Shift diagram as piece chart: with "Stückanzeige" the target counts pieces from the team's seconds per
     ' piece (30 s: 3600 s give 102 at 85 %) and the actual curve the good pieces.
     <Fact>
-    Public Sub J25_Stueckdiagramm_aus_Taktzeit_pro_Stueck()
+    Public Sub Stueckdiagramm_aus_Taktzeit_pro_Stueck()
         Dim t = Schicht_anlegen()
         Dim a As New NG_Einstellungen_TaktSchnittTableAdapter()
         Dim z = a.GetZeileTeam(t)
@@ -149,10 +149,10 @@ Public Class SchichtdiagrammTests
         Assert.Equal({0.0, 60.0, 60.0}, ist)
     End Sub
 
-    ' J25 archive: a shift moved to NG_Historie_ALT is drawn from the archive statements with the
+    ' Shift diagram from the archive: a shift moved to NG_Historie_ALT is drawn from the archive statements with the
     ' same sums; a day without rows gives the program's message.
     <Fact>
-    Public Sub J25_Archivschicht_und_Tag_ohne_Daten()
+    Public Sub Archivschicht_und_Tag_ohne_Daten()
         Dim t = Schicht_anlegen(archiv:=True)
         Dim ng As String = Nothing, stoer As String = Nothing, ist As Double() = Nothing
         Dim meldungen As New List(Of String)
@@ -208,11 +208,11 @@ Public Class SchichtdiagrammTests
         Return th
     End Function
 
-    ' J26: preview first, then print, as a user checks the page before printing: the preview shows
+    ' Preview first, then print, as a user checks the page before printing: the preview shows
     ' a landscape page and closes, and the print writes a PDF through the CUPS PDF printer (~/PDF)
     ' whose page holds the diagram's labels with their values.
     <Fact>
-    Public Sub J26_Schichtdiagramm_drucken_und_Vorschau()
+    Public Sub Schichtdiagramm_drucken_und_Vorschau()
         Dim t = Schicht_anlegen()
         Dim fertig As New Threading.ManualResetEvent(False)
         Dim ziel As Control = Nothing
@@ -237,9 +237,9 @@ Public Class SchichtdiagrammTests
         Next
     End Sub
 
-    ' J27: the read-only stoppage list shows the stoppage with start, end, minutes, kind and reason.
+    ' The read-only stoppage list shows the stoppage with start, end, minutes, kind and reason.
     <Fact>
-    Public Sub J27_Stoerungsliste_zeigt_Stoerung_der_Schicht()
+    Public Sub Stoerungsliste_zeigt_Stoerung_der_Schicht()
         Dim t = Schicht_anlegen()
         Dim felder As String() = Nothing, team As String = Nothing
         Programm.Ausfuehren(Sub()
@@ -253,10 +253,10 @@ Public Class SchichtdiagrammTests
         Assert.Equal({"09:00:00", "09:30:00", "30,00", EltaTor.My.Resources.ProjektStrings.organisatStoerStr, "Materialmangel"}, felder)
     End Sub
 
-    ' J28: Schichtbearbeiten (opened from the cockpit) moves the shift start, books scrap as the
+    ' Schichtbearbeiten (opened from the cockpit) moves the shift start, books scrap as the
     ' difference (once, however often it is saved), and deletes the shift.
     <Fact>
-    Public Sub J28_Schicht_bearbeiten_und_loeschen()
+    Public Sub Schicht_bearbeiten_und_loeschen()
         Dim t = Schicht_anlegen()
         Dim ende As String = Nothing
         Programm.Ausfuehren(Sub()
@@ -283,10 +283,10 @@ Public Class SchichtdiagrammTests
         Assert.Equal(0, New NG_HistorieTableAdapter().Get_IST_Verlauf(2, Heute(), t).Rows.Count)
     End Sub
 
-    ' J28 guards: a shift without rows has nothing to save or delete, and a running shift (team
+    ' Shift editing guards: a shift without rows has nothing to save or delete, and a running shift (team
     ' status above 1, its row the team's last) cannot be deleted.
     <Fact>
-    Public Sub J28_Leere_und_laufende_Schicht_werden_nicht_geaendert()
+    Public Sub Leere_und_laufende_Schicht_werden_nicht_geaendert()
         Dim t = Schicht_anlegen()
         Call New NG_EinstellungenTableAdapter().UpdateStatus(2, t)
         Programm.Ausfuehren(Sub()

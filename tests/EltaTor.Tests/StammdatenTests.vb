@@ -1,4 +1,4 @@
-' Master data (J23, J39-J46): the settings screen and the screens it opens, driven through their
+' Master data: the settings screen and the screens it opens, driven through their
 ' controls as an administrator does, with the database stand-in behind them.
 Imports System.IO
 Imports EltaTor.My
@@ -83,9 +83,9 @@ Public Class StammdatenTests
         Return Programm.Meldungen.Any(Function(m) m.Contains(text))
     End Function
 
-    ' J23: a team's settings are changed and saved, and shown again when the screen is reopened.
+    ' A team's settings are changed and saved, and shown again when the screen is reopened.
     <Fact>
-    Public Sub J23_Teameinstellungen_gespeichert_und_nach_Neuoeffnen_angezeigt()
+    Public Sub Teameinstellungen_gespeichert_und_nach_Neuoeffnen_angezeigt()
         Dim t = Team()
         Programm.Ausfuehren(Sub()
                                 Dim f = MyProject.Forms.Einstellungen
@@ -109,10 +109,10 @@ Public Class StammdatenTests
         Assert.True(maschine)
     End Sub
 
-    ' J23: closing a screen opened from the settings brings the monitor to the front (Mono); the
+    ' Closing a screen opened from the settings brings the monitor to the front (Mono); the
     ' monitor's Einstellungen button brings the settings page back, its typed fields kept.
     <Fact>
-    Public Sub J23_Einstellungen_nach_Unterseite_wieder_vorn()
+    Public Sub Einstellungen_nach_Unterseite_wieder_vorn()
         Dim vorn As Form = Nothing, name As String = Nothing
         Programm.Ausfuehren(Sub()
                                 MyProject.Forms.Monitor.Show()
@@ -131,9 +131,9 @@ Public Class StammdatenTests
         Assert.Equal("Halle A", name)
     End Sub
 
-    ' J23 rules: a new team needs numbers, a unique name and a PC of its own; a valid one is listed.
+    ' Team rules: a new team needs numbers, a unique name and a PC of its own; a valid one is listed.
     <Fact>
-    Public Sub J23_Neues_Team_wird_geprueft_und_angelegt()
+    Public Sub Neues_Team_wird_geprueft_und_angelegt()
         Dim alt = Team()
         Dim neu = Eindeutig("N")
         Dim meldungen As New List(Of String)
@@ -166,9 +166,9 @@ Public Class StammdatenTests
         Assert.Equal("pc-" & neu, New NG_EinstellungenTableAdapter().GetZeileTeam(neu).Rows(0)("PCName").ToString())
     End Sub
 
-    ' J39: a new user made in neuerBenutzer (opened from Einstellungen > Benutzerverwaltung) can log in.
+    ' A new user made in neuerBenutzer (opened from Einstellungen > Benutzerverwaltung) can log in.
     <Fact>
-    Public Sub J39_Neuer_Benutzer_kann_sich_anmelden()
+    Public Sub Neuer_Benutzer_kann_sich_anmelden()
         Dim name = Eindeutig("u")
         Dim offen As Boolean
         Programm.Ausfuehren(Sub()
@@ -217,9 +217,9 @@ Public Class StammdatenTests
         Return New NG_BenutzerverwaltungTableAdapter().GetZeileBenutzer(name).Rows.Cast(Of DataRow)().FirstOrDefault()
     End Function
 
-    ' J39 rights: another user's rights are saved; the logged-in user's own rights are locked.
+    ' User rights: another user's rights are saved; the logged-in user's own rights are locked.
     <Fact>
-    Public Sub J39_Rechte_eines_Benutzers_speichern_eigene_gesperrt()
+    Public Sub Rechte_eines_Benutzers_speichern_eigene_gesperrt()
         Dim name = Eindeutig("r")
         Benutzer_anlegen(name, "pw")
         Programm.Ausfuehren(Sub()
@@ -239,10 +239,10 @@ Public Class StammdatenTests
         Assert.Equal("AdminRecht", Benutzerzeile("admin")("Rechte").ToString())
     End Sub
 
-    ' J39 password and delete: Passwortaendern checks the old password; a user is deleted after
+    ' User password and delete: Passwortaendern checks the old password; a user is deleted after
     ' the question, the logged-in one never.
     <Fact>
-    Public Sub J39_Passwort_aendern_und_Benutzer_loeschen()
+    Public Sub Passwort_aendern_und_Benutzer_loeschen()
         Dim name = Eindeutig("p")
         Benutzer_anlegen(name, "alt")
         Programm.Ausfuehren(Sub()
@@ -282,10 +282,10 @@ Public Class StammdatenTests
         Return dgv.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = t)
     End Function
 
-    ' J40: a group is created, a team assigned to it, and the group deleted again, which clears
+    ' A group is created, a team assigned to it, and the group deleted again, which clears
     ' the team's assignment.
     <Fact>
-    Public Sub J40_Gruppe_anlegen_zuweisen_loeschen()
+    Public Sub Gruppe_anlegen_zuweisen_loeschen()
         Dim t = Team()
         Dim g = Eindeutig("G")
         Dim inListe As Boolean
@@ -313,10 +313,10 @@ Public Class StammdatenTests
         Assert.NotEqual(g, New NG_EinstellungenTableAdapter().GetZeileTeam(t).Rows(0)("Gruppe1").ToString())
     End Sub
 
-    ' J40 rules: no duplicate or empty group, not the same group twice for a team, and no delete
+    ' Group rules: no duplicate or empty group, not the same group twice for a team, and no delete
     ' of a group a user's rights name.
     <Fact>
-    Public Sub J40_Gruppenregeln()
+    Public Sub Gruppenregeln()
         Dim t = Team()
         Dim g = Eindeutig("G")
         Call New NG_GruppenTableAdapter().InsertGruppe(g)
@@ -355,10 +355,10 @@ Public Class StammdatenTests
         Next
     End Sub
 
-    ' J41: a shift model is saved for seven days, assigned to a team and deleted, which resets the
+    ' A shift model is saved for seven days, assigned to a team and deleted, which resets the
     ' team to manual start/end.
     <Fact>
-    Public Sub J41_Schichtmodell_speichern_zuweisen_loeschen()
+    Public Sub Schichtmodell_speichern_zuweisen_loeschen()
         Dim t = Team()
         Dim m = Eindeutig("S")
         Programm.Ausfuehren(Sub()
@@ -386,9 +386,9 @@ Public Class StammdatenTests
         Assert.NotEqual(m, New NG_EinstellungenTableAdapter().GetZeileTeam(t).Rows(0)("Schichtmodell").ToString())
     End Sub
 
-    ' J41 rules: a model needs a name, and overlapping times are refused without writing.
+    ' Shift model rules: a model needs a name, and overlapping times are refused without writing.
     <Fact>
-    Public Sub J41_Schichtmodell_ohne_Namen_oder_mit_Ueberlappung_abgewiesen()
+    Public Sub Schichtmodell_ohne_Namen_oder_mit_Ueberlappung_abgewiesen()
         Dim m = Eindeutig("S")
         Programm.Ausfuehren(Sub()
                                 MyProject.Forms.Einstellungen.Show()
@@ -417,9 +417,9 @@ Public Class StammdatenTests
         f.btnspeichern.PerformClick()
     End Sub
 
-    ' J42: reasons are added, moved up, edited in Stoergrund_bearbeiten and deleted.
+    ' Reasons are added, moved up, edited in Stoergrund_bearbeiten and deleted.
     <Fact>
-    Public Sub J42_Stoergruende_hinzufuegen_umordnen_bearbeiten_loeschen()
+    Public Sub Stoergruende_hinzufuegen_umordnen_bearbeiten_loeschen()
         Dim t = Team()
         Programm.Ausfuehren(Sub()
                                 MyProject.Forms.Einstellungen.Show()
@@ -450,10 +450,10 @@ Public Class StammdatenTests
         Assert.Equal(2, CInt(New NG_StoergrundlisteTableAdapter().GetTeamZeilen(t).Select("Stoergrund = 'Materialmangel'")(0)("Stoertyp")))
     End Sub
 
-    ' J42 rules: Pause is no reason, reasons are unique per team, the allowance must be a number,
+    ' Reason rules: Pause is no reason, reasons are unique per team, the allowance must be a number,
     ' and the top row cannot move up.
     <Fact>
-    Public Sub J42_Stoergrundregeln()
+    Public Sub Stoergrundregeln()
         Dim t = Team()
         Programm.Ausfuehren(Sub()
                                 MyProject.Forms.Einstellungen.Show()
@@ -486,9 +486,9 @@ Public Class StammdatenTests
         f.btnhinzufuegen.PerformClick()
     End Sub
 
-    ' J43: a workpiece is added, updated under the same name, and deleted.
+    ' A workpiece is added, updated under the same name, and deleted.
     <Fact>
-    Public Sub J43_Werkstueck_hinzufuegen_aendern_loeschen()
+    Public Sub Werkstueck_hinzufuegen_aendern_loeschen()
         Dim t = Team()
         Dim zeilen As Integer
         Programm.Ausfuehren(Sub()
@@ -514,9 +514,9 @@ Public Class StammdatenTests
         Assert.Equal(0, Werkstuecke(t).Rows.Count)
     End Sub
 
-    ' J43 rules: no general workpiece name, a cycle time of at least 2 seconds, numbers only.
+    ' Workpiece rules: no general workpiece name, a cycle time of at least 2 seconds, numbers only.
     <Fact>
-    Public Sub J43_Werkstueckregeln()
+    Public Sub Werkstueckregeln()
         Dim t = Team()
         Programm.Ausfuehren(Sub()
                                 MyProject.Forms.Einstellungen.Show()
@@ -533,11 +533,11 @@ Public Class StammdatenTests
         Assert.Equal(0, Werkstuecke(t).Rows.Count)
     End Sub
 
-    ' J44: Artikelliste.xlsx in the program's folder with three names gives three workpieces with
+    ' Artikelliste.xlsx in the program's folder with three names gives three workpieces with
     ' the entered cycle time; without the file the program says so. The start argument
     ' "Artikelliste" only shows the button, which is done here directly.
     <Fact>
-    Public Sub J44_Werkstuecke_aus_Artikelliste_importieren()
+    Public Sub Werkstuecke_aus_Artikelliste_importieren()
         Dim t = Team()
         Dim datei As String = Nothing
         Programm.Ausfuehren(Sub() datei = Path.Combine(System.Windows.Forms.Application.StartupPath, "Artikelliste.xlsx"))
@@ -578,9 +578,9 @@ Public Class StammdatenTests
         Assert.True(Hat("Datei wurde nicht gefunden!"))
     End Sub
 
-    ' J45: an employee is added (listed with a delete button) and deleted through that button.
+    ' An employee is added (listed with a delete button) and deleted through that button.
     <Fact>
-    Public Sub J45_Mitarbeiter_hinzufuegen_und_loeschen()
+    Public Sub Mitarbeiter_hinzufuegen_und_loeschen()
         Dim name = Eindeutig("Mitarbeiter ")
         Dim gelistet As Boolean
         Programm.Ausfuehren(Sub()
@@ -609,10 +609,10 @@ Public Class StammdatenTests
         Assert.DoesNotContain(New NG_MitarbeiterlisteTableAdapter().GetData().Rows.Cast(Of DataRow)(), Function(r) r("MAName").ToString() = name)
     End Sub
 
-    ' J46: a click on the logo hands the vendor address to the browser (xdg-open) and the screen
+    ' A click on the logo hands the vendor address to the browser (xdg-open) and the screen
     ' stays usable.
     <Fact>
-    Public Sub J46_Logo_oeffnet_Herstellerseite()
+    Public Sub Logo_oeffnet_Herstellerseite()
         Dim geoeffnet = Programm.Geoeffnet(Sub()
                                                MyProject.Forms.Einstellungen.Show()
                                                Dim klick = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
