@@ -287,7 +287,7 @@ Partial Public Class Auswertungen
                                 Do
                                     i = i - 1
 
-                                    If e.Graphics.MeasureString(ListeStoerungenorg.Rows(index)("Text").ToString + "                                                                                                    ".Substring(0, i), BeschriftungsFont).Width < 375 Then Exit Do
+                                    If e.Graphics.MeasureString((ListeStoerungenorg.Rows(index)("Text").ToString + "                                                                                                    ").Substring(0, i), BeschriftungsFont).Width < 375 Then Exit Do
                                     Versuche = Versuche - 1
                                 Loop Until Versuche < 0
 
@@ -315,7 +315,7 @@ Partial Public Class Auswertungen
                                 Do
                                     i = i - 1
 
-                                    If e.Graphics.MeasureString(ListeStoerungentech.Rows(index)("Text").ToString + "                                                                                                    ".Substring(0, i), BeschriftungsFont).Width < 375 Then Exit Do
+                                    If e.Graphics.MeasureString((ListeStoerungentech.Rows(index)("Text").ToString + "                                                                                                    ").Substring(0, i), BeschriftungsFont).Width < 375 Then Exit Do
                                     Versuche = Versuche - 1
                                 Loop Until Versuche < 0
 
@@ -344,7 +344,7 @@ Partial Public Class Auswertungen
                                 Do
                                     i = i - 1
 
-                                    If e.Graphics.MeasureString(ListeStoerungengepl.Rows(index)("Text").ToString + "                                                                                                    ".Substring(0, i), BeschriftungsFont).Width < 375 Then Exit Do
+                                    If e.Graphics.MeasureString((ListeStoerungengepl.Rows(index)("Text").ToString + "                                                                                                    ").Substring(0, i), BeschriftungsFont).Width < 375 Then Exit Do
                                     Versuche = Versuche - 1
                                 Loop Until Versuche < 0
 
