@@ -55,7 +55,7 @@ Public Class UebersichtStoerungenText
                 With t
                     ' Zeit is the end time and Dauer is in seconds: 10:15:00 with Dauer 300 starts
                     ' at 10:10:00.
-                    .Text = TimeSpan.FromTicks((CType(i.Item("Zeit"), TimeSpan).Subtract(TimeSpan.FromSeconds(CInt(i.Item("Dauer")))).Ticks + TimeSpan.TicksPerDay) Mod TimeSpan.TicksPerDay).ToString("hh\:mm\:ss")
+                    .Text = CType(i.Item("Zeit"), TimeSpan).Add(TimeSpan.FromDays(1)).Subtract(TimeSpan.FromSeconds(CInt(i.Item("Dauer")))).ToString("hh\:mm\:ss")
                     .TextAlign = HorizontalAlignment.Center
                     .Size = New Size(100, 32)
                     .Location = New Point(d, c)
