@@ -272,12 +272,10 @@ Partial Public Class Monitor
                     If Eingangsmodul = 0 Then
                         Eingangsmodul = DELib.DapiOpenModuleEx(22, 0, ModuleOptions, 0)
                         ModulID = 22
-                        Ausgangsmodul = Eingangsmodul
                     End If
                     If Eingangsmodul = 0 Then
                         Eingangsmodul = DELib.DapiOpenModuleEx(41, 0, ModuleOptions, 0)
                         ModulID = 41
-                        Ausgangsmodul = Eingangsmodul
                     End If
                     Ausgangsmodul = Eingangsmodul
                     Me.Cursor = Cursors.Default
