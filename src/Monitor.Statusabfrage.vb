@@ -454,22 +454,22 @@ Partial Public Class Monitor
                 Zeitdifferenz = Taktende.Subtract(Taktstart)
                 Taktzeit = Taktende.Subtract(letzterTakt).TotalSeconds
 
-                ' A SignalStueck of 8 or more skips the piece counter. The result overwrites the
-                ' field Stueck, which also seeds StückProdModi on later ticks.
+                ' A SignalStueck of 8 or more skips the piece counter. The pieces of the phase go
+                ' to StückProdModi, so the field Stueck keeps the pieces per cycle.
                 If SignalStueck < 8 Then
-                    Stueck = CInt(DapiDIGetCounter(Eingangsmodul, SignalStueck, 1)) * Stueck
+                    StückProdModi = CInt(DapiDIGetCounter(Eingangsmodul, SignalStueck, 1)) * Stueck
                 End If
                 If ModiLaufm Then
                     ' Pieces are prorated by running time, e.g. 90 s with Taktmax 60 and Stueck 2
                     ' gives 3.
-                    Stueck = Math.Round(Taktzeit / Taktmax * Stueck, 2)
+                    StückProdModi = Math.Round(Taktzeit / Taktmax * StückProdModi, 2)
                 End If
 
                 letzterTakt = Taktende
                 letzteStoerung = Taktende
 
                 Try
-                    NG_HistorieTableAdapter.InsertStatus(TeamID, produktiv, Modi_Ursache, Taktzeit, Anmerkung, lblSchicht.Text, MA_Anzahl, DateDiff("d", StartTag, Taktstart.Date), CByte(ProdModi), Stueck, Werkstueckaktuell)
+                    NG_HistorieTableAdapter.InsertStatus(TeamID, produktiv, Modi_Ursache, Taktzeit, Anmerkung, lblSchicht.Text, MA_Anzahl, DateDiff("d", StartTag, Taktstart.Date), CByte(ProdModi), StückProdModi, Werkstueckaktuell)
                 Catch ex As Exception
                     log_schreiben(ex.Message, TraceEventType.Error)
                     TimerStatusAbfrage.Enabled = False

@@ -140,6 +140,36 @@ Public Class ErfassungTests
         End Try
     End Sub
 
+    ' Mode 2, a machine with a lasting signal: each productive phase is booked when the signal
+    ' drops, with its pieces prorated by its time (running metres), and the chart shows the pieces
+    ' the history holds.
+    <Fact>
+    Public Sub Dauersignal_bucht_jede_Phase_mit_ihren_Stueck()
+        Const team As String = "Erfassung Dauersignal"
+        Dim pegel = Sub(wert As Integer) Programm.Ausfuehren(Sub() File.AppendAllText(Path.Combine(Programm.DELibOrdner, "eingang.txt"), "pegel 0 " & wert & Environment.NewLine))
+        Monitor_oeffnen(team, signaleingang:=True, maschine:=True, vorher:=Sub() Werkstueck_anlegen(team, "Band", 60D, 1D))
+        Try
+            Programm.Ausfuehren(Sub() MyProject.Forms.Monitor.cbWerkstueck.SelectedItem = "Band")
+            Schicht_starten(1)
+            For phase As Integer = 1 To 2
+                Dim zeilenVorher As Integer = Zeilen(team, 1).Length
+                pegel(1)
+                Assert.True(Warten_bis(Function() Zeilen(team, 1).Length = zeilenVorher + 1), "Signal nicht gebucht")
+                Programm.Warten(4000)
+                pegel(0)
+                Assert.True(Warten_bis(Function() Zeilen(team, 1).Length = zeilenVorher + 2), "Phase nicht gebucht")
+            Next
+            Dim phasen = Zeilen(team, 1).Where(Function(z) CBool(z("produktiv"))).ToArray()
+            Assert.Equal(2, phasen.Length)
+            Assert.All(phasen, Sub(z) Assert.InRange(CDec(z("Stueck")), CDec(z("Dauer")) / 60 - 0.01D, CDec(z("Dauer")) / 60 + 0.01D))
+            Programm.Warten(3500)
+            Dim ist = Lesen(Function() MyProject.Forms.Monitor.chMonitor.Series("ISTprodZeit").Points.Last().YValues(0))
+            Assert.Equal(phasen.Sum(Function(z) CDbl(z("Stueck"))), ist, 3)
+        Finally
+            Monitor_schliessen()
+        End Try
+    End Sub
+
     ' Signal input rules: with Takte_auslassen 1 only every second qualifying signal is booked; with
     ' mindest_Taktzeit a signal sooner than that after the last cycle counts as none.
     <Fact>
