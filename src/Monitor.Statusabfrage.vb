@@ -201,10 +201,11 @@ Partial Public Class Monitor
         End If
 
 
-        ' Scrap is booked only in a tick without a good cycle.
-        If stk_takt = 0 And stk_schlecht > 0 Then
+        ' Scrap is booked in every tick that read it; it stands for the cycle only in a tick
+        ' without a good cycle.
+        If stk_schlecht > 0 Then
             Call Schlechtteile_buchen(stk_schlecht)
-            If My.Settings.Takt_von_Schlechtteil Then stk_takt = stk_schlecht
+            If My.Settings.Takt_von_Schlechtteil And stk_takt = 0 Then stk_takt = stk_schlecht
         End If
 
         Taktende = Now

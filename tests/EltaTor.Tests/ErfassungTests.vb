@@ -129,6 +129,14 @@ Public Class ErfassungTests
             Assert.Equal({6, 2}, letzte(0))
             Assert.Equal({0, 4}, letzte(1))
 
+            ' Scrap read in the same poll as a good cycle is booked too.
+            Programm.Warten(2000)
+            Programm.Ausfuehren(Sub() File.AppendAllText(Path.Combine(Programm.DELibOrdner, "eingang.txt"), "0 1" & Environment.NewLine & "1 1" & Environment.NewLine))
+            Assert.True(Warten_bis(Function() Zeilen(team, 1).Length = 7), "Ausschuss neben dem Takt nicht gebucht")
+            Dim neben = Zeilen(team, 1).Skip(5).Select(Function(z) {CInt(z("Vorgang")), CInt(z("Stueck"))}).ToArray()
+            Assert.Equal({6, 1}, neben(0))
+            Assert.Equal({0, 2}, neben(1))
+
             Schicht_beenden()
             Assert.Equal("10000000", Ausgaenge())
             Dim alle = Zeilen(team, 1)
