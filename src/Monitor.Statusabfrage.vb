@@ -91,6 +91,9 @@ Partial Public Class Monitor
             Case 1, 4 'Prod un teils produktiv
                 Try
                     If IP = "" Then
+                        ' The module is opened anew on every tick; the handle of the tick before
+                        ' is closed first, if one was opened and the outputs don't use it too.
+                        If Eingangsmodul <> 0 And Eingangsmodul <> Ausgangsmodul Then DapiCloseModule(Eingangsmodul)
                         Eingangsmodul = DapiOpenModule(ModulID, 0)
                         If Eingangsmodul = 0 Then
                             If ModulOK Then
@@ -158,6 +161,9 @@ Partial Public Class Monitor
             Case 2 'Nicht Produktiv
                 Try
                     If IP = "" Then
+                        ' The module is opened anew on every tick; the handle of the tick before
+                        ' is closed first, if one was opened and the outputs don't use it too.
+                        If Eingangsmodul <> 0 And Eingangsmodul <> Ausgangsmodul Then DapiCloseModule(Eingangsmodul)
                         Eingangsmodul = DapiOpenModule(ModulID, 0)
                         If Eingangsmodul = 0 Then
                             If ModulOK Then

@@ -64,6 +64,11 @@ Public Module DELib
         Return DapiOpenModule(moduleID, nr)
     End Function
 
+    ' The simulated module keeps nothing per handle, so there is nothing to release.
+    Public Function DapiCloseModule(handle As UInteger) As UInteger
+        Return 0
+    End Function
+
     ' mode 0 reads the counter, mode 1 reads it and sets it to 0.
     Public Function DapiDIGetCounter(handle As UInteger, ch As UInteger, mode As UInteger) As UInteger
         If handle = 0 OrElse ch > 15 Then Return 0
