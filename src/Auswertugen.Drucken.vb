@@ -468,7 +468,7 @@ Partial Public Class Auswertugen
         e.Graphics.DrawString(My.Resources.ProjektStrings.SeiteStr & ": " & Seitenanzahl, SchriftGrid, Brush, New Rectangle(450, CInt(If(AnzeigeDrucken.DefaultPageSettings.Landscape, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Width, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height)) - 20, 300, 30), format)
 
         'wenn überhaupt noch was zu drucken ist läuft das drucken weiter sonst wird zum aufräumen der hilfstabellen gesprungen
-        If yPos <= AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height - 50 Then
+        If Not e.HasMorePages Then
             ListeStoerungenunb.Clear()
             ListeStoerungenorg.Clear()
             ListeStoerungentech.Clear()

@@ -463,10 +463,10 @@ Partial Public Class Auswertungen
 
             e.Graphics.DrawString(My.Resources.ProjektStrings.SeiteStr + ": " & Seitenanzahl, BeschriftungsFontklein, schwarzerPinsel, New Rectangle(450, CInt(If(AnzeigeDrucken.DefaultPageSettings.Landscape, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Width, AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height)) - 20, 300, 30), horzRechts)
 
-            ' When the last content ended inside the page, the job counts as finished. The lists
-            ' are reloaded for the first team and the counter is reset, so the next print starts
-            ' at page 1. TabelleGruppe must hold at least one row.
-            If PosDruckZeile <= AnzeigeDrucken.DefaultPageSettings.PrintableArea.Height - 50 Then
+            ' When no further page is asked for, the job is finished. The lists are reloaded for
+            ' the first team and the counter is reset, so the next print starts at page 1.
+            ' TabelleGruppe must hold at least one row.
+            If Not e.HasMorePages Then
                 ListeStoerungenunb.Clear()
                 ListeStoerungenorg.Clear()
                 ListeStoerungentech.Clear()
