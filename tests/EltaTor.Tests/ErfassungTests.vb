@@ -64,13 +64,18 @@ Public Class ErfassungTests
         Call New NG_WerkstueckdatenTaktSchnittTableAdapter().UpdateTaktSchnitt(taktzeit / stueck, team, name)
     End Sub
 
-    ' Pulses on an input channel of the I/O module stand-in (written on the UI thread, between two
-    ' polls of the program).
-    Private Shared Sub Impulse(kanal As Integer, anzahl As Integer)
+    ' Lines for the inputs of the I/O module stand-in, all taken in by the same poll (written on
+    ' the UI thread, between two polls of the program).
+    Private Shared Sub Eingang(ParamArray zeilen() As String)
         Programm.Ausfuehren(Sub()
                                 Directory.CreateDirectory(Programm.DELibOrdner)
-                                File.AppendAllText(Path.Combine(Programm.DELibOrdner, "eingang.txt"), kanal & " " & anzahl & Environment.NewLine)
+                                File.AppendAllText(Path.Combine(Programm.DELibOrdner, "eingang.txt"), String.Join(Environment.NewLine, zeilen) & Environment.NewLine)
                             End Sub)
+    End Sub
+
+    ' Pulses on an input channel.
+    Private Shared Sub Impulse(kanal As Integer, anzahl As Integer)
+        Eingang(kanal & " " & anzahl)
     End Sub
 
     ' The outputs 0..7 of the module: lamps 0 grey, 1 blue, 2 green, 3 red; 7 press release.
@@ -131,7 +136,7 @@ Public Class ErfassungTests
 
             ' Scrap read in the same poll as a good cycle is booked too.
             Programm.Warten(2000)
-            Programm.Ausfuehren(Sub() File.AppendAllText(Path.Combine(Programm.DELibOrdner, "eingang.txt"), "0 1" & Environment.NewLine & "1 1" & Environment.NewLine))
+            Eingang("0 1", "1 1")
             Assert.True(Warten_bis(Function() Zeilen(team, 1).Length = 7), "Ausschuss neben dem Takt nicht gebucht")
             Dim neben = Zeilen(team, 1).Skip(5).Select(Function(z) {CInt(z("Vorgang")), CInt(z("Stueck"))}).ToArray()
             Assert.Equal({6, 1}, neben(0))
@@ -154,17 +159,16 @@ Public Class ErfassungTests
     <Fact>
     Public Sub Dauersignal_bucht_jede_Phase_mit_ihren_Stueck()
         Const team As String = "Erfassung Dauersignal"
-        Dim pegel = Sub(wert As Integer) Programm.Ausfuehren(Sub() File.AppendAllText(Path.Combine(Programm.DELibOrdner, "eingang.txt"), "pegel 0 " & wert & Environment.NewLine))
         Monitor_oeffnen(team, signaleingang:=True, maschine:=True, vorher:=Sub() Werkstueck_anlegen(team, "Band", 60D, 1D))
         Try
             Programm.Ausfuehren(Sub() MyProject.Forms.Monitor.cbWerkstueck.SelectedItem = "Band")
             Schicht_starten(1)
             For phase As Integer = 1 To 2
                 Dim zeilenVorher As Integer = Zeilen(team, 1).Length
-                pegel(1)
+                Eingang("pegel 0 1")
                 Assert.True(Warten_bis(Function() Zeilen(team, 1).Length = zeilenVorher + 1), "Signal nicht gebucht")
                 Programm.Warten(4000)
-                pegel(0)
+                Eingang("pegel 0 0")
                 Assert.True(Warten_bis(Function() Zeilen(team, 1).Length = zeilenVorher + 2), "Phase nicht gebucht")
             Next
             Dim phasen = Zeilen(team, 1).Where(Function(z) CBool(z("produktiv"))).ToArray()
